@@ -1,0 +1,50 @@
+Partial Class frmTest
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents lblHeader As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents cboTestGroupName As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtSubGroupName As System.Windows.Forms.TextBox
+    Friend WithEvents txtShortName As System.Windows.Forms.TextBox
+    Friend WithEvents txtCost As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents txtUnits As System.Windows.Forms.TextBox
+    Friend WithEvents txtTestName As System.Windows.Forms.TextBox
+    Friend WithEvents txtDefaultValue As System.Windows.Forms.TextBox
+    Friend WithEvents txtNormalRange As System.Windows.Forms.TextBox
+    Friend WithEvents txtUpperRange As System.Windows.Forms.TextBox
+    Friend WithEvents txtLowerRange As System.Windows.Forms.TextBox
+    Friend WithEvents cmdAdd1 As System.Windows.Forms.Button
+    Friend WithEvents txtTestNotes As System.Windows.Forms.TextBox
+    Friend WithEvents txtTestMethod As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtNotes As System.Windows.Forms.TextBox
+    Friend WithEvents txtMethod As System.Windows.Forms.TextBox
+    Friend WithEvents cmdAdd As System.Windows.Forms.Button
+    Friend WithEvents lblTestUp As System.Windows.Forms.Label
+    Friend WithEvents lblTestDown As System.Windows.Forms.Label
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents Grid As System.Windows.Forms.DataGridView
+    Friend WithEvents chkUnderLine As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBold As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWidalTest As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtTestID As System.Windows.Forms.TextBox
+    Friend WithEvents fraOtherRanges As System.Windows.Forms.Panel
+    Friend WithEvents lblClose As Label
+End Class

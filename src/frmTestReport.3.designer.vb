@@ -1,0 +1,4 @@
+Partial Class frmTestReport
+    Inherits System.Windows.Forms.Form
+
+End Class
