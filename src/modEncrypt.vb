@@ -10,7 +10,7 @@ Module modEncrypt
         Dim Temp As String
         For Cnt = 1 To Len(Name)
             Temp = Asc(VB.Mid$(Name, Cnt, 1))
-            Temp = Chr$(Temp + Key)
+            Temp = Chr(Temp + Key)
             Index = Index & Temp
         Next
         EncryptDate = Index
@@ -21,7 +21,7 @@ Module modEncrypt
         Dim Temp As String
         For Cnt = 1 To Len(Name)
             Temp = Asc(VB.Mid$(Name, Cnt, 1))
-            Temp = Chr$(Temp - Key)
+            Temp = Chr(Temp - Key)
             Index = Index & Temp
         Next
         DecryptDate = Index
