@@ -78,9 +78,9 @@ Public Class MDIParent1
     End Sub
 
     Private Sub mnuAccount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAccount.Click
-        frmAddressBook.MdiParent = Me
-        frmAddressBook.Show()
-        frmAddressBook.Activate()
+        frmAccounts.MdiParent = Me
+        frmAccounts.Show()
+        frmAccounts.Activate()
     End Sub
 
     ''' <summary>

@@ -7,7 +7,6 @@ Partial Public Class frmCBCEntry
     Friend WithEvents txtRemarks As System.Windows.Forms.TextBox
     Friend WithEvents txtReceiptAmt As System.Windows.Forms.TextBox
 
-    Public Delegate Sub SetTextCallback(ByVal [text] As String)
 
 
     ''' <summary>

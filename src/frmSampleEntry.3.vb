@@ -275,7 +275,7 @@ ErrHand:
     End Function
 
     Function TotAmt()
-        Dim K, I As Long
+        Dim K, I As Integer
         On Error GoTo ErrHand
         txtCount.Text = 0
         txtTotalAmount.Text = 0

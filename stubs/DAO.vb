@@ -60,6 +60,7 @@ Namespace DAO
                 For Each kv As KeyValuePair(Of String, Object) In Values
                     Dim v As Object = kv.Value
                     If oSql IsNot Nothing AndAlso oSql.LikeParameters.Contains(kv.Key) Then v = JetSql.LikePattern(CStr(v))
+                    If TypeOf v Is Date Then v = CDate(v).ToString(JetSql.DateFormat, CultureInfo.InvariantCulture)
                     cmd.Parameters.Add(New SqliteParameter("@" & kv.Key, If(v, DBNull.Value)))
                 Next
             End If
@@ -99,11 +100,23 @@ Namespace DAO
         End Sub
 
         Public Function OpenRecordset(Optional ByVal Type As Object = Nothing, Optional ByVal Options As Object = Nothing) As Recordset
-            Dim Values As New Dictionary(Of String, Object)
+            Return New Recordset(Db, Sql, Text, Values())
+        End Function
+
+        Public Sub Execute(Optional ByVal Options As Object = Nothing)
+            Try
+                Db.RunCommand(Sql.Statements(0), Values(), Sql).ExecuteNonQuery()
+            Catch ex As SqliteException
+                Throw New InvalidOperationException(ex.Message & " in: " & Text, ex)
+            End Try
+        End Sub
+
+        Private Function Values() As Dictionary(Of String, Object)
+            Dim Result As New Dictionary(Of String, Object)
             For Each kv As KeyValuePair(Of String, Parameter) In Parameters.Items
-                Values(kv.Key) = kv.Value.Value
+                Result(kv.Key) = kv.Value.Value
             Next
-            Return New Recordset(Db, Sql, Text, Values)
+            Return Result
         End Function
     End Class
 
@@ -167,6 +180,13 @@ Namespace DAO
             Get
                 Load()
                 Return Pos >= Rows.Count
+            End Get
+        End Property
+
+        Public ReadOnly Property FieldNames As List(Of String)
+            Get
+                Load()
+                Return Names
             End Get
         End Property
 

@@ -1,0 +1,7 @@
+Public Class frmAccountsGroup
+
+    Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
+        Me.Close()
+    End Sub
+
+End Class

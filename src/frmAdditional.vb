@@ -1,0 +1,3 @@
+Public Class frmAdditional
+
+End Class

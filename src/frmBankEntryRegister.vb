@@ -1,0 +1,3 @@
+Public Class frmBankEntryRegister
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmBusinessPromotions
+
+End Class

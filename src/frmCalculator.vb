@@ -1,0 +1,3 @@
+Public Class frmCalculator
+
+End Class

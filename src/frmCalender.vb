@@ -1,0 +1,3 @@
+Public Class frmCalender
+
+End Class

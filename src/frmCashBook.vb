@@ -1,0 +1,3 @@
+Public Class frmCashBook
+
+End Class

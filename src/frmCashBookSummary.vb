@@ -1,0 +1,3 @@
+Public Class frmCashBookSummary
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmCompanyInfo
+
+End Class

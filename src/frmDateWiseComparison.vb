@@ -1,0 +1,3 @@
+Public Class frmDateWiseComparison
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmDayBook
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmDoctorWiseComparison
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmJournalBook
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmLedger
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmOpeningBalances
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmOutstandingPayable
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmOutstandingRecievable
+
+End Class

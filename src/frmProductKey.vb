@@ -1,0 +1,3 @@
+Public Class frmProductKey
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmResetFinancialYear
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmSMSTemplate
+
+End Class

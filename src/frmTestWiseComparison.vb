@@ -1,0 +1,3 @@
+Public Class frmTestWiseComparison
+
+End Class

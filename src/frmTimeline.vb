@@ -1,0 +1,3 @@
+Public Class frmTimeline
+
+End Class

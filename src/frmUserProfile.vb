@@ -1,0 +1,3 @@
+Public Class frmUserProfile
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmVoucherNumbering
+
+End Class

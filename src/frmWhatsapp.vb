@@ -1,0 +1,3 @@
+Public Class frmWhatsapp
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmYoutubeCorner
+
+End Class
