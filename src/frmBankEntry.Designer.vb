@@ -360,7 +360,7 @@ Partial Class frmBankEntry
         Me.Panel3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Panel3.BackColor = System.Drawing.Color.MediumSeaGreen
-        Me.Panel3.Location = New System.Drawing.Point(0, 382)
+        Me.Panel3.Location = New System.Drawing.Point(0, 340)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(700, 18)
         Me.Panel3.TabIndex = 211
@@ -429,7 +429,7 @@ Partial Class frmBankEntry
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.GhostWhite
-        Me.ClientSize = New System.Drawing.Size(700, 400)
+        Me.ClientSize = New System.Drawing.Size(700, 358)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel2)

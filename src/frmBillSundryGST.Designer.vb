@@ -158,7 +158,7 @@ Partial Class frmBillSundryGST
         Me.optAdditive.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.optAdditive.Location = New System.Drawing.Point(10, 20)
         Me.optAdditive.Name = "optAdditive"
-        Me.optAdditive.Size = New System.Drawing.Size(110, 22)
+        Me.optAdditive.Size = New System.Drawing.Size(145, 22)
         Me.optAdditive.TabIndex = 0
         Me.optAdditive.TabStop = True
         Me.optAdditive.Text = "Additive (+)"
@@ -168,9 +168,9 @@ Partial Class frmBillSundryGST
         '
         Me.optSubtractive.AutoSize = True
         Me.optSubtractive.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.optSubtractive.Location = New System.Drawing.Point(180, 20)
+        Me.optSubtractive.Location = New System.Drawing.Point(200, 20)
         Me.optSubtractive.Name = "optSubtractive"
-        Me.optSubtractive.Size = New System.Drawing.Size(132, 22)
+        Me.optSubtractive.Size = New System.Drawing.Size(175, 22)
         Me.optSubtractive.TabIndex = 1
         Me.optSubtractive.Text = "Subtractive (-)"
         Me.optSubtractive.UseVisualStyleBackColor = True
@@ -196,7 +196,7 @@ Partial Class frmBillSundryGST
         Me.optAbsoluteAmount.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.optAbsoluteAmount.Location = New System.Drawing.Point(10, 20)
         Me.optAbsoluteAmount.Name = "optAbsoluteAmount"
-        Me.optAbsoluteAmount.Size = New System.Drawing.Size(132, 22)
+        Me.optAbsoluteAmount.Size = New System.Drawing.Size(175, 22)
         Me.optAbsoluteAmount.TabIndex = 0
         Me.optAbsoluteAmount.TabStop = True
         Me.optAbsoluteAmount.Text = "Absolute Amount"
@@ -206,9 +206,9 @@ Partial Class frmBillSundryGST
         '
         Me.optPercentage.AutoSize = True
         Me.optPercentage.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.optPercentage.Location = New System.Drawing.Point(180, 20)
+        Me.optPercentage.Location = New System.Drawing.Point(200, 20)
         Me.optPercentage.Name = "optPercentage"
-        Me.optPercentage.Size = New System.Drawing.Size(95, 22)
+        Me.optPercentage.Size = New System.Drawing.Size(125, 22)
         Me.optPercentage.TabIndex = 1
         Me.optPercentage.Text = "Percentage"
         Me.optPercentage.UseVisualStyleBackColor = True
@@ -219,7 +219,7 @@ Partial Class frmBillSundryGST
         Me.optOnWeight.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.optOnWeight.Location = New System.Drawing.Point(10, 46)
         Me.optOnWeight.Name = "optOnWeight"
-        Me.optOnWeight.Size = New System.Drawing.Size(95, 22)
+        Me.optOnWeight.Size = New System.Drawing.Size(125, 22)
         Me.optOnWeight.TabIndex = 2
         Me.optOnWeight.Text = "Per Weight"
         Me.optOnWeight.UseVisualStyleBackColor = True
@@ -228,9 +228,9 @@ Partial Class frmBillSundryGST
         '
         Me.optOnNug.AutoSize = True
         Me.optOnNug.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.optOnNug.Location = New System.Drawing.Point(180, 46)
+        Me.optOnNug.Location = New System.Drawing.Point(200, 46)
         Me.optOnNug.Name = "optOnNug"
-        Me.optOnNug.Size = New System.Drawing.Size(72, 22)
+        Me.optOnNug.Size = New System.Drawing.Size(95, 22)
         Me.optOnNug.TabIndex = 3
         Me.optOnNug.Text = "Per Nug"
         Me.optOnNug.UseVisualStyleBackColor = True
@@ -268,7 +268,6 @@ Partial Class frmBillSundryGST
         'cboApplyOn
         '
         Me.cboApplyOn.BackColor = System.Drawing.Color.White
-        Me.cboApplyOn.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboApplyOn.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboApplyOn.FormattingEnabled = True
         Me.cboApplyOn.Location = New System.Drawing.Point(96, 265)

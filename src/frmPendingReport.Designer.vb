@@ -94,9 +94,9 @@ Partial Class frmPendingReport
         Me.optPending.AutoSize = True
         Me.optPending.Checked = True
         Me.optPending.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.optPending.Location = New System.Drawing.Point(300, 24)
+        Me.optPending.Location = New System.Drawing.Point(290, 24)
         Me.optPending.Name = "optPending"
-        Me.optPending.Size = New System.Drawing.Size(72, 22)
+        Me.optPending.Size = New System.Drawing.Size(95, 22)
         Me.optPending.TabIndex = 0
         Me.optPending.TabStop = True
         Me.optPending.Text = "Pending"
@@ -106,9 +106,9 @@ Partial Class frmPendingReport
         '
         Me.optComplete.AutoSize = True
         Me.optComplete.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.optComplete.Location = New System.Drawing.Point(390, 24)
+        Me.optComplete.Location = New System.Drawing.Point(395, 24)
         Me.optComplete.Name = "optComplete"
-        Me.optComplete.Size = New System.Drawing.Size(80, 22)
+        Me.optComplete.Size = New System.Drawing.Size(105, 22)
         Me.optComplete.TabIndex = 1
         Me.optComplete.Text = "Complete"
         Me.optComplete.UseVisualStyleBackColor = True
