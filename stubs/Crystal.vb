@@ -1,7 +1,7 @@
 ' Stand-in for the Crystal Reports runtime (CRAXDRT) and its design-time library (CRAXDDRT), COM
 ' libraries that can't be had here. No report is laid out: what a report would print or export, the
 ' rows of the recordset given as its data source (every field's name and value), goes to a text file
-' so a run can be read. PrintOut appends it to Printed.txt in the program's folder; Export writes it
+' so a run can be read. PrintOut appends it to Printed.txt in the program's folder (where this library is); Export writes it
 ' to ExportOptions.DiskFileName. Only the members the program calls are here.
 Option Strict Off
 Imports System.IO
@@ -74,7 +74,7 @@ Namespace CRAXDRT
 
         Public Sub PrintOut(Optional ByVal promptUser As Object = Nothing, Optional ByVal numberOfCopy As Object = Nothing)
             Dim nCopies As Integer = If(numberOfCopy Is Nothing, 1, CInt(numberOfCopy))
-            Dim sFile As String = Path.Combine(System.Windows.Forms.Application.StartupPath, "Printed.txt")
+            Dim sFile As String = Path.Combine(Path.GetDirectoryName(GetType(Report).Assembly.Location), "Printed.txt")
             File.AppendAllText(sFile, "==== " & FileName & " printed " & Now.ToString("yyyy-MM-dd HH:mm:ss") & ", " & nCopies & " copy(ies) ====" & vbLf & RowsText() & vbLf, Encoding.UTF8)
         End Sub
 
