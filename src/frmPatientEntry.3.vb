@@ -233,9 +233,10 @@ ErrHand:
     End Sub
 
     Private Sub txtAdvance_TextChanged(sender As Object, e As EventArgs) Handles txtReceiptAmt.TextChanged
-        ' Runs on every change to the receipt, whether typed or set by CalculateAllAmt.
+        ' Runs on every change to the receipt, whether typed or set by CalculateAllAmt; the part
+        ' not paid by card is cash.
         txtBalanceAmt.Text = Format(Val(txtNetAmount.Text) - Val(txtReceiptAmt.Text), "0.00")
-        txtCashAmt.Text = Val(txtReceiptAmt.Text)
+        txtCashAmt.Text = Val(txtReceiptAmt.Text) - Val(txtCardAmt.Text)
     End Sub
 
     Private Sub GridTest_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles GridTest.CellContentClick

@@ -336,7 +336,7 @@ L0:
         ' When no package matches, txtSubGroupID keeps its earlier value, and the next queries use
         ' that ID.
         If Rs.EOF = False Then
-            txtSubGroupID.Text = IIf(Rs.Fields("SubGroupID").Value = NULL, 0, Rs.Fields("SubGroupID").Value)
+            txtSubGroupID.Text = IIf(Rs.Fields("SubGroupID").Value Is NULL, 0, Rs.Fields("SubGroupID").Value)
         End If
         Rs.Close()
 
@@ -347,7 +347,7 @@ L0:
             ND = Grid.Rows.Add(Rs.Fields("SubGroupID").Value & "")
             Grid.Rows(ND).Cells(1).Value = Rs.Fields("SubGroupName").Value & ""
             ' The package price is shown with two decimals, so 150 appears as "150.00".
-            Grid.Rows(ND).Cells(2).Value = (Format(IIf(Rs.Fields("ON1").Value = NULL, 0, Rs.Fields("ON1").Value), "0.00"))
+            Grid.Rows(ND).Cells(2).Value = (Format(IIf(Rs.Fields("ON1").Value Is NULL, 0, Rs.Fields("ON1").Value), "0.00"))
             ' "Main" marks the priced package line. The "Under" lines below it carry 0.00 so they
             ' add nothing to the amounts.
             Grid.Rows(ND).Cells(3).Value = "Main"
