@@ -413,7 +413,8 @@ ErrHand:
     End Sub
 
     ''' <summary>
-    ''' Clears the entry fields and all three grids, and disables Print and Delete. Date, gender,
+    ''' Clears the entry fields and all three grids, disables Print and Delete, and makes the next
+    ''' save a new bill. Date, gender,
     ''' doctor, account and bank are kept for the next patient.
     ''' </summary>
     Function CleanBox()
@@ -445,6 +446,7 @@ ErrHand:
         GridTest.Rows.Clear()
         cmdPrint.Enabled = False
         cmdDelete.Enabled = False
+        cmdSave.Text = "&Save"
         dtpDate.Focus()
     End Function
 

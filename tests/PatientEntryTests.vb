@@ -215,4 +215,26 @@ Public Class PatientEntryTests
         Assert.Equal({"Asha Patil", "9800000001", "34"}, {PE.txtPatientName.Text, PE.txtMobileNo.Text, PE.txtAge.Text})
         Assert.False(PE.fraLv.Visible)
     End Sub
+
+    <Fact>
+    Public Sub DeleteTakesThePasswordAndTheNextEntryIsANewVoucher()
+        ChooseGroup("Haem")
+        Answer("OK", "No")
+        PE.cmdSave.PerformClick()
+        LyEdit = cnDao.OpenRecordset("Select VoucherID From Voucher")!VoucherID.Value
+        LvEditPatientEntry()
+        Answer("2")
+        PE.cmdDelete.PerformClick()
+        Assert.Equal(1, Count("Select * From Voucher"))
+        Answer("1", "Yes", "OK")
+        PE.cmdDelete.PerformClick()
+        Assert.Equal(0, Count("Select * From Voucher"))
+        Assert.Equal(0, Count("Select * From Ledger"))
+        PE.txtPatientName.Text = "Ravi Kumar"
+        ChooseGroup("Lip")
+        Answer("OK", "No")
+        PE.cmdSave.PerformClick()
+        Assert.Equal(0, Count("Select * From Voucher Where VoucherID=0"))
+        Assert.Equal(1, Count("Select * From Voucher Where PatientName='Ravi Kumar'"))
+    End Sub
 End Class
