@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports FensaTia
 
 ' Patient Entry (frmPatientEntry): groups and tests, a package, the amounts, save, reopen, print.
@@ -22,57 +21,8 @@ Public Class PatientEntryTests
         PE.cboAccountName.Text = "Walk In"
     End Sub
 
-    Private Sub AddAccount(ByVal nID As Integer, ByVal sName As String, ByVal nGroup As Integer)
-        Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From Account")
-        rs.AddNew()
-        rs!AccountID = nID
-        rs!AccountName = sName
-        rs!AccountsGroupID = nGroup
-        rs.Update()
-        PE?.LoadAllAccounts()
-    End Sub
-
-    Private Sub AddGroup(ByVal nID As Integer, ByVal sName As String, ByVal nCost As Double, ByVal oTests As Object())
-        Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From SubGroup")
-        rs.AddNew()
-        rs!SubGroupID = nID
-        rs!SubGroupName = sName
-        rs!Cost = nCost
-        rs.Update()
-        rs = cnDao.OpenRecordset("Select * From Test")
-        For i As Integer = 0 To oTests.Length - 1 Step 2
-            rs.AddNew()
-            rs!TestID = oTests(i)
-            rs!TestName = oTests(i + 1)
-            rs!SubGroupID = nID
-            rs!SubGroupName = sName
-            rs!NormalRange = "1 - 10"
-            rs!ON1 = i
-            rs.Update()
-        Next
-    End Sub
-
-    Private Sub AddPackage(ByVal nID As Integer, ByVal sName As String, ByVal nPrice As Double, ByVal oGroups As Integer())
-        Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From SubGroup")
-        For Each nGroup As Integer In oGroups
-            rs.AddNew()
-            rs!SubGroupID = nID
-            rs!SubGroupName = sName
-            rs!UnderSubGroupID = nGroup
-            rs!UnderSubGroupName = cnDao.OpenRecordset("Select SubGroupName From SubGroup Where SubGroupID=" & nGroup)!SubGroupName
-            rs!SubGroupType = "P"
-            rs.Update()
-        Next
-        rs = cnDao.OpenRecordset("Select * From Package")
-        rs.AddNew()
-        rs!SubGroupID = nID
-        rs!SubGroupName = sName
-        rs!ON1 = nPrice
-        rs.Update()
-    End Sub
-
     Private Sub Raise(ByVal sHandler As String, ByVal e As EventArgs)
-        GetType(frmPatientEntry).GetMethod(sHandler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(PE, {PE, e})
+        TestData.Raise(PE, sHandler, e)
     End Sub
 
     ' Types the start of a group's name, takes the first group listed, and ticks all its tests.
@@ -85,10 +35,6 @@ Public Class PatientEntryTests
             Raise("Grid1_CellContentClick", New DataGridViewCellEventArgs(0, r))
         Next
     End Sub
-
-    Private Function Count(ByVal sql As String) As Integer
-        Return cnDao.OpenRecordset(sql).RecordCount
-    End Function
 
     <Fact>
     Public Sub SavingAnEntryWritesItsRowsAndSavingItAgainReplacesThem()
@@ -211,7 +157,7 @@ Public Class PatientEntryTests
         Assert.True(PE.fraLv.Visible)
         Assert.Equal(1, PE.LvPatient.Items.Count)
         Raise("txtPatientName_KeyDown", New KeyEventArgs(Keys.Down))
-        GetType(frmPatientEntry).GetMethod("LvPatient_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(PE, {PE, New KeyEventArgs(Keys.Return)})
+        Raise("LvPatient_KeyDown", New KeyEventArgs(Keys.Return))
         Assert.Equal({"Asha Patil", "9800000001", "34"}, {PE.txtPatientName.Text, PE.txtMobileNo.Text, PE.txtAge.Text})
         Assert.False(PE.fraLv.Visible)
     End Sub
