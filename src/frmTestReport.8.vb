@@ -105,7 +105,7 @@ Partial Public Class frmTestReport
                 Rslt = InStr(1, editTextBox.Text, ".")
                 ' A result with a decimal point is shown to two places, so 3.14159 becomes "3.14".
                 ' Whole-number results are left as they are.
-                If Not Rslt = 0 Then editTextBox.Text = Format(editTextBox.Text, "0.00")
+                If Not Rslt = 0 Then editTextBox.Text = Format(Val(editTextBox.Text), "0.00")
             End If
         Catch ex As Exception
         End Try

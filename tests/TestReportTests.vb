@@ -1,0 +1,71 @@
+Imports FensaTia
+
+' Test Report (frmTestReport) opened from the pending list: results, their flags, a formula, save.
+Public Class TestReportTests
+    Inherits TestBase
+    Private TR As frmTestReport
+
+    Public Sub New()
+        DatabseUpdate()
+        AddAccount(41, "Walk In", 16)
+        AddAccount(60, "Dr Rao", 50, "9811111111")
+        AddGroup(1, "Haemogram", 300, {101, "Haemoglobin", 102, "Platelets", 103, "PCV"})
+        AddFormula(103, "({Haemoglobin}+3)/2")
+        Dim PE As frmPatientEntry = ShowChild(FensaTia.My.MyProject.Forms.frmPatientEntry)
+        PE.txtPatientName.Text = "Asha Patil"
+        PE.txtMobileNo.Text = "9800000001"
+        PE.cboGender.Text = "Male"
+        PE.txtSubGroupName.Text = "Haem"
+        TestData.Raise(PE, "txtSubGroupName_KeyUp", New KeyEventArgs(Keys.A))
+        TestData.Raise(PE, "txtSubGroupName_KeyDown", New KeyEventArgs(Keys.Enter))
+        PE.chkSelectAll.Checked = True
+        TestData.Raise(PE, "chkSelectAll_Click", EventArgs.Empty)
+        Answer("OK", "No")
+        PE.cmdSave.PerformClick()
+    End Sub
+
+    ' Opens the voucher from the pending (or completed) list as a double-click does.
+    Private Sub OpenFromList(ByVal bComplete As Boolean)
+        Dim Pending As frmPendingReport = ShowChild(FensaTia.My.MyProject.Forms.frmPendingReport)
+        Pending.optComplete.Checked = bComplete
+        Assert.Equal(1, Pending.Lv1.Items.Count)
+        Pending.Lv1.Items(0).Selected = True
+        TestData.Raise(Pending, "Lv1_DoubleClick", EventArgs.Empty)
+        TR = FensaTia.My.MyProject.Forms.frmTestReport
+    End Sub
+
+    Private Function TestRow(ByVal sName As String) As DataGridViewRow
+        Return TR.Grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value & "" = sName AndAlso r.Cells(12).Value & "" = "Test")
+    End Function
+
+    Private Sub TypeResult(ByVal sName As String, ByVal sResult As String)
+        TR.Grid.CurrentCell = TestRow(sName).Cells(3)
+        TR.Grid.BeginEdit(True)
+        TR.Grid.EditingControl.Text = sResult
+        TR.Grid.EndEdit()
+    End Sub
+
+    <Fact>
+    Public Sub ResultsTypedFromThePendingListAreFlaggedComputedAndSaved()
+        OpenFromList(False)
+        Assert.Equal("Asha Patil", TR.txtPatientName.Text)
+        TypeResult("Haemoglobin", "12")
+        TypeResult("Platelets", "5")
+        Assert.Equal({"1", "0"}, {TestRow("Haemoglobin").Cells(16).Value, TestRow("Platelets").Cells(16).Value})
+        TR.Grid.CurrentCell = TestRow("PCV").Cells(3)
+        TR.Grid.BeginEdit(True)
+        TR.GetCalculateResult()
+        TR.Grid.EndEdit()
+        Assert.Equal("7.50", TestRow("PCV").Cells(3).Value)
+        Answer("OK", "No")
+        TR.cmdSave.PerformClick()
+
+        Assert.Equal(1, Count("Select * From Voucher Where TransactionType='Test Report'"))
+        Assert.Equal(1, Count("Select * From BillMaster"))
+        Assert.Equal(1, Count("Select * From [Transaction] Where TestName='Haemoglobin' And Result='12' And FineGold=1"))
+        Assert.Equal(1, Count("Select * From [Transaction] Where TestName='PCV' And Result='7.50'"))
+        Assert.Equal(3, Count("Select * From [Transaction]"))
+        OpenFromList(True)
+        Assert.Equal("12", TestRow("Haemoglobin").Cells(3).Value)
+    End Sub
+End Class
