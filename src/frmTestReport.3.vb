@@ -481,8 +481,9 @@ ErrHandler:
     End Sub
 
     Private Sub txtAdvance_TextChanged(sender As Object, e As EventArgs) Handles txtReceiptAmt.TextChanged
+        ' The part of the receipt not paid by card is cash.
         txtBalanceAmt.Text = Format(Val(txtNetBal.Text) - Val(txtReceiptAmt.Text), "0.00")
-        txtCashAmt.Text = Val(txtReceiptAmt.Text)
+        txtCashAmt.Text = Val(txtReceiptAmt.Text) - Val(txtCardAmt.Text)
     End Sub
 
     Private Sub lblClose1_Click(sender As Object, e As EventArgs) Handles lblClose1.Click

@@ -68,4 +68,43 @@ Public Class TestReportTests
         OpenFromList(True)
         Assert.Equal("12", TestRow("Haemoglobin").Cells(3).Value)
     End Sub
+
+    <Fact>
+    Public Sub TheReportPrintsInTheChosenFormatAndGoesByWhatsapp()
+        Dim Design As frmDesign = ShowChild(FensaTia.My.MyProject.Forms.frmDesign)
+        Design.txtDesignName.Text = "Standard Report"
+        Design.cboTransactionType.Text = "Test Report"
+        Design.txtPath.Text = "Reports\TestReport.rpt"
+        Answer("OK")
+        Design.cmdSave.PerformClick()
+        Assert.Equal(1, Design.Lv1.Items.Count)
+        OpenFromList(False)
+        TypeResult("Haemoglobin", "12")
+        Answer("OK", "Yes")
+        TR.cmdSave.PerformClick()
+        Assert.True(TR.fraPrint.Visible)
+        Assert.Equal("Haemogram", TR.LvPrint.Items(0).Text)
+        Assert.Equal("Standard Report", TR.cboFormat.Text)
+        Assert.Equal(3, cnDAOPrinting.OpenRecordset("Select * From Printing").RecordCount)
+
+        TestData.Raise(TR, "cboFormat_LostFocus", EventArgs.Empty)
+        TR.chkPrint.Checked = False
+        TR.cmdPrint1.PerformClick()
+        Dim rs As DAO.Recordset = cnDAOPrinting.OpenRecordset("Select * From Path")
+        Assert.Equal({"\Reports\TestReport.rpt", ""}, {rs!OT7.Value, rs!OT13.Value})
+
+        Dim sPrinted As String = IO.Path.Combine(Application.StartupPath, "Printed.txt")
+        IO.File.Delete(sPrinted)
+        TR.chkPrint.Checked = True
+        TR.cmdPrint1.PerformClick()
+        Assert.Contains("Asha Patil", IO.File.ReadAllText(sPrinted))
+
+        GetCountryCode = "91"
+        Answer("9800000001")
+        TR.cmdPWhastapp.PerformClick()
+        rs = cnDaoWhatsappDB.OpenRecordset("Select * From wa")
+        Assert.Equal(1, rs.RecordCount)
+        Assert.Equal("919800000001", rs!wanumber.Value)
+        Assert.Contains("Asha Patil", IO.File.ReadAllText(CStr(rs!m1.Value).Replace("\", "/")))
+    End Sub
 End Class
