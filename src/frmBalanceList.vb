@@ -62,8 +62,8 @@ Public Class frmBalanceList
             dtpToDate.Value = Format(Now, "dd-MM-yyyy")
         Else
             ' Both pickers start on the latest entry date, so the first list covers a single day.
-            dtpFromDate.Value = IIf(rsMaxDate.Fields("a").Value = NULL, 0, rsMaxDate.Fields("a").Value)
-            dtpToDate.Value = IIf(rsMaxDate.Fields("a").Value = NULL, 0, rsMaxDate.Fields("a").Value)
+            dtpFromDate.Value = IIf(rsMaxDate.Fields("a").Value Is NULL, 0, rsMaxDate.Fields("a").Value)
+            dtpToDate.Value = IIf(rsMaxDate.Fields("a").Value Is NULL, 0, rsMaxDate.Fields("a").Value)
         End If
         rsMaxDate.Close()
     End Function
@@ -159,13 +159,13 @@ Public Class frmBalanceList
             itmV.SubItems(5).Text = rsVr.Fields("Sex").Value & ""
             itmV.SubItems(6).Text = rsVr.Fields("DoctorName").Value & ""
 
-            itmV.SubItems(7).Text = IIf(rsVr.Fields("TotalAmount").Value = NULL, 0, rsVr.Fields("TotalAmount").Value)
+            itmV.SubItems(7).Text = IIf(rsVr.Fields("TotalAmount").Value Is NULL, 0, rsVr.Fields("TotalAmount").Value)
             ' The Discount column is filled from NetWeight.
-            itmV.SubItems(8).Text = IIf(rsVr.Fields("NetWeight").Value = NULL, 0, rsVr.Fields("NetWeight").Value)
+            itmV.SubItems(8).Text = IIf(rsVr.Fields("NetWeight").Value Is NULL, 0, rsVr.Fields("NetWeight").Value)
             ' Rec. Amt. is Tounch plus ReceivedWeight, with each Null counted as 0.
-            itmV.SubItems(9).Text = IIf(rsVr.Fields("Tounch").Value = NULL, 0, rsVr.Fields("Tounch").Value) + IIf(rsVr.Fields("ReceivedWeight").Value = NULL, 0, rsVr.Fields("ReceivedWeight").Value)
+            itmV.SubItems(9).Text = IIf(rsVr.Fields("Tounch").Value Is NULL, 0, rsVr.Fields("Tounch").Value) + IIf(rsVr.Fields("ReceivedWeight").Value Is NULL, 0, rsVr.Fields("ReceivedWeight").Value)
             ' Column 10 (Balance) is the only column TotAmt adds up.
-            itmV.SubItems(10).Text = IIf(rsVr.Fields("NetAmount").Value = NULL, 0, rsVr.Fields("NetAmount").Value)
+            itmV.SubItems(10).Text = IIf(rsVr.Fields("NetAmount").Value Is NULL, 0, rsVr.Fields("NetAmount").Value)
             rsVr.MoveNext()
         Loop
         rsVr.Close()

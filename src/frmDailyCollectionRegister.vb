@@ -68,8 +68,8 @@ Public Class frmDailyCollectionRegister
             dtpToDate.Value = Format(Now, "dd-MM-yyyy")
         Else
             ' Both pickers start on the latest entry date, so the first list shows that day only.
-            dtpFromDate.Value = IIf(Rs.Fields("a").Value = Null, 0, Rs.Fields("a").Value)
-            dtpToDate.Value = IIf(Rs.Fields("a").Value = Null, 0, Rs.Fields("a").Value)
+            dtpFromDate.Value = IIf(Rs.Fields("a").Value Is NULL, 0, Rs.Fields("a").Value)
+            dtpToDate.Value = IIf(Rs.Fields("a").Value Is NULL, 0, Rs.Fields("a").Value)
         End If
         Rs.Close()
     End Function
@@ -165,7 +165,7 @@ Public Class frmDailyCollectionRegister
                 ' SubItems(0) is the item's own text, so the running number set above is replaced
                 ' by VoucherID.
                 LvItem.SubItems(0).Text = Rs.Fields("VoucherID").Value & ""
-                LvItem.SubItems(1).Text = Format(Rs.Fields("EntryDate").Value & "", "dd-MM-yyyy") & ""
+                LvItem.SubItems(1).Text = Format(Rs.Fields("EntryDate").Value, "dd-MM-yyyy") & ""
                 LvItem.SubItems(2).Text = Rs.Fields("VchNo").Value & ""
                 LvItem.SubItems(3).Text = Rs.Fields("PatientName").Value & ""
                 LvItem.SubItems(4).Text = Rs.Fields("Age").Value & ""
@@ -173,10 +173,10 @@ Public Class frmDailyCollectionRegister
                 LvItem.SubItems(6).Text = Rs.Fields("DoctorName").Value & ""
                 ' Cost, Discount, Rec. Amt. and Balance come from TotalWeight, NetWeight, Tounch
                 ' and NetAmount. TotAmt sums column 10.
-                LvItem.SubItems(7).Text = IIf(Rs.Fields("TotalWeight").Value = Null, 0, Rs.Fields("TotalWeight").Value)
-                LvItem.SubItems(8).Text = IIf(Rs.Fields("NetWeight").Value = Null, 0, Rs.Fields("NetWeight").Value)
-                LvItem.SubItems(9).Text = IIf(Rs.Fields("Tounch").Value = Null, 0, Rs.Fields("Tounch").Value)
-                LvItem.SubItems(10).Text = IIf(Rs.Fields("NetAmount").Value = Null, 0, Rs.Fields("NetAmount").Value)
+                LvItem.SubItems(7).Text = IIf(Rs.Fields("TotalWeight").Value Is NULL, 0, Rs.Fields("TotalWeight").Value)
+                LvItem.SubItems(8).Text = IIf(Rs.Fields("NetWeight").Value Is NULL, 0, Rs.Fields("NetWeight").Value)
+                LvItem.SubItems(9).Text = IIf(Rs.Fields("Tounch").Value Is NULL, 0, Rs.Fields("Tounch").Value)
+                LvItem.SubItems(10).Text = IIf(Rs.Fields("NetAmount").Value Is NULL, 0, Rs.Fields("NetAmount").Value)
             End With
             Rs.MoveNext()
 
