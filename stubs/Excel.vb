@@ -3,7 +3,8 @@
 ' workbook the program made (Workbooks.Add) is saved with MiniExcel as Excel\Book<n>.xlsx in the
 ' program's folder when the Application is made Visible, and again at Quit, so what Excel would
 ' show can be read. Cell formatting is kept in memory only. Only the members the program calls
-' are here.
+' are here. Mono's CreateObject makes the class of the program whose ProgId fits, so
+' CreateObject("Excel.Application") gives this Application.
 Imports System.IO
 Imports MiniExcelLibs
 
@@ -13,6 +14,7 @@ Namespace Microsoft.Office.Interop.Excel
         xlContinuous = 1
     End Enum
 
+    <System.Runtime.InteropServices.ProgId("Excel.Application")>
     Public Class Application
         Private _Visible As Boolean
         Public ReadOnly Property Workbooks As Workbooks
