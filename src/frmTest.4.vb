@@ -369,9 +369,14 @@ err1:
         End If
     End Function
     Private Sub cmdDelete_Click(sender As System.Object, e As System.EventArgs) Handles cmdDelete.Click
+        Dim QdDel As DAO.QueryDef
         If Not GetCheckSubGroupEntry() Then Exit Sub
         If MsgBox("TestGroup Name : " & txtSubGroupName.Text & vbCr & "Are you sure you want to Delete this TestGroup?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
             cnDao.Execute("delete * From Test Where SubGroupID=" & Val(txtSubGroupID.Text) & "")
+            ' The group's own SubGroup row goes too, or the package and formula masters still offer it.
+            QdDel = cnDao.CreateQueryDef("", "PARAMETERS pID Double; Delete * From SubGroup Where SubGroupID=pID")
+            QdDel.Parameters("pID").Value = Val(txtSubGroupID.Text)
+            QdDel.Execute()
             MsgBox("Test Deleted", MsgBoxStyle.Information)
             Call CleanBox()
         End If
