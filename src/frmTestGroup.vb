@@ -148,6 +148,7 @@ loadErr:
 
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         On Error GoTo SaveErr
+        Dim QdName As DAO.QueryDef
         If Trim(txtTestGroupName.Text) = "" Then
             MsgBox("Fill Up TestGroup", MsgBoxStyle.Information)
             txtTestGroupName.Focus()
@@ -160,9 +161,16 @@ loadErr:
             ' An edit replaces the row: it is deleted here and added again below with the same ID
             ' and the new name.
             cnDao.Execute("delete * From TestGroup Where TestGroupID=" & Val(txtTestGroupID.Text) & "")
-            ' Copies of the name in the transaction tables are renamed to match.
+            ' Copies of the name in the transaction tables and in the Test and SubGroup masters are
+            ' renamed to match.
             cnDao.Execute("Update [Transaction] Set TestGroupName='" & Replace(txtTestGroupName.Text, "'", "''") & "' Where TestGroupID=" & Int(txtTestGroupID.Text) & "")
             cnDao.Execute("Update [Transaction1] Set TestGroupName='" & Replace(txtTestGroupName.Text, "'", "''") & "' Where TestGroupID=" & Int(txtTestGroupID.Text) & "")
+            For Each sTable As String In {"Test", "SubGroup"}
+                QdName = cnDao.CreateQueryDef("", "PARAMETERS pName Text, pID Double; Update [" & sTable & "] Set TestGroupName=pName Where TestGroupID=pID")
+                QdName.Parameters("pName").Value = txtTestGroupName.Text
+                QdName.Parameters("pID").Value = Val(txtTestGroupID.Text)
+                QdName.Execute()
+            Next
         End If
         Dim rd As DAO.Recordset
         rd = cnDao.OpenRecordset("Select * From TestGroup Order BY TestGroupID")
