@@ -515,11 +515,12 @@ er:
             rs.Close()
 
             xCount = xCount + 1
-        Loop Until Val(txtNoOfRecords.Text) < xCount
+            ' Row 1 holds the headers, so N records are rows 2 to N + 1.
+        Loop Until Val(txtNoOfRecords.Text) + 1 < xCount
 
         xCount = Val(txtNoOfRecords.Text)
 
-        ' This reports the value typed in the box, not a count of rows actually read.
+        ' This reports the value typed in the box, which is also the number of rows read.
         MsgBox(xCount & " records sucessfully fetched")
         fraImport.Visible = False
 
@@ -535,6 +536,11 @@ er:
 
     Private Sub cmdImport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdImport.Click
         fraImport.Visible = True
+
+    End Sub
+
+    Private Sub lblClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblClose.Click
+        fraImport.Visible = False
 
     End Sub
 End Class
