@@ -17,6 +17,13 @@ Public Class frmDoctor
                 frmPatientEntry.cboDoctorName.Text = GetPickName
             End If
         End If
+        ' CBC Entry's F3 tags this form "SampelEntry" as Sample Entry's does; an open CBC Entry gets the name.
+        If txtEntryFocus.Text = "SampelEntry" Then
+            If GetPickName <> "" And Not My.Application.OpenForms("frmCBCEntry") Is Nothing Then
+                frmCBCEntry.LoadAllDoctor()
+                frmCBCEntry.cboDoctorName.Text = GetPickName
+            End If
+        End If
         Err.Clear()
 
     End Sub
