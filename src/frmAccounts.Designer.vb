@@ -61,6 +61,12 @@ Partial Class frmAccounts
         Me.txtUnderGroupName = New System.Windows.Forms.TextBox()
         Me.txtAmount1 = New System.Windows.Forms.TextBox()
         Me.txtTag = New System.Windows.Forms.TextBox()
+        Me.txtSearch = New System.Windows.Forms.TextBox()
+        Me.lblSearch = New System.Windows.Forms.Label()
+        Me.Lv1 = New System.Windows.Forms.ListView()
+        Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
@@ -75,7 +81,7 @@ Partial Class frmAccounts
         Me.Panel1.Controls.Add(Me.lblHeader)
         Me.Panel1.Location = New System.Drawing.Point(-1, 0)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(702, 51)
+        Me.Panel1.Size = New System.Drawing.Size(1002, 51)
         Me.Panel1.TabIndex = 1
         '
         'lblHeader
@@ -505,12 +511,64 @@ Partial Class frmAccounts
         Me.txtTag.Size = New System.Drawing.Size(0, 27)
         Me.txtTag.TabIndex = 7
         '
+        'lblSearch
+        '
+        Me.lblSearch.AutoSize = True
+        Me.lblSearch.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSearch.Location = New System.Drawing.Point(700, 57)
+        Me.lblSearch.Name = "lblSearch"
+        Me.lblSearch.Size = New System.Drawing.Size(45, 13)
+        Me.lblSearch.TabIndex = 3
+        Me.lblSearch.Text = "Search"
+        '
+        'txtSearch
+        '
+        Me.txtSearch.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtSearch.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtSearch.Location = New System.Drawing.Point(700, 73)
+        Me.txtSearch.Name = "txtSearch"
+        Me.txtSearch.Size = New System.Drawing.Size(288, 27)
+        Me.txtSearch.TabIndex = 4
+        '
+        'Lv1
+        '
+        Me.Lv1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3})
+        Me.Lv1.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lv1.FullRowSelect = True
+        Me.Lv1.GridLines = True
+        Me.Lv1.HideSelection = False
+        Me.Lv1.Location = New System.Drawing.Point(700, 106)
+        Me.Lv1.MultiSelect = False
+        Me.Lv1.Name = "Lv1"
+        Me.Lv1.Size = New System.Drawing.Size(288, 369)
+        Me.Lv1.TabIndex = 2
+        Me.Lv1.UseCompatibleStateImageBehavior = False
+        Me.Lv1.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "ID"
+        Me.ColumnHeader1.Width = 0
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "Account Name"
+        Me.ColumnHeader2.Width = 165
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "Group"
+        Me.ColumnHeader3.Width = 100
+        '
         'frmAccounts
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.GhostWhite
-        Me.ClientSize = New System.Drawing.Size(700, 479)
+        Me.ClientSize = New System.Drawing.Size(1000, 479)
+        Me.Controls.Add(Me.lblSearch)
+        Me.Controls.Add(Me.txtSearch)
+        Me.Controls.Add(Me.Lv1)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
@@ -571,4 +629,10 @@ Partial Class frmAccounts
     Friend WithEvents txtUnderGroupName As TextBox
     Friend WithEvents txtAmount1 As TextBox
     Friend WithEvents txtTag As TextBox
+    Friend WithEvents lblSearch As Label
+    Friend WithEvents txtSearch As TextBox
+    Friend WithEvents Lv1 As ListView
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents ColumnHeader3 As ColumnHeader
 End Class

@@ -36,6 +36,10 @@ Partial Class frmAccountsGroup
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.txtAccountsGroupID = New System.Windows.Forms.TextBox()
         Me.txtTag = New System.Windows.Forms.TextBox()
+        Me.Lv1 = New System.Windows.Forms.ListView()
+        Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
@@ -208,12 +212,43 @@ Partial Class frmAccountsGroup
         Me.txtTag.Size = New System.Drawing.Size(0, 27)
         Me.txtTag.TabIndex = 2
         '
+        'Lv1
+        '
+        Me.Lv1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3})
+        Me.Lv1.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lv1.FullRowSelect = True
+        Me.Lv1.GridLines = True
+        Me.Lv1.HideSelection = False
+        Me.Lv1.Location = New System.Drawing.Point(12, 220)
+        Me.Lv1.MultiSelect = False
+        Me.Lv1.Name = "Lv1"
+        Me.Lv1.Size = New System.Drawing.Size(457, 200)
+        Me.Lv1.TabIndex = 2
+        Me.Lv1.UseCompatibleStateImageBehavior = False
+        Me.Lv1.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "ID"
+        Me.ColumnHeader1.Width = 0
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "Group Name"
+        Me.ColumnHeader2.Width = 220
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "Under Group"
+        Me.ColumnHeader3.Width = 215
+        '
         'frmAccountsGroup
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.GhostWhite
-        Me.ClientSize = New System.Drawing.Size(481, 218)
+        Me.ClientSize = New System.Drawing.Size(481, 426)
+        Me.Controls.Add(Me.Lv1)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
@@ -249,4 +284,8 @@ Partial Class frmAccountsGroup
     Friend WithEvents GroupBox1 As GroupBox
     Friend WithEvents txtAccountsGroupID As TextBox
     Friend WithEvents txtTag As TextBox
+    Friend WithEvents Lv1 As ListView
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents ColumnHeader3 As ColumnHeader
 End Class
