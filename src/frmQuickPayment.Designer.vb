@@ -50,6 +50,14 @@ Partial Class frmQuickPayment
         Me.txtTransactionType = New System.Windows.Forms.TextBox()
         Me.txtAccountID = New System.Windows.Forms.TextBox()
         Me.txtAccountID1 = New System.Windows.Forms.TextBox()
+        Me.Lv1 = New System.Windows.Forms.ListView()
+        Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader4 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader5 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader6 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ColumnHeader7 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.Panel2.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -312,7 +320,7 @@ Partial Class frmQuickPayment
         Me.Panel3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Panel3.BackColor = System.Drawing.Color.MediumSeaGreen
-        Me.Panel3.Location = New System.Drawing.Point(0, 340)
+        Me.Panel3.Location = New System.Drawing.Point(0, 542)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(700, 18)
         Me.Panel3.TabIndex = 211
@@ -377,12 +385,64 @@ Partial Class frmQuickPayment
         Me.txtAccountID1.Size = New System.Drawing.Size(0, 27)
         Me.txtAccountID1.TabIndex = 4
         '
+        'Lv1
+        '
+        Me.Lv1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3, Me.ColumnHeader4, Me.ColumnHeader5, Me.ColumnHeader6, Me.ColumnHeader7})
+        Me.Lv1.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lv1.FullRowSelect = True
+        Me.Lv1.GridLines = True
+        Me.Lv1.HideSelection = False
+        Me.Lv1.Location = New System.Drawing.Point(12, 334)
+        Me.Lv1.MultiSelect = False
+        Me.Lv1.Name = "Lv1"
+        Me.Lv1.Size = New System.Drawing.Size(676, 200)
+        Me.Lv1.TabIndex = 1
+        Me.Lv1.UseCompatibleStateImageBehavior = False
+        Me.Lv1.View = System.Windows.Forms.View.Details
+        '
+        'ColumnHeader1
+        '
+        Me.ColumnHeader1.Text = "ID"
+        Me.ColumnHeader1.Width = 0
+        '
+        'ColumnHeader2
+        '
+        Me.ColumnHeader2.Text = "Date"
+        Me.ColumnHeader2.Width = 90
+        '
+        'ColumnHeader3
+        '
+        Me.ColumnHeader3.Text = "Vch No."
+        Me.ColumnHeader3.Width = 60
+        '
+        'ColumnHeader4
+        '
+        Me.ColumnHeader4.Text = "Account Name"
+        Me.ColumnHeader4.Width = 190
+        '
+        'ColumnHeader5
+        '
+        Me.ColumnHeader5.Text = "Cash / Bank A/c"
+        Me.ColumnHeader5.Width = 140
+        '
+        'ColumnHeader6
+        '
+        Me.ColumnHeader6.Text = "Paid Amt"
+        Me.ColumnHeader6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.ColumnHeader6.Width = 90
+        '
+        'ColumnHeader7
+        '
+        Me.ColumnHeader7.Text = "Narration"
+        Me.ColumnHeader7.Width = 100
+        '
         'frmQuickPayment
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.GhostWhite
-        Me.ClientSize = New System.Drawing.Size(700, 358)
+        Me.ClientSize = New System.Drawing.Size(700, 560)
+        Me.Controls.Add(Me.Lv1)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel2)
@@ -431,4 +491,12 @@ Partial Class frmQuickPayment
     Friend WithEvents txtTransactionType As TextBox
     Friend WithEvents txtAccountID As TextBox
     Friend WithEvents txtAccountID1 As TextBox
+    Friend WithEvents Lv1 As ListView
+    Friend WithEvents ColumnHeader1 As ColumnHeader
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents ColumnHeader3 As ColumnHeader
+    Friend WithEvents ColumnHeader4 As ColumnHeader
+    Friend WithEvents ColumnHeader5 As ColumnHeader
+    Friend WithEvents ColumnHeader6 As ColumnHeader
+    Friend WithEvents ColumnHeader7 As ColumnHeader
 End Class
