@@ -36,6 +36,18 @@ Partial Class frmJournal
         Me.cmdPrint = New System.Windows.Forms.Button()
         Me.cmdDelete = New System.Windows.Forms.Button()
         Me.cmdClose = New System.Windows.Forms.Button()
+        Me.lblDC = New System.Windows.Forms.Label()
+        Me.cboDC = New System.Windows.Forms.ComboBox()
+        Me.lblAccountName = New System.Windows.Forms.Label()
+        Me.cboAccountName = New System.Windows.Forms.ComboBox()
+        Me.lblAmount = New System.Windows.Forms.Label()
+        Me.txtAmount = New System.Windows.Forms.TextBox()
+        Me.lblShortNarration = New System.Windows.Forms.Label()
+        Me.txtShortNarration = New System.Windows.Forms.TextBox()
+        Me.cmdAdd = New System.Windows.Forms.Button()
+        Me.lblTotal = New System.Windows.Forms.Label()
+        Me.txtTotalDr = New System.Windows.Forms.TextBox()
+        Me.txtTotalCr = New System.Windows.Forms.TextBox()
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.txtVoucherID = New System.Windows.Forms.TextBox()
@@ -89,6 +101,18 @@ Partial Class frmJournal
         Me.Panel2.Controls.Add(Me.cmdPrint)
         Me.Panel2.Controls.Add(Me.cmdDelete)
         Me.Panel2.Controls.Add(Me.cmdClose)
+        Me.Panel2.Controls.Add(Me.lblDC)
+        Me.Panel2.Controls.Add(Me.cboDC)
+        Me.Panel2.Controls.Add(Me.lblAccountName)
+        Me.Panel2.Controls.Add(Me.cboAccountName)
+        Me.Panel2.Controls.Add(Me.lblAmount)
+        Me.Panel2.Controls.Add(Me.txtAmount)
+        Me.Panel2.Controls.Add(Me.lblShortNarration)
+        Me.Panel2.Controls.Add(Me.txtShortNarration)
+        Me.Panel2.Controls.Add(Me.cmdAdd)
+        Me.Panel2.Controls.Add(Me.lblTotal)
+        Me.Panel2.Controls.Add(Me.txtTotalDr)
+        Me.Panel2.Controls.Add(Me.txtTotalCr)
         Me.Panel2.Location = New System.Drawing.Point(12, 66)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(676, 380)
@@ -141,10 +165,10 @@ Partial Class frmJournal
         Me.Lv1.FullRowSelect = True
         Me.Lv1.GridLines = True
         Me.Lv1.HideSelection = False
-        Me.Lv1.Location = New System.Drawing.Point(3, 59)
+        Me.Lv1.Location = New System.Drawing.Point(3, 111)
         Me.Lv1.MultiSelect = False
         Me.Lv1.Name = "Lv1"
-        Me.Lv1.Size = New System.Drawing.Size(670, 220)
+        Me.Lv1.Size = New System.Drawing.Size(670, 168)
         Me.Lv1.TabIndex = 2
         Me.Lv1.UseCompatibleStateImageBehavior = False
         Me.Lv1.View = System.Windows.Forms.View.Details
@@ -225,6 +249,132 @@ Partial Class frmJournal
         Me.cmdClose.TabIndex = 7
         Me.cmdClose.Text = "&Close"
         Me.cmdClose.UseVisualStyleBackColor = False
+        '
+        'lblDC
+        '
+        Me.lblDC.AutoSize = True
+        Me.lblDC.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDC.Location = New System.Drawing.Point(3, 59)
+        Me.lblDC.Name = "lblDC"
+        Me.lblDC.Size = New System.Drawing.Size(38, 13)
+        Me.lblDC.TabIndex = 120
+        Me.lblDC.Text = "Dr/Cr"
+        '
+        'cboDC
+        '
+        Me.cboDC.BackColor = System.Drawing.Color.White
+        Me.cboDC.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboDC.Items.AddRange(New Object() {"Dr", "Cr"})
+        Me.cboDC.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboDC.FormattingEnabled = True
+        Me.cboDC.Location = New System.Drawing.Point(3, 75)
+        Me.cboDC.Name = "cboDC"
+        Me.cboDC.Size = New System.Drawing.Size(60, 27)
+        Me.cboDC.TabIndex = 10
+        '
+        'lblAccountName
+        '
+        Me.lblAccountName.AutoSize = True
+        Me.lblAccountName.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblAccountName.Location = New System.Drawing.Point(69, 59)
+        Me.lblAccountName.Name = "lblAccountName"
+        Me.lblAccountName.Size = New System.Drawing.Size(83, 13)
+        Me.lblAccountName.TabIndex = 121
+        Me.lblAccountName.Text = "Account Name"
+        '
+        'cboAccountName
+        '
+        Me.cboAccountName.BackColor = System.Drawing.Color.White
+        Me.cboAccountName.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboAccountName.FormattingEnabled = True
+        Me.cboAccountName.Location = New System.Drawing.Point(69, 75)
+        Me.cboAccountName.Name = "cboAccountName"
+        Me.cboAccountName.Size = New System.Drawing.Size(250, 27)
+        Me.cboAccountName.TabIndex = 11
+        '
+        'lblAmount
+        '
+        Me.lblAmount.AutoSize = True
+        Me.lblAmount.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblAmount.Location = New System.Drawing.Point(325, 59)
+        Me.lblAmount.Name = "lblAmount"
+        Me.lblAmount.Size = New System.Drawing.Size(43, 13)
+        Me.lblAmount.TabIndex = 122
+        Me.lblAmount.Text = "Amount"
+        '
+        'txtAmount
+        '
+        Me.txtAmount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtAmount.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAmount.Location = New System.Drawing.Point(325, 75)
+        Me.txtAmount.Name = "txtAmount"
+        Me.txtAmount.Size = New System.Drawing.Size(100, 27)
+        Me.txtAmount.TabIndex = 12
+        Me.txtAmount.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblShortNarration
+        '
+        Me.lblShortNarration.AutoSize = True
+        Me.lblShortNarration.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblShortNarration.Location = New System.Drawing.Point(431, 59)
+        Me.lblShortNarration.Name = "lblShortNarration"
+        Me.lblShortNarration.Size = New System.Drawing.Size(63, 13)
+        Me.lblShortNarration.TabIndex = 123
+        Me.lblShortNarration.Text = "Narration"
+        '
+        'txtShortNarration
+        '
+        Me.txtShortNarration.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtShortNarration.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtShortNarration.Location = New System.Drawing.Point(431, 75)
+        Me.txtShortNarration.Name = "txtShortNarration"
+        Me.txtShortNarration.Size = New System.Drawing.Size(180, 27)
+        Me.txtShortNarration.TabIndex = 13
+        '
+        'cmdAdd
+        '
+        Me.cmdAdd.BackColor = System.Drawing.Color.SeaGreen
+        Me.cmdAdd.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cmdAdd.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdAdd.ForeColor = System.Drawing.Color.White
+        Me.cmdAdd.Location = New System.Drawing.Point(617, 74)
+        Me.cmdAdd.Name = "cmdAdd"
+        Me.cmdAdd.Size = New System.Drawing.Size(56, 29)
+        Me.cmdAdd.TabIndex = 14
+        Me.cmdAdd.Text = "&Add"
+        Me.cmdAdd.UseVisualStyleBackColor = False
+        '
+        'lblTotal
+        '
+        Me.lblTotal.AutoSize = True
+        Me.lblTotal.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTotal.Location = New System.Drawing.Point(3, 351)
+        Me.lblTotal.Name = "lblTotal"
+        Me.lblTotal.Size = New System.Drawing.Size(35, 13)
+        Me.lblTotal.TabIndex = 124
+        Me.lblTotal.Text = "Total"
+        '
+        'txtTotalDr
+        '
+        Me.txtTotalDr.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtTotalDr.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTotalDr.Location = New System.Drawing.Point(45, 345)
+        Me.txtTotalDr.Name = "txtTotalDr"
+        Me.txtTotalDr.Size = New System.Drawing.Size(110, 27)
+        Me.txtTotalDr.TabIndex = 15
+        Me.txtTotalDr.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txtTotalDr.ReadOnly = True
+        '
+        'txtTotalCr
+        '
+        Me.txtTotalCr.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtTotalCr.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTotalCr.Location = New System.Drawing.Point(161, 345)
+        Me.txtTotalCr.Name = "txtTotalCr"
+        Me.txtTotalCr.Size = New System.Drawing.Size(110, 27)
+        Me.txtTotalCr.TabIndex = 16
+        Me.txtTotalCr.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txtTotalCr.ReadOnly = True
         '
         'Panel3
         '
@@ -367,4 +517,16 @@ Partial Class frmJournal
     Friend WithEvents ColumnHeader4 As ColumnHeader
     Friend WithEvents ColumnHeader5 As ColumnHeader
     Friend WithEvents ColumnHeader6 As ColumnHeader
+    Friend WithEvents lblDC As Label
+    Friend WithEvents cboDC As ComboBox
+    Friend WithEvents lblAccountName As Label
+    Friend WithEvents cboAccountName As ComboBox
+    Friend WithEvents lblAmount As Label
+    Friend WithEvents txtAmount As TextBox
+    Friend WithEvents lblShortNarration As Label
+    Friend WithEvents txtShortNarration As TextBox
+    Friend WithEvents cmdAdd As Button
+    Friend WithEvents lblTotal As Label
+    Friend WithEvents txtTotalDr As TextBox
+    Friend WithEvents txtTotalCr As TextBox
 End Class
