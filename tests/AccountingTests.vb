@@ -80,18 +80,24 @@ Public Class AccountingTests
         Assert.Equal({"1001|State Bank|9800000000|2500|D"}, Rows("Select AccountID,AccountName,Mobile,OpBal1,DC From Account Where AccountsGroupID=12"))
     End Sub
 
+    ' As frmPatientEntry's "+" and frmSampleEntry's F3 open it: the saved name goes back to the caller on close.
     <Fact>
-    Public Sub AnAccountMadeFromPatientEntryIsHandedBackAsItsBank()
+    Public Sub AnAccountMadeFromPatientOrSampleEntryIsHandedBackToIt()
         DatabseUpdate()
         ShowChild(Forms.frmPatientEntry)
-        Dim f As frmAccounts = ShowChild(Forms.frmAccounts)
-        f.txtEntryFocus.Text = "PatientEntry_Card"
-        f.txtAccountName.Text = "Card Bank"
-        f.cboAccountsGroupName.Text = "Bank Accounts"
-        Answer("OK")
-        f.cmdSave.PerformClick()
-        f.Close()
+        ShowChild(Forms.frmSampleEntry)
+        For Each sCase As String() In {New String() {"PatientEntry_Card", "Card Bank", "Bank Accounts"}, New String() {"SampleEntry", "Ward Seven", "Patients"}, New String() {"SampleEntry_Party", "Metro Labs", "Sundry Creditors"}}
+            Dim f As frmAccounts = ShowChild(Forms.frmAccounts)
+            f.cboAccountsGroupName.Text = sCase(2)
+            f.txtEntryFocus.Text = sCase(0)
+            f.txtAccountName.Text = sCase(1)
+            Answer("OK")
+            f.cmdSave.PerformClick()
+            f.Close()
+        Next
         Assert.Equal("Card Bank", Forms.frmPatientEntry.cboBankName.Text)
+        Assert.Equal("Ward Seven", Forms.frmSampleEntry.txtAccountName.Text)
+        Assert.Equal("Metro Labs", Forms.frmSampleEntry.cboPartyName.Text)
     End Sub
 
     <Fact>
