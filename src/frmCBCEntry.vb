@@ -163,12 +163,14 @@ Partial Public Class frmCBCEntry
 
     Private WithEvents MyPort As SerialPort
     Private Sub frmCBCEntry_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' MyPort is Nothing when Options names no port (GetOptions).
+        If MyPort Is Nothing Then Exit Sub
         Try
             If MyPort.IsOpen() Then
                 MyPort.Close()
             End If
         Finally
-            ' Dispose runs even if Close throws. MyPort must not be Nothing when the form closes.
+            ' Dispose runs even if Close throws.
             MyPort.Dispose()
         End Try
     End Sub
@@ -222,9 +224,8 @@ Partial Public Class frmCBCEntry
         Me.LoadAllDoctor()
 
         Try
-            ' Any failure to attach or open the port is swallowed. The form still loads, and only
-            ' machine data capture is unavailable.
-            AddHandler MyPort.DataReceived, New System.IO.Ports.SerialDataReceivedEventHandler(AddressOf SerialPort_DataReceived)
+            ' Any failure to open the port is swallowed. The form still loads, and only machine
+            ' data capture is unavailable. DataReceived is attached once, by SerialPort_DataReceived's Handles.
             If Not MyPort.IsOpen() Then MyPort.Open()
         Catch ex As Exception
         End Try
@@ -245,6 +246,10 @@ Partial Public Class frmCBCEntry
             Me.txtTotalAmount.Text = IIf(rsCT.Fields("ON7").Value Is NULL, 0, rsCT.Fields("ON7").Value)
 
             Me.txtBalanceAmt.Text = IIf(rsCT.Fields("ON7").Value Is NULL, 0, rsCT.Fields("ON7").Value)
+
+            ' The analyser's port: ON8 is the COM port number and ON9 the baud rate (frmOptions). With
+            ' no port saved MyPort stays Nothing.
+            If Val(rsCT.Fields("ON8").Value & "") > 0 Then MyPort = New SerialPort("COM" & rsCT.Fields("ON8").Value, Val(rsCT.Fields("ON9").Value & ""))
 
             rsCT.MoveNext()
         Loop
