@@ -15,6 +15,8 @@ Partial Public Class frmCBCEntry
     ''' an existing voucher.
     ''' </summary>
     Public Function GetSaveRecord()
+        ' DoctorID below is the chosen doctor's account.
+        GetDoctorID()
         If cmdSave.Text = "&Save" Then
             Call GetIDa()
             ' Val returns 0 for blank or non-numeric text, so a voucher number is only fetched

@@ -152,9 +152,9 @@ Public Class frmCBCRegister
             lvitem.SubItems(5).Text = ds.Fields("Age").Value & ""
             lvitem.SubItems(6).Text = ds.Fields("Gender").Value & ""
             lvitem.SubItems(7).Text = ds.Fields("DoctorName").Value & ""
-            lvitem.SubItems(8).Text = (IIf(ds.Fields("TotalAmount").Value = NULL, 0, ds.Fields("TotalAmount").Value))
-            lvitem.SubItems(9).Text = (IIf(ds.Fields("ReceiptAmt").Value = NULL, 0, ds.Fields("ReceiptAmt").Value))
-            lvitem.SubItems(10).Text = (IIf(ds.Fields("BalanceAmt").Value = NULL, 0, ds.Fields("BalanceAmt").Value))
+            lvitem.SubItems(8).Text = (IIf(ds.Fields("TotalAmount").Value Is NULL, 0, ds.Fields("TotalAmount").Value))
+            lvitem.SubItems(9).Text = (IIf(ds.Fields("ReceiptAmt").Value Is NULL, 0, ds.Fields("ReceiptAmt").Value))
+            lvitem.SubItems(10).Text = (IIf(ds.Fields("BalanceAmt").Value Is NULL, 0, ds.Fields("BalanceAmt").Value))
 
             ds.MoveNext()
         Loop
