@@ -167,7 +167,7 @@ PROC_ERR:
     Private Sub cmdExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdExport.Click
         On Error GoTo PROC_ERR
         GetTestCompanyID()
-        Dim xlApp As Microsoft.Office.Interop.Excel.Application = CreateObject("Excel.Application")
+        Dim xlApp As New Microsoft.Office.Interop.Excel.Application()
         xlApp.Visible = True
         Dim xlBook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Add
         Dim xlSheet As Microsoft.Office.Interop.Excel.Worksheet = xlBook.ActiveSheet
@@ -274,7 +274,7 @@ PROC_ERR:
             i = i + 1
             ' The loop reads at most the entered number of rows. For example, 10 reads rows 2 to
             ' 11.
-            If Val(txtNoOfRecords.Text) < i Then
+            If Val(txtNoOfRecords.Text) < i - 1 Then
                 Exit Do
             End If
         Loop
