@@ -47,8 +47,8 @@ Public Class frmBulkTestCostEditor
         Do Until Rs.EOF
             RowIndex = Grid.Rows.Add(Rs.Fields("SubGroupID").Value)
             Grid.Rows(RowIndex).Cells(1).Value = Rs.Fields("SubGroupName").Value
-            Grid.Rows(RowIndex).Cells(2).Value = Format(IIf(Rs.Fields("Cost").Value = NULL, 0, Rs.Fields("Cost").Value), "0.00")
-            Grid.Rows(RowIndex).Cells(3).Value = IIf(Rs.Fields("PrintSrNo").Value = NULL, 0, Rs.Fields("PrintSrNo").Value)
+            Grid.Rows(RowIndex).Cells(2).Value = Format(IIf(Rs.Fields("Cost").Value Is NULL, 0, Rs.Fields("Cost").Value), "0.00")
+            Grid.Rows(RowIndex).Cells(3).Value = IIf(Rs.Fields("PrintSrNo").Value Is NULL, 0, Rs.Fields("PrintSrNo").Value)
             Rs.MoveNext()
         Loop
         Rs.Close()
