@@ -23,14 +23,18 @@ Module modRegestration
         Dim mbs As ManagementClass
         Dim mbsList As ManagementObjectCollection
 
-        mbs = New ManagementClass("Win32_BaseBoard")
-        mbsList = mbs.GetInstances()
+        ' Where the machine gives no board serial (Mono has no Win32_BaseBoard), there is none to show.
+        Try
+            mbs = New ManagementClass("Win32_BaseBoard")
+            mbsList = mbs.GetInstances()
 
-        If mbsList.Count > 0 Then
-            Dim mbo As Object = mbsList.Cast(Of Object)().ElementAtOrDefault(0)
-            result = mbo("SerialNumber")
-            If result.Length > 0 Then result = result.Substring(2)
-        End If
+            If mbsList.Count > 0 Then
+                Dim mbo As Object = mbsList.Cast(Of Object)().ElementAtOrDefault(0)
+                result = mbo("SerialNumber")
+                If result.Length > 0 Then result = result.Substring(2)
+            End If
+        Catch ex As Exception
+        End Try
 
         Return result
     End Function
