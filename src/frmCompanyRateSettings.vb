@@ -167,7 +167,7 @@ PROC_ERR:
     Private Sub cmdExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdExport.Click
         On Error GoTo PROC_ERR
         GetTestCompanyID()
-        Dim xlApp As New Microsoft.Office.Interop.Excel.Application()
+        Dim xlApp As Microsoft.Office.Interop.Excel.Application = CreateObject("Excel.Application")
         xlApp.Visible = True
         Dim xlBook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Add
         Dim xlSheet As Microsoft.Office.Interop.Excel.Worksheet = xlBook.ActiveSheet
