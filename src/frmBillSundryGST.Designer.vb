@@ -49,6 +49,7 @@ Partial Class frmBillSundryGST
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.txtEntryFocus = New System.Windows.Forms.TextBox()
         Me.txtBillSundryID = New System.Windows.Forms.TextBox()
+        Me.Lv1 = New System.Windows.Forms.ListView()
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.fraType.SuspendLayout()
@@ -65,7 +66,7 @@ Partial Class frmBillSundryGST
         Me.Panel1.Controls.Add(Me.lblHeader)
         Me.Panel1.Location = New System.Drawing.Point(-1, 0)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(480, 51)
+        Me.Panel1.Size = New System.Drawing.Size(812, 51)
         Me.Panel1.TabIndex = 1
         '
         'lblHeader
@@ -374,12 +375,26 @@ Partial Class frmBillSundryGST
         Me.txtBillSundryID.Size = New System.Drawing.Size(0, 27)
         Me.txtBillSundryID.TabIndex = 2
         '
+        'Lv1
+        '
+        Me.Lv1.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lv1.ForeColor = System.Drawing.Color.Black
+        Me.Lv1.FullRowSelect = True
+        Me.Lv1.GridLines = True
+        Me.Lv1.Location = New System.Drawing.Point(475, 57)
+        Me.Lv1.Name = "Lv1"
+        Me.Lv1.Size = New System.Drawing.Size(325, 386)
+        Me.Lv1.TabIndex = 10
+        Me.Lv1.UseCompatibleStateImageBehavior = False
+        Me.Lv1.View = System.Windows.Forms.View.Details
+        '
         'frmBillSundryGST
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.GhostWhite
-        Me.ClientSize = New System.Drawing.Size(481, 447)
+        Me.ClientSize = New System.Drawing.Size(811, 447)
+        Me.Controls.Add(Me.Lv1)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
@@ -432,4 +447,5 @@ Partial Class frmBillSundryGST
     Friend WithEvents GroupBox1 As GroupBox
     Friend WithEvents txtEntryFocus As TextBox
     Friend WithEvents txtBillSundryID As TextBox
+    Friend WithEvents Lv1 As ListView
 End Class
