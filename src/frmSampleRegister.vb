@@ -61,8 +61,8 @@ Public Class frmSampleRegister
             dtpFromDate.Value = Format(Now, "dd-MM-yyyy")
             dtpToDate.Value = Format(Now, "dd-MM-yyyy")
         Else
-            dtpFromDate.Value = IIf(rs.Fields("a").Value = NULL, 0, rs.Fields("a").Value)
-            dtpToDate.Value = IIf(rs.Fields("a").Value = NULL, 0, rs.Fields("a").Value)
+            dtpFromDate.Value = IIf(rs.Fields("a").Value Is NULL, 0, rs.Fields("a").Value)
+            dtpToDate.Value = IIf(rs.Fields("a").Value Is NULL, 0, rs.Fields("a").Value)
         End If
         rs.Close()
     End Function
@@ -139,9 +139,9 @@ Public Class frmSampleRegister
             lvi.SubItems(6).Text = "" & rs.Fields("DoctorName").Value & ""
             lvi.SubItems(7).Text = "" & rs.Fields("TestName").Value & ""
             ' Subitems 8 to 10 are the values that TotAmt adds up.
-            lvi.SubItems(8).Text = "" & IIf(rs.Fields("PurchasePrice").Value = NULL, 0, rs.Fields("PurchasePrice").Value) & ""
-            lvi.SubItems(9).Text = "" & IIf(rs.Fields("Cost").Value = NULL, 0, rs.Fields("Cost").Value) & ""
-            lvi.SubItems(10).Text = "" & IIf(rs.Fields("Profit").Value = NULL, 0, rs.Fields("Profit").Value) & ""
+            lvi.SubItems(8).Text = "" & IIf(rs.Fields("PurchasePrice").Value Is NULL, 0, rs.Fields("PurchasePrice").Value) & ""
+            lvi.SubItems(9).Text = "" & IIf(rs.Fields("Cost").Value Is NULL, 0, rs.Fields("Cost").Value) & ""
+            lvi.SubItems(10).Text = "" & IIf(rs.Fields("Profit").Value Is NULL, 0, rs.Fields("Profit").Value) & ""
 
             rs.MoveNext()
         Loop
