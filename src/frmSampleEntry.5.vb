@@ -35,12 +35,13 @@ Partial Public Class frmSampleEntry
         A = InputBox("Enter Delete Password")
         If A = "1" Then
             If MsgBox("Date: " & Format(dtpDate.Value, "dd-MM-yyyy") & vbCr & "Type: Retail Challan" & vbCr & "Are you sure you want to Delete this Voucher?", vbQuestion + vbYesNo, "") = vbYes Then
-                ' All four deletes key on the same VoucherID. An error jumps to the message, and
+                ' All five deletes key on the same VoucherID. An error jumps to the message, and
                 ' the deletes after the failing one do not run.
                 cnDao.Execute("delete * From BillMaster Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Voucher Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From BillSundryTransaction Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Ledger Where VoucherID=" & Val(txtVoucherID.Text) & "")
+                cnDAO.Execute("delete * From [Transaction] Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 MsgBox("Voucher Deleted", MsgBoxStyle.Information, "")
                 CleanBox()
             End If
