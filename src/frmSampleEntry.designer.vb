@@ -169,7 +169,6 @@ Partial Class frmSampleEntry
         Me.GroupBox1.Controls.Add(Me.txtPartyID)
         Me.GroupBox1.Controls.Add(Me.txtTestCompanyID)
         Me.GroupBox1.Controls.Add(Me.txtDoctorID)
-        Me.GroupBox1.Controls.Add(Me.fraBillSundry)
         Me.GroupBox1.Controls.Add(Me.txtTransactionID)
         Me.GroupBox1.Controls.Add(Me.txtSymbol)
         Me.GroupBox1.Controls.Add(Me.txtBillSundryID)
@@ -224,9 +223,9 @@ Partial Class frmSampleEntry
         Me.fraBillSundry.Controls.Add(Me.txtPercentage)
         Me.fraBillSundry.Controls.Add(Me.txtOnValue)
         Me.fraBillSundry.Controls.Add(Me.cboBillSundryName)
-        Me.fraBillSundry.Location = New System.Drawing.Point(65, 10)
+        Me.fraBillSundry.Location = New System.Drawing.Point(0, 355)
         Me.fraBillSundry.Name = "fraBillSundry"
-        Me.fraBillSundry.Size = New System.Drawing.Size(34, 36)
+        Me.fraBillSundry.Size = New System.Drawing.Size(1146, 146)
         Me.fraBillSundry.TabIndex = 210
         '
         'txtBillSundryType
@@ -607,7 +606,7 @@ Partial Class frmSampleEntry
         Me.Lv1.Location = New System.Drawing.Point(8, 123)
         Me.Lv1.MultiSelect = False
         Me.Lv1.Name = "Lv1"
-        Me.Lv1.Size = New System.Drawing.Size(1130, 376)
+        Me.Lv1.Size = New System.Drawing.Size(1130, 230)
         Me.Lv1.TabIndex = 137
         Me.Lv1.UseCompatibleStateImageBehavior = False
         Me.Lv1.View = System.Windows.Forms.View.Details
@@ -1030,6 +1029,7 @@ Partial Class frmSampleEntry
         Me.Panel2.Controls.Add(Me.lblHeader)
         Me.Panel2.Controls.Add(Me.ShapeContainer1)
         Me.Panel2.Controls.Add(Me.Lv1)
+        Me.Panel2.Controls.Add(Me.fraBillSundry)
         Me.Panel2.Location = New System.Drawing.Point(0, 18)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(1148, 556)

@@ -144,6 +144,9 @@ Public Class SampleEntryTests
         AddBillSundry(1, "Lab Tax", "+", "%", 5)
         AddBillSundry(2, "Discount", "-", "0", 0)
         Dim f As frmSampleEntry = EnterLines("Alpha Labs", "CBC", "Beta Labs", "Lipid")
+        ' F2 from the test name goes to the charges, which are on the screen.
+        Press(f.txtTestName, Keys.F2)
+        Assert.True(f.cboBillSundryName.Visible And f.cboBillSundryName.Focused)
         AddCharge(f, "Lab Tax", "5")
         AddCharge(f, "Discount", "20")
         Assert.Equal({"650.25", "5", "32.51"}, {f.Lv2.Items(0).SubItems(2).Text, f.Lv2.Items(0).SubItems(3).Text, f.Lv2.Items(0).SubItems(6).Text})
