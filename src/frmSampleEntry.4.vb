@@ -318,6 +318,7 @@ Partial Public Class frmSampleEntry
         cnDAOPrinting.Execute("Update Path Set OT7='\SampleSlip.rpt',OT11='" & Replace(GetPartyMobileNo & "", "'", "''") & "',OT13=''")
 
         If MsgBox("Do You Want to Print Bil.....?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            GetPrintRecord()
             Threading.Thread.Sleep(500)
             Process.Start(Application.StartupPath & "\" & "Print.exe")
             ' The form is cleared whether or not printing was chosen.
