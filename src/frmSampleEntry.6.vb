@@ -211,10 +211,10 @@ L0:
             Itm = New ListViewItem(ListItmX)  'Create a ListView Item
 
             Dim ij As Integer
-            ' Ten extra subitems give indices 0 to 10; SubItems(10) below throws if fewer are
-            ' added. Index 0 starts as the serial, then is overwritten with the party ID, so the
-            ' serial lives in index 1.
-            For ij = 1 To 10        'Insert some sub items
+            ' Nineteen extra subitems give indices 0 to 19, as GetAddItem makes them; the save
+            ' reads index 11. Index 0 starts as the serial, then is overwritten with the party ID,
+            ' so the serial lives in index 1.
+            For ij = 1 To 19        'Insert some sub items
                 Itm.SubItems.Add("") 'empty sub items need to be added
             Next
 
