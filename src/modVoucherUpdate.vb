@@ -502,9 +502,9 @@ PsError:
         Do While rsTemp.EOF = False
             AddNewRow = frmSampleEntry.Lv1.Items.Count + 1
             Dim itmX As New ListViewItem(AddNewRow)
-            ' Eleven blank sub-items make indexes 0 to 11 valid, and setting SubItems(0)
-            ' overwrites the row number.
-            For I = 1 To 11
+            ' Nineteen blank sub-items make indexes 0 to 19 valid, as a line edit writes up to 18,
+            ' and setting SubItems(0) overwrites the row number.
+            For I = 1 To 19
                 itmX.SubItems.Add("")
             Next
             frmSampleEntry.Lv1.Items.Add(itmX)
