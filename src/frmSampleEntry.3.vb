@@ -390,7 +390,6 @@ ErrHand:
         Else
             cmdAdd.Text = "&Add"
             Lv1.SelectedItems(0).SubItems(0).text = Val(txtPartyID.Text)
-            Lv1.SelectedItems(0).SubItems(1).text = Val(Strt)
             Lv1.SelectedItems(0).SubItems(2).text = cboPartyName.Text
             Lv1.SelectedItems(0).SubItems(3).text = txtPatientName.Text
             Lv1.SelectedItems(0).SubItems(4).text = Val(txtDoctorID.Text)

@@ -216,4 +216,29 @@ Public Class SampleEntryTests
         b.Close()
         Assert.Equal("Home Visit", f.cboBillSundryName.Text)
     End Sub
+
+    <Fact>
+    Public Sub LinesTickedWithF4SaveAndALineEditedOnTheLoadedVoucherKeepsItsNumber()
+        Dim f As frmSampleEntry = EnterLines("Beta Labs", "Lipid")
+        f.cboPartyName.Text = "Alpha Labs"
+        f.txtPatientName.Text = "Ravi"
+        Press(f.txtTestName, Keys.F4)
+        f.LvTest1.Items(0).Checked = True
+        f.cmdContinue.PerformClick()
+        Answer("OK", "No")
+        f.cmdSave.PerformClick()
+
+        f.cmdLast.PerformClick()
+        f.Lv1.Items(1).Selected = True
+        Press(f.Lv1, Keys.Enter)
+        f.txtPatientName.Text = "Ravi Kumar"
+        f.cmdAdd.PerformClick()
+        Answer("OK", "No")
+        f.cmdSave.PerformClick()
+        Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From [Transaction] Order By TransactionID")
+        Assert.Equal("1 Sita Lipid Profile", rs!TransactionID.Value & " " & rs!PatientName.Value & " " & rs!TestName.Value)
+        rs.MoveNext()
+        Assert.Equal("2 Ravi Kumar CBC 250.25", rs!TransactionID.Value & " " & rs!PatientName.Value & " " & rs!TestName.Value & " " & rs!Cost.Value)
+        Assert.Equal(2, rs.RecordCount)
+    End Sub
 End Class
