@@ -298,8 +298,8 @@ Err_Renamed:
             cboBillSundryName.Text = Lv2.SelectedItems(0).SubItems(1).Text
             txtOnValue.Text = Lv2.SelectedItems(0).SubItems(2).Text
             txtPercentage.Text = Lv2.SelectedItems(0).SubItems(3).Text
-            txtSymbol.Text = Val(Lv2.SelectedItems(0).SubItems(4).Text)
-            txtBillSundryType.Text = Val(Lv2.SelectedItems(0).SubItems(5).Text)
+            txtSymbol.Text = Lv2.SelectedItems(0).SubItems(4).Text
+            txtBillSundryType.Text = Lv2.SelectedItems(0).SubItems(5).Text
             txtAmount.Text = Val(Lv2.SelectedItems(0).SubItems(6).Text)
             For Each eachitem As ListViewItem In Lv2.SelectedItems
                 Lv2.Items.Remove(eachitem)

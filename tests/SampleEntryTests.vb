@@ -149,7 +149,11 @@ Public Class SampleEntryTests
         Assert.True(f.cboBillSundryName.Visible And f.cboBillSundryName.Focused)
         AddCharge(f, "Lab Tax", "5")
         AddCharge(f, "Discount", "20")
-        Assert.Equal({"650.25", "5", "32.51"}, {f.Lv2.Items(0).SubItems(2).Text, f.Lv2.Items(0).SubItems(3).Text, f.Lv2.Items(0).SubItems(6).Text})
+        ' A charge taken back for editing (double-click) and added again keeps its sign.
+        f.Lv2.Items(0).Selected = True
+        Raise(f.Lv2, "OnDoubleClick", EventArgs.Empty)
+        Press(f.txtAmount, Keys.Enter)
+        Assert.Equal({"Lab Tax", "650.25", "5", "%", "+", "32.51"}, f.Lv2.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem).Skip(1).Take(6).Select(Function(i) i.Text))
         Assert.Equal("12.51", f.txtCharges.Text)
         Assert.Equal("663.00", f.txtTotalAmount.Text)
         Assert.Equal("0.24", f.txtRoundOff.Text)
