@@ -168,7 +168,9 @@ Partial Public Class frmSampleEntry
         rsL.Close()
 
         ' Only ledger rows dated on or before the entry date and with a lower VoucherID are
-        ' summed, so this voucher and any later ones stay out of the balance shown.
+        ' summed, so this voucher and any later ones stay out of the balance shown. A new
+        ' voucher takes the next VoucherID, as browsing does, so every earlier one counts.
+        If Val(txtVoucherID.Text) = 0 Then txtVoucherID.Text = GetGenerateVoucherID()
         rsL = cnDao.OpenRecordset("Select  Sum(Amount1) as a From Ledger Where EntryDate <=#" & Format(dtpDate.Value, "dd-MMM-yy") & "# And  AccountID=" & Val(txtAccountID.Text) & " And VoucherID <" & Val(txtVoucherID.Text) & "")
         ' Sum returns null when no ledger rows match, so this adds 0 and the opening balance
         ' stands alone.

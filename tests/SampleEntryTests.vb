@@ -175,6 +175,8 @@ Public Class SampleEntryTests
         Answer("OK", "No")
         f.cmdSave.PerformClick()
         EnterLines("Alpha Labs", "CBC")
+        ' The customer's balance counts the first voucher.
+        Assert.Equal("(Bal. = 650.00 Dr.)", f.lblOpBal.Text)
         Answer("OK", "No")
         f.cmdSave.PerformClick()
         EnterLines("Beta Labs", "Lipid")
