@@ -35,12 +35,13 @@ Partial Public Class frmSampleEntry
         A = InputBox("Enter Delete Password")
         If A = "1" Then
             If MsgBox("Date: " & Format(dtpDate.Value, "dd-MM-yyyy") & vbCr & "Type: Retail Challan" & vbCr & "Are you sure you want to Delete this Voucher?", vbQuestion + vbYesNo, "") = vbYes Then
-                ' All four deletes key on the same VoucherID. An error jumps to the message, and
+                ' All five deletes key on the same VoucherID. An error jumps to the message, and
                 ' the deletes after the failing one do not run.
                 cnDao.Execute("delete * From BillMaster Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Voucher Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From BillSundryTransaction Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Ledger Where VoucherID=" & Val(txtVoucherID.Text) & "")
+                cnDAO.Execute("delete * From [Transaction] Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 MsgBox("Voucher Deleted", MsgBoxStyle.Information, "")
                 CleanBox()
             End If
@@ -297,8 +298,8 @@ Err_Renamed:
             cboBillSundryName.Text = Lv2.SelectedItems(0).SubItems(1).Text
             txtOnValue.Text = Lv2.SelectedItems(0).SubItems(2).Text
             txtPercentage.Text = Lv2.SelectedItems(0).SubItems(3).Text
-            txtSymbol.Text = Val(Lv2.SelectedItems(0).SubItems(4).Text)
-            txtBillSundryType.Text = Val(Lv2.SelectedItems(0).SubItems(5).Text)
+            txtSymbol.Text = Lv2.SelectedItems(0).SubItems(4).Text
+            txtBillSundryType.Text = Lv2.SelectedItems(0).SubItems(5).Text
             txtAmount.Text = Val(Lv2.SelectedItems(0).SubItems(6).Text)
             For Each eachitem As ListViewItem In Lv2.SelectedItems
                 Lv2.Items.Remove(eachitem)
