@@ -153,12 +153,6 @@ Namespace Microsoft.Office.Interop.Excel
                 Return Items(n - 1)
             End Get
         End Property
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Items.Count
-            End Get
-        End Property
     End Class
 
     Public Class Worksheet
