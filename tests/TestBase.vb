@@ -12,11 +12,39 @@ Public MustInherit Class TestBase
     Protected ReadOnly Shown As New List(Of String)
     Private ReadOnly Answers As New Queue(Of String)
     Private WithEvents Answerer As New System.Windows.Forms.Timer With {.Interval = 50}
+    ' Mono's libgdiplus is not safe against the finalizer thread freeing fonts and regions while the
+    ' test's thread draws: now and then a run died in a native double free. So the finalizer thread is
+    ' held for the length of each test and finalizes only between tests, while the test's thread waits.
+    Private Shared ReadOnly Gate As New ManualResetEvent(True)
+    Private Shared ReadOnly Held As New AutoResetEvent(False)
+
+    Private Class FinalizerHold
+        Protected Overrides Sub Finalize()
+            Held.Set()
+            Gate.WaitOne(TimeSpan.FromMinutes(1))
+        End Sub
+    End Class
 
     Protected Sub New()
         Thread.CurrentThread.CurrentCulture = New CultureInfo("en-GB")
         Directory.CreateDirectory(Folder)
         OpenDatabases(Folder)
+        ReleaseFinalizer()
+        Gate.Reset()
+        Do
+            MakeHold()
+            GC.Collect()
+        Loop Until Held.WaitOne(200)
+    End Sub
+
+    Private Shared Sub MakeHold()
+        Dim o As New FinalizerHold
+    End Sub
+
+    Private Shared Sub ReleaseFinalizer()
+        Gate.Set()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     ' Answers the next message and input boxes in order, as a user would: the text of the button to
@@ -61,6 +89,7 @@ Public MustInherit Class TestBase
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If Not TypeOf f Is MDIParent1 Then f.Dispose()
         Next
+        ReleaseFinalizer()
         Try
             Directory.Delete(Folder, True)
         Catch
