@@ -60,6 +60,8 @@ Public Class frmDesign
         MsgBox("Format has been Saved", vbInformation)
         txtDesignID.Text = "" : txtDesignName.Text = "" : txtPath.Text = "" : cmdSave.Text = "&Save"
         Lv1Load()
+        ' An open Test Report lists the new format at once, as the other masters hand theirs back.
+        If Not My.Application.OpenForms("frmTestReport") Is Nothing Then frmTestReport.LoadAllFormats()
         Exit Sub
 m:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, vbInformation, "")

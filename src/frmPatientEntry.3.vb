@@ -102,6 +102,14 @@ ErrHand:
     Private Sub cboDoctorName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboDoctorName.SelectedIndexChanged
     End Sub
 
+    ' Enter in the doctor box opens the MORE INFORMATION panel at its first box, the account.
+    Private Sub cboDoctorName_KeyDown(sender As Object, e As KeyEventArgs) Handles cboDoctorName.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            fraNarration.Visible = True
+            cboAccountName.Focus()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Enter moves focus through the form in this order: account, address, city, email, sample date
     ''' and time, reporting date and time, category, weight, department, narration.
@@ -206,8 +214,9 @@ ErrHand:
 
     Private Sub txtExtra_KeyUp(sender As Object, e As KeyEventArgs) Handles txtExtra.KeyUp
         ' Net is basic plus extra minus the discount amount already shown. The percentage is not
-        ' applied again here.
+        ' applied again here; the balance follows the net.
         txtNetAmount.Text = Format(Val(Val(txtBasicAmt.Text) + Val(txtExtra.Text)) - Val(txtDiscountAmt.Text), "0.00")
+        txtBalanceAmt.Text = Format(Val(txtNetAmount.Text) - Val(txtReceiptAmt.Text), "0.00")
     End Sub
 
     Private Sub txtDiscountPercentage_KeyDown(sender As Object, e As KeyEventArgs) Handles txtDiscountPercentage.KeyDown

@@ -131,6 +131,8 @@ Partial Public Class frmTestReport
         Fs1.Fields("TotalWeight").Value = Val(txtBasicAmt.Text)
         Fs1.Fields("Polish").Value = Val(txtExtra.Text)
         Fs1.Fields("NetWeight").Value = Val(txtDiscountAmt.Text)
+        ' This form has no percentage box: the discount's share of basic plus extra.
+        If Val(txtBasicAmt.Text) + Val(txtExtra.Text) <> 0 Then Fs1.Fields("PolishPercentage").Value = Math.Round(Val(txtDiscountAmt.Text) * 100 / (Val(txtBasicAmt.Text) + Val(txtExtra.Text)), 2)
         Fs1.Fields("TotalAmount").Value = Val(txtNetBal.Text)
         Fs1.Fields("NetAmount").Value = Val(txtBalanceAmt.Text)
 
@@ -146,6 +148,7 @@ Partial Public Class frmTestReport
         Fs1.Fields("City").Value = txtCity.Text
         Fs1.Fields("ContactNo").Value = txtMobileNo.Text
         Fs1.Fields("Age").Value = txtAge.Text
+        Fs1.Fields("AgeType").Value = cboAgeType.Text
         Fs1.Fields("Sex").Value = cboGender.Text
         Fs1.Fields("OT1").Value = cboCategory.Text
         Fs1.Fields("OT2").Value = txtRefNo.Text
@@ -201,12 +204,11 @@ Partial Public Class frmTestReport
             Fs1.Fields("UnderGroupName").Value = Fs2.Fields("UnderGroupName").Value
         End If
         Fs2.Close()
-        ' The credit to account 33 is the basic amount. Example: basic 1000, discount 100, cash
-        ' 500, balance 400 gives debits of 100 + 500 + 400 = 1000. Debits match the credit only
-        ' when the form's amounts agree; nothing here checks them, and txtExtra gets no ledger
-        ' row.
-        Fs1.Fields("Amount").Value = Val(txtBasicAmt.Text)
-        Fs1.Fields("Amount1").Value = -Val(txtBasicAmt.Text)
+        ' The credit to account 33 is basic plus extra, as in Patient Entry. Example: basic 1000,
+        ' extra 50, discount 100, cash 500, balance 450 gives debits of 100 + 500 + 450 = 1050.
+        ' Debits match the credit only when the form's amounts agree; nothing here checks them.
+        Fs1.Fields("Amount").Value = Val(txtBasicAmt.Text) + Val(txtExtra.Text)
+        Fs1.Fields("Amount1").Value = -(Val(txtBasicAmt.Text) + Val(txtExtra.Text))
         Fs1.Fields("DC").Value = "C"
         Fs1.Update()
 

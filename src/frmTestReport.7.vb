@@ -245,8 +245,9 @@ Partial Public Class frmTestReport
         cboFormat.Items.Clear()
         Do While R6.EOF = False
             cboFormat.Items.Add(R6.Fields("DesignName").Value & "")
-            ' Selecting index 0 raises TextChanged, which loads the design path. If there are no
-            ' designs, the box stays empty and the path is not set.
+            ' Selecting index 0 raises SelectedIndexChanged (and, on Windows, TextChanged), which
+            ' loads the design path. If there are no designs, the box stays empty and the path is
+            ' not set.
             cboFormat.SelectedIndex = 0
             R6.MoveNext()
         Loop
@@ -292,7 +293,7 @@ L0:
         GetFormatLocation()
     End Sub
 
-    Private Sub cboFormat_TextChanged(sender As Object, e As EventArgs) Handles cboFormat.TextChanged
+    Private Sub cboFormat_TextChanged(sender As Object, e As EventArgs) Handles cboFormat.TextChanged, cboFormat.SelectedIndexChanged
         GetFormatLocation()
     End Sub
 

@@ -128,6 +128,27 @@ Public Class PatientEntryTests
     End Sub
 
     <Fact>
+    Public Sub TheAccountChosenInTheMoreInformationPanelTakesTheBalanceAfterExtra()
+        AddAccount(42, "Ram Clinic", 16)
+        PE.LoadAllAccounts()
+        ChooseGroup("Haem")
+        PE.txtDiscountPercentage.Text = "10"
+        Raise("txtDiscountPercentage_KeyUp", New KeyEventArgs(Keys.D0))
+        PE.txtCashAmt.Text = "100"
+        PE.CalculateAllAmt()
+        PE.txtExtra.Text = "100"
+        Raise("txtExtra_KeyUp", New KeyEventArgs(Keys.D0))
+        Raise("cboDoctorName_KeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.True(PE.fraNarration.Visible)
+        PE.cboAccountName.Text = "Ram Clinic"
+        Answer("OK", "No")
+        PE.cmdSave.PerformClick()
+        Assert.Equal(1, Count("Select * From Ledger Where AccountName='Ram Clinic' And DC='D' And Amount=270"))
+        Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select Sum(Amount1) As a From Ledger")
+        Assert.Equal(0.0, rs!a.Value)
+    End Sub
+
+    <Fact>
     Public Sub SaveIsRefusedWithoutTestsBankOrDoctor()
         Answer("OK")
         PE.cmdSave.PerformClick()

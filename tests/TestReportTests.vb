@@ -70,24 +70,40 @@ Public Class TestReportTests
     End Sub
 
     <Fact>
-    Public Sub TheReportPrintsInTheChosenFormatAndGoesByWhatsapp()
-        Dim Design As frmDesign = ShowChild(FensaTia.My.MyProject.Forms.frmDesign)
+    Public Sub SavingWithExtraAndDiscountKeepsTheLedgerBalancedTheAgeTypeAndThePercentage()
+        OpenFromList(False)
+        TR.cboAgeType.Text = "Month"
+        TR.txtExtra.Text = "50"
+        TestData.Raise(TR, "txtExtra_KeyUp", New KeyEventArgs(Keys.D0))
+        TR.txtDiscountAmt.Text = "35"
+        TestData.Raise(TR, "txtDiscountAmt_KeyUp", New KeyEventArgs(Keys.D0))
+        Answer("OK", "No")
+        TR.cmdSave.PerformClick()
+        Assert.Equal(1, Count("Select * From Voucher Where AgeType='Month' And PolishPercentage=10"))
+        Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select Sum(Amount1) As a From Ledger")
+        Assert.Equal(0.0, rs!a.Value)
+        Assert.Equal(1, Count("Select * From Ledger Where DC='C' And Amount=350"))
+    End Sub
+
+    <Fact>
+    Public Sub TheReportPrintsInTheFormatAddedByItsPlusAndGoesByWhatsapp()
+        OpenFromList(False)
+        TypeResult("Haemoglobin", "12")
+        Answer("OK", "Yes")
+        TR.cmdSave.PerformClick()
+        Assert.True(TR.fraPrint.Visible)
+        TR.cmdAdd.PerformClick()
+        Dim Design As frmDesign = FensaTia.My.MyProject.Forms.frmDesign
         Design.txtDesignName.Text = "Standard Report"
         Design.cboTransactionType.Text = "Test Report"
         Design.txtPath.Text = "Reports\TestReport.rpt"
         Answer("OK")
         Design.cmdSave.PerformClick()
         Assert.Equal(1, Design.Lv1.Items.Count)
-        OpenFromList(False)
-        TypeResult("Haemoglobin", "12")
-        Answer("OK", "Yes")
-        TR.cmdSave.PerformClick()
-        Assert.True(TR.fraPrint.Visible)
         Assert.Equal("Haemogram", TR.LvPrint.Items(0).Text)
         Assert.Equal("Standard Report", TR.cboFormat.Text)
         Assert.Equal(3, cnDAOPrinting.OpenRecordset("Select * From Printing").RecordCount)
 
-        TestData.Raise(TR, "cboFormat_LostFocus", EventArgs.Empty)
         TR.chkPrint.Checked = False
         TR.cmdPrint1.PerformClick()
         Dim rs As DAO.Recordset = cnDAOPrinting.OpenRecordset("Select * From Path")
