@@ -3,13 +3,14 @@ Public Class frmAccounts
     ' txtEntryFocus names the screen that opened this form ("PatientEntry_Card", "SampleEntry",
     ' "SampleEntry_Party"); LvEditAccount fills the fields of an account opened for edit.
 
-    ' Name of the last account saved; empty when nothing was saved.
+    ' Name and ID of the last account saved; the name is empty when nothing was saved.
     Dim GetPickName As String
+    Dim GetPickID As Double
 
     ''' <summary>
     ''' After a save, the name is handed back to the screen that opened this form (as frmDoctor and
-    ''' frmTestGroup do): a bank to patient entry, an account or a party to sample entry. Errors are
-    ''' ignored so closing always completes.
+    ''' frmTestGroup do): a bank to patient entry, an account (with its ID, balance and mobile) or a
+    ''' party to sample entry. Errors are ignored so closing always completes.
     ''' </summary>
     Private Sub frmAccounts_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         On Error Resume Next
@@ -19,6 +20,9 @@ Public Class frmAccounts
                 frmPatientEntry.cboBankName.Text = GetPickName
             ElseIf txtEntryFocus.Text = "SampleEntry" Then
                 frmSampleEntry.txtAccountName.Text = GetPickName
+                frmSampleEntry.txtAccountID.Text = GetPickID
+                frmSampleEntry.GetAccountID()
+                frmSampleEntry.GetAccountBalance()
             ElseIf txtEntryFocus.Text = "SampleEntry_Party" Then
                 frmSampleEntry.LoadAllTestCompany()
                 frmSampleEntry.cboPartyName.Text = GetPickName
@@ -187,6 +191,7 @@ Public Class frmAccounts
         MsgBox("Account Saved", MsgBoxStyle.Information)
         ' Remembered for FormClosed, which hands it back to the screen that opened this form.
         GetPickName = Trim(txtAccountName.Text)
+        GetPickID = Val(txtAccountID.Text)
         CleanBox()
         Exit Sub
 SaveErr:

@@ -103,7 +103,7 @@ PROC_ERR:
     Private Sub cmdDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdDelete.Click
         On Error GoTo PROC_ERR
         If MsgBox("Are you sure you want to Delete this Setting?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "") = MsgBoxResult.Yes Then
-            cnDao.Execute("Delete * From [TestRates] Where PartyID = " & Val(txtPartyID.Text) & " And TestCompanyID = " & Val(txtPartyID.Text) & "")
+            cnDao.Execute("Delete * From [TestRates] Where PartyID = " & Val(txtPartyID.Text) & "")
             MsgBox("Party Rates Setting Deleted", MsgBoxStyle.Information, "")
             Clean()
         End If

@@ -203,7 +203,7 @@ Public Class frmHome
         On Error Resume Next
         If File.Exists(Application.StartupPath & "\" & "a.jpg") Then
             ImgCenterLogo.Visible = True
-            ImgCenterLogo.Image = Image.FromFile(Application.StartupPath & "\a.jpg")
+            ImgCenterLogo.Image = Image.FromFile(Path.Combine(Application.StartupPath, "a.jpg"))
         End If
         Err.Clear()
     End Function

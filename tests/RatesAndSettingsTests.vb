@@ -69,6 +69,18 @@ Public Class RatesAndSettingsTests
     End Sub
 
     <Fact>
+    Public Sub CompanyRatesDeleteTakesThatCompanysRatesOnly()
+        cnDao.Execute("Insert Into TestRates(PartyID, TestID, PurchasePrice) Values (50, 1, 90)")
+        cnDao.Execute("Insert Into TestRates(PartyID, TestID, PurchasePrice) Values (51, 1, 95)")
+        Dim f As frmCompanyRateSettings = ShowChild(FensaTia.My.MyProject.Forms.frmCompanyRateSettings)
+        f.GridLoad()
+        Answer("Yes", "OK")
+        f.cmdDelete.PerformClick()
+        Assert.Equal("51=95", Rates("Select PartyID, PurchasePrice From TestRates"))
+        Assert.Contains("Party Rates Setting Deleted", Shown.Last())
+    End Sub
+
+    <Fact>
     Public Sub PartyRatesApplyTheMarginToTheCompanyCostAndSave()
         cnDao.Execute("Insert Into TestRates(PartyID, PartyName, TestID, TestName, PurchasePrice) Values (50, 'City Diagnostics', 2, 'Blood Sugar', 75)")
         cnDao.Execute("Insert Into TestRates(PartyID, PartyName, TestID, TestName, PurchasePrice) Values (50, 'City Diagnostics', 1, 'Haemoglobin', 120)")

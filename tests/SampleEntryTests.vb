@@ -198,6 +198,29 @@ Public Class SampleEntryTests
     End Sub
 
     <Fact>
+    Public Sub AnAccountMadeWithF3IsTheVouchersAccountAndADoctorSavedInTheMasterIsListed()
+        Dim Doctor As frmDoctor = ShowChild(FensaTia.My.MyProject.Forms.frmDoctor)
+        Doctor.txtDoctorName.Text = "Asha Verma"
+        Answer("OK")
+        Doctor.cmdSave.PerformClick()
+        Dim f As frmSampleEntry = EnterLines("Alpha Labs", "CBC")
+        Assert.Equal({"Asha Verma"}, CType(f.Controls.Find("cboDoctorName", True)(0), ComboBox).Items.Cast(Of String))
+        Press(f.txtAccountName, Keys.F3)
+        Dim a As frmAccounts = FensaTia.My.MyProject.Forms.frmAccounts
+        a.txtAccountName.Text = "Sunrise Nursing Home"
+        a.txtMobile1.Text = "9822222222"
+        Answer("OK")
+        a.cmdSave.PerformClick()
+        a.Close()
+        Answer("OK", "No")
+        f.cmdSave.PerformClick()
+        Dim nID As Double = cnDao.OpenRecordset("Select AccountID From Account Where AccountName='Sunrise Nursing Home'")!AccountID.Value
+        Assert.Equal(1, Count("Select * From Voucher Where AccountName='Sunrise Nursing Home' And AccountID=" & nID))
+        Assert.Equal(1, Count("Select * From Ledger Where DC='D' And AccountID=" & nID))
+        Assert.Equal("9822222222", cnDAOPrinting.OpenRecordset("Select OT11 From Path")!OT11.Value)
+    End Sub
+
+    <Fact>
     Public Sub BillSundryMasterSavesEditsAndHandsTheNameBackToSampleEntry()
         Dim f As frmSampleEntry = ShowChild(FensaTia.My.MyProject.Forms.frmSampleEntry)
         Press(f.cboBillSundryName, Keys.F3)

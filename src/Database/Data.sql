@@ -6,7 +6,7 @@ Create Table BillSundry(BillSundryID Double, BillSundryName Text(255), BillSundr
 Create Table BillSundryTransaction(VoucherID Double, EntryDate DateTime, TransactionType Text(255), BillSundryID Double, BillSundryName Text(255), BillSundryType Text(255), OnValue Double, Percentage Double, Amount Double);
 Create Table Company(CompanyName Text(255), Address Text(255), Address2 Text(255), City Text(255), Phone Text(255), Mobile Text(255), Email Text(255), OT1 Text(255), ON1 Double);
 Create Table Crate(TestID Double);
-Create Table Doctor(DoctorName Text(255));
+Create View Doctor As Select AccountName As DoctorName From Account Where AccountsGroupID = 50;
 Create Table FinancialYear(StartDate DateTime, EndDate DateTime);
 Create Table Formula(TestID Double, TestName Text(255), SubGroupID Double, SubGroupName Text(255), FormulaName Text(255));
 Create Table Ledger(VoucherID Double, EntryDate DateTime, TranType Text(255), ON1 Double, AccountID Double, AccountName Text(255), AccountsGroupID Double, AccountsGroupName Text(255), UnderGroupID Double, UnderGroupName Text(255), Amount Double, Amount1 Double, DC Text(255), OT5 Text(255), ShortNarration Memo, OM6 Memo);
