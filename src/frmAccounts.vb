@@ -19,7 +19,6 @@ Public Class frmAccounts
                 frmPatientEntry.LoadAllBanks()
                 frmPatientEntry.cboBankName.Text = GetPickName
             ElseIf txtEntryFocus.Text = "SampleEntry" Then
-                frmSampleEntry.txtAccountName.Text = GetPickName
                 frmSampleEntry.txtAccountID.Text = GetPickID
                 frmSampleEntry.GetAccountID()
                 frmSampleEntry.GetAccountBalance()
