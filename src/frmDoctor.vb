@@ -6,7 +6,7 @@ Public Class frmDoctor
 
 
     ''' <summary>
-    ''' When the form was opened from patient entry, the doctor list there is reloaded and the last
+    ''' When the form was opened from patient, CBC or sample entry, the doctor list there is reloaded and the last
     ''' saved name is selected. Errors are ignored so closing always completes.
     ''' </summary>
     Private Sub frmDoctor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -17,11 +17,15 @@ Public Class frmDoctor
                 frmPatientEntry.cboDoctorName.Text = GetPickName
             End If
         End If
-        ' CBC Entry's F3 tags this form "SampelEntry" as Sample Entry's does; an open CBC Entry gets the name.
+        ' CBC Entry's F3 tags this form "SampelEntry" as Sample Entry's does; each of them that is open gets the name.
         If txtEntryFocus.Text = "SampelEntry" Then
             If GetPickName <> "" And Not My.Application.OpenForms("frmCBCEntry") Is Nothing Then
                 frmCBCEntry.LoadAllDoctor()
                 frmCBCEntry.cboDoctorName.Text = GetPickName
+            End If
+            If GetPickName <> "" And Not My.Application.OpenForms("frmSampleEntry") Is Nothing Then
+                frmSampleEntry.LoadAllDoctor()
+                frmSampleEntry.cboDoctorName.Text = GetPickName
             End If
         End If
         Err.Clear()

@@ -47,7 +47,7 @@ Partial Class frmSampleEntry
     Friend WithEvents LvTest1 As ListView
     Friend WithEvents ColumnHeader9 As ColumnHeader
     Friend WithEvents ColumnHeader25 As ColumnHeader
-    Private WithEvents cboDoctorName As ComboBox
+    Friend WithEvents cboDoctorName As ComboBox
     Friend WithEvents lblSelectCount As Label
     Friend WithEvents cmdContinue As Button
     Friend WithEvents LvTest2 As ListView

@@ -466,6 +466,7 @@ ErrHandler:
         ' Net balance = basic + extra - discount - advance. For example 500 + 50 - 20 - 100 =
         ' 430.00.
         txtNetBal.Text = Format(Val(Val(txtBasicAmt.Text) + Val(txtExtra.Text)) - Val(txtDiscountAmt.Text) - Val(txtAdvance.Text), "0.00")
+        txtBalanceAmt.Text = Format(Val(txtNetBal.Text) - Val(txtReceiptAmt.Text), "0.00")
     End Sub
 
     Private Sub txtDiscountPercentage_KeyDown(sender As Object, e As KeyEventArgs)

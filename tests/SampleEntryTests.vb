@@ -198,13 +198,16 @@ Public Class SampleEntryTests
     End Sub
 
     <Fact>
-    Public Sub AnAccountMadeWithF3IsTheVouchersAccountAndADoctorSavedInTheMasterIsListed()
-        Dim Doctor As frmDoctor = ShowChild(FensaTia.My.MyProject.Forms.frmDoctor)
+    Public Sub AnAccountMadeWithF3IsTheVouchersAccountAndADoctorMadeWithF3IsListed()
+        Dim f As frmSampleEntry = EnterLines("Alpha Labs", "CBC")
+        Press(f.cboDoctorName, Keys.F3)
+        Dim Doctor As frmDoctor = FensaTia.My.MyProject.Forms.frmDoctor
         Doctor.txtDoctorName.Text = "Asha Verma"
         Answer("OK")
         Doctor.cmdSave.PerformClick()
-        Dim f As frmSampleEntry = EnterLines("Alpha Labs", "CBC")
-        Assert.Equal({"Asha Verma"}, CType(f.Controls.Find("cboDoctorName", True)(0), ComboBox).Items.Cast(Of String))
+        Doctor.Close()
+        Assert.Equal({"Asha Verma"}, f.cboDoctorName.Items.Cast(Of String))
+        Assert.Equal("Asha Verma", f.cboDoctorName.Text)
         Press(f.txtAccountName, Keys.F3)
         Dim a As frmAccounts = FensaTia.My.MyProject.Forms.frmAccounts
         a.txtAccountName.Text = "Sunrise Nursing Home"

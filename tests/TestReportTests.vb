@@ -73,10 +73,10 @@ Public Class TestReportTests
     Public Sub SavingWithExtraAndDiscountKeepsTheLedgerBalancedTheAgeTypeAndThePercentage()
         OpenFromList(False)
         TR.cboAgeType.Text = "Month"
-        TR.txtExtra.Text = "50"
-        TestData.Raise(TR, "txtExtra_KeyUp", New KeyEventArgs(Keys.D0))
         TR.txtDiscountAmt.Text = "35"
         TestData.Raise(TR, "txtDiscountAmt_KeyUp", New KeyEventArgs(Keys.D0))
+        TR.txtExtra.Text = "50"
+        TestData.Raise(TR, "txtExtra_KeyUp", New KeyEventArgs(Keys.D0))
         Answer("OK", "No")
         TR.cmdSave.PerformClick()
         Assert.Equal(1, Count("Select * From Voucher Where AgeType='Month' And PolishPercentage=10"))
