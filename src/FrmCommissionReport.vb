@@ -3,6 +3,8 @@ Imports System.Data.OleDb
 Imports System.IO
 
 Public Class frmCommissionReport
+    Private LoadedDoctorID As String = "0"
+    Private LoadedDoctorName As String = ""
 #Region "FormLoad"
     Private Sub cmdClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Me.Close()
@@ -135,9 +137,12 @@ LoadAllDoctor_Error:
         ' The ID is looked up again from the combo text so the query matches the name shown, even
         ' if Leave never fired.
         Call GetDoctorID()
+        LoadedDoctorID = Me.txtDoctorID.Text
+        LoadedDoctorName = Me.cboDoctorName.Text
         ' Between includes both end dates. Both bill types count toward the doctor's share.
         cnrs = cnDao.OpenRecordset("Select * From Voucher Where TransactionType In ('Test Report','Patient Entry') and DoctorID = " & Val(Me.txtDoctorID.Text) & " And EntryDate Between #" & Format(Me.dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(Me.dtpToDate.Value, "dd-MMM-yy") & "# Order By EntryDate,VchNo")
         Me.Lv1.Items.Clear()
+        If Not cnrs.EOF Then cnrs.MoveLast() : cnrs.MoveFirst()
         ProgressBar1.Maximum = cnrs.RecordCount
         While Not cnrs.EOF
             Dim cnrs0 As DAO.Recordset
@@ -265,6 +270,8 @@ LoadAllDoctor_Error:
 230:        cnrs.Fields("C6").Value = cnrs1.Fields("Mobile").Value & ""
 240:        cnrs.Update()
 250:    Next I
+        cnrs.Close()
+        cnrs1.Close()
     End Function
 
 
@@ -405,7 +412,7 @@ PrintErr:
         ' -156.25 on the credit line, so the pair sums to zero.
         rs.Fields("Amount").Value = Val(Me.txtV2.Text)
         rs.Fields("Amount1").Value = Val(Me.txtV2.Text)
-        rs.Fields("OT5").Value = Me.cboDoctorName.Text
+        rs.Fields("OT5").Value = LoadedDoctorName
         rs.Fields("ShortNarration").Value = "From : " & Format(Me.dtpFromDate.Value, "dd-MM-yyyy") & " To : " & Format(Me.dtpToDate.Value, "dd-MM-yyyy") & vbCr & " ,# " & Val(Me.txtV3.Text) & " ,Amt : " & Val(Me.txtV1.Text)
         rs.Fields("OM6").Value = "From : " & Format(Me.dtpFromDate.Value, "dd-MM-yyyy") & " To : " & Format(Me.dtpToDate.Value, "dd-MM-yyyy") & vbCr & " ,# " & Val(Me.txtV3.Text) & " ,Amt : " & Val(Me.txtV1.Text)
 
@@ -433,9 +440,9 @@ PrintErr:
         rs.Fields("Amount1").Value = -Val(Me.txtV2.Text)
         rs.Fields("ShortNarration").Value = "From : " & Format(Me.dtpFromDate.Value, "dd-MM-yyyy") & " To : " & Format(Me.dtpToDate.Value, "dd-MM-yyyy") & vbCr & " ,# " & Val(Me.txtV3.Text) & " ,Amt : " & Val(Me.txtV1.Text)
         rs.Fields("OM6").Value = "From : " & Format(Me.dtpFromDate.Value, "dd-MM-yyyy") & " To : " & Format(Me.dtpToDate.Value, "dd-MM-yyyy") & vbCr & " ,# " & Val(Me.txtV3.Text) & " ,Amt : " & Val(Me.txtV1.Text)
-        ' The credit side goes to the doctor's account found by GetDoctorID. With ID 0 the account
+        ' The credit side goes to the account of the doctor whose bills were loaded. With ID 0 the account
         ' fields stay empty.
-        cnrs01 = cnDao.OpenRecordset("Select * From Account Where AccountId = " & Val(Me.txtDoctorID.Text) & "")
+        cnrs01 = cnDao.OpenRecordset("Select * From Account Where AccountId = " & Val(LoadedDoctorID) & "")
         If Not cnrs01.EOF Then
             rs.Fields("AccountID").Value = cnrs01.Fields("AccountID").Value
             rs.Fields("AccountName").Value = cnrs01.Fields("AccountName").Value

@@ -202,6 +202,14 @@ Namespace DAO
             Pos += 1
         End Sub
 
+        Public Sub MoveFirst()
+            Pos = 0
+        End Sub
+
+        Public Sub MoveLast()
+            Pos = RecordCount - 1
+        End Sub
+
         Public Sub Close()
         End Sub
 
