@@ -205,6 +205,7 @@ Partial Public Class frmPatientEntry
         ButtonColumn1.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         ButtonColumn1.HeaderText = "Delete"
         ButtonColumn1.Name = "btn"
+        ButtonColumn1.Text = "Delete"
         ButtonColumn1.UseColumnTextForButtonValue = True
 
         LoadAllAccounts()
@@ -250,7 +251,7 @@ Partial Public Class frmPatientEntry
                 maxtypedaterecord()
 
             ElseIf cdo.Fields("OT2").Value = "Show Current Date" Then
-                dtpDate.Value = Format(Now, "dd-MM-yyyy")
+                dtpDate.Value = Today
             End If
             ' Concatenating with "" turns a DBNull field into an empty string instead of raising
             ' an error.
