@@ -21,8 +21,8 @@ Public Class MDIParent1
     Const WM_SETREDRAW As Integer = 11
 
     ''' <summary>
-    ''' Runs whenever the main window is asked to close. The loop overwrites e.Cancel for every open
-    ''' form, so only the last form in OpenForms decides the result.
+    ''' Runs whenever the main window is asked to close. The loop sets e.Cancel to True and stops as
+    ''' soon as the company master form is found among the open forms.
     ''' </summary>
     Private Sub MDIParent1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Any error in this handler is skipped and execution moves on to the next statement.
@@ -31,6 +31,7 @@ Public Class MDIParent1
         For Each ff As Form In My.Application.OpenForms
             If ff.Name = "frmCompanyMaster" Then
                 e.Cancel = True
+                Exit For
             Else
                 e.Cancel = False
             End If
