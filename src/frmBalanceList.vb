@@ -44,8 +44,10 @@ Public Class frmBalanceList
         ' Each row overwrites the ranges, so the last FinancialYear row read sets the allowed
         ' dates.
         Do While Not rsYear.EOF = True
+            dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = rsYear.Fields("StartDate").Value
             dtpFromDate.MaxDate = rsYear.Fields("EndDate").Value
+            dtpToDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpToDate.MinDate = rsYear.Fields("StartDate").Value
             dtpToDate.MaxDate = rsYear.Fields("EndDate").Value
             rsYear.MoveNext()
@@ -169,10 +171,12 @@ Public Class frmBalanceList
             rsVr.MoveNext()
         Loop
         rsVr.Close()
+        rsVr = Nothing
         Call TotAmt()
         Exit Function
 err:
         MsgBox("Error " & Err.Number & vbCr & Err.Description)
+        If rsVr IsNot Nothing Then rsVr.Close()
     End Function
 
     Function TotAmt()
