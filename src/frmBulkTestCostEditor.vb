@@ -52,9 +52,11 @@ Public Class frmBulkTestCostEditor
             Rs.MoveNext()
         Loop
         Rs.Close()
+        Rs = Nothing
 ' A normal run also reaches this label, so the message shows only when Err.Number is set.
 Err:
         If Err.Number <> 0 Then MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, MsgBoxStyle.Information)
+        If Not Rs Is Nothing Then Rs.Close()
     End Function
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         On Error GoTo Err
