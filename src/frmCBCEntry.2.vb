@@ -26,9 +26,11 @@ Partial Public Class frmCBCEntry
             End If
         Else
             ' Editing works as delete-then-reinsert under the same VoucherID, so both tables
-            ' always hold one row for that ID rather than an updated copy.
+            ' always hold one row for that ID rather than an updated copy, and the Ledger rows
+            ' for that ID are rewritten from the new receipt.
             cnDao.Execute("delete * From [CBCVoucher] Where VoucherID=" & Val(txtVoucherID.Text) & "")
             cnDao.Execute("delete * From [CBCDetails] Where VoucherID=" & Val(txtVoucherID.Text) & "")
+            cnDao.Execute("delete * From [Ledger] Where VoucherID=" & Val(txtVoucherID.Text) & " And TranType='" & Replace(txtTransactionType.Text, "'", "''") & "'")
         End If
         Dim rs As DAO.Recordset
         rs = cnDao.OpenRecordset("Select * From CBCVoucher Order By VoucherID")
@@ -330,9 +332,10 @@ ErrHandler:
         If RetVal = "1" Then
             ' The prompt shows the date so the user can check which voucher will be removed.
             If MsgBox("Date: " & Format(dtpDate.Value, "dd-MM-yyyy") & vbCr & "Type: CBC Entry" & vbCr & "Are you sure you want to Delete this Voucher?", vbYesNo + vbQuestion, "") = vbYes Then
-                ' Only the voucher and detail rows for this VoucherID are deleted.
+                ' Only the voucher, detail and ledger rows for this VoucherID are deleted.
                 cnDao.Execute("delete * From CBCVoucher Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From CBCDetails Where VoucherID=" & Val(txtVoucherID.Text) & "")
+                cnDao.Execute("delete * From [Ledger] Where VoucherID=" & Val(txtVoucherID.Text) & " And TranType='" & Replace(txtTransactionType.Text, "'", "''") & "'")
                 MsgBox("Voucher Deleted", vbInformation, "")
                 ' The form returns to new-entry mode, so a later Save inserts rather than
                 ' replaces.
