@@ -233,7 +233,7 @@ Partial Public Class frmCBCEntry
     End Sub
 
     Function GetOptions()
-        On Error Resume Next
+        On Error GoTo 30
         Dim rsCT As Recordset
 
         rsCT = cnDao.OpenRecordset("Select * From [Options]")
@@ -256,6 +256,9 @@ Partial Public Class frmCBCEntry
 
         rsCT.Close()
 
+        Return Nothing
+30:
+        MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, MsgBoxStyle.Information)
         Return Nothing
 
     End Function
@@ -502,8 +505,8 @@ Partial Public Class frmCBCEntry
 
             Dim j1 As String = BDetail
             Dim i1() As String = j1.Split("#")
-            ' Fields from index 1 to 30 must exist, or indexing throws. Only TimeoutException is
-            ' caught here, so any other exception reaches the caller.
+            ' Fields from index 1 to 30 must exist, or indexing throws. Any exception is caught
+            ' below and its message is shown.
             Me.txtAge.Text = i1(1)
             Me.cboGender.Text = GenderText
 
@@ -555,7 +558,7 @@ Partial Public Class frmCBCEntry
 
             Exit Function
 
-        Catch ex As TimeoutException
+        Catch ex As Exception
 
             MsgBox(ex.Message)
 
@@ -566,9 +569,13 @@ Partial Public Class frmCBCEntry
 
     Private Sub cmdGetData_Click(sender As Object, e As EventArgs) Handles cmdGetData.Click
         ' Whatever txtMachineData currently holds is sent, ending with a carriage return. The
-        ' sleep then blocks the UI thread for one second before parsing.
+        ' form then waits one second, still processing messages, before parsing.
         MyPort.Write(Me.txtMachineData.Text + vbCr)
-        Threading.Thread.Sleep(1000)
+        Dim waitTimer As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        Do While waitTimer.ElapsedMilliseconds < 1000
+            System.Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
         GetPickDataFromMachine()
     End Sub
 
@@ -587,9 +594,9 @@ Partial Public Class frmCBCEntry
         ' If these threads are different, it returns true. 
         If Me.txtMachineData.InvokeRequired Then
             Dim x As New SetTextCallback(AddressOf ReceivedText)
-            ' Invoke re-enters this method on the UI thread and blocks the serial thread until the
-            ' text has been appended.
-            Me.Invoke(x, New Object() {(text)})
+            ' BeginInvoke queues this method to run on the UI thread and returns at once, so the
+            ' serial thread never waits on the UI thread.
+            Me.BeginInvoke(x, New Object() {(text)})
         Else
             Me.txtMachineData.Text &= [text]
         End If
