@@ -50,9 +50,11 @@ Public Class frmCBCRegister
         ' Each row overwrites the limits, so the last row returned sets the range.
         Do While ds4.EOF = False
 
+            dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = ds4.Fields("StartDate").Value
             dtpFromDate.MaxDate = ds4.Fields("EndDate").Value
 
+            dtpToDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpToDate.MinDate = ds4.Fields("StartDate").Value
             dtpToDate.MaxDate = ds4.Fields("EndDate").Value
             ds4.MoveNext()
@@ -126,9 +128,9 @@ Public Class frmCBCRegister
             Vch = "OT1 Like '" & txtSearch1.Text & "*'"
 
         End If
-        ' Jet reads dates inside # delimiters, and the dd-MMM-yy form carries a month name, so it
-        ' reads the same whatever the locale. Between includes both end dates.
-        ds = cnDao.OpenRecordset("Select * From [CBCVoucher] Where TransactionType ='CBC Entry' And EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "#  Order By EntryDate,VchNo")
+        ' Jet reads dates inside # delimiters, and the yyyy-MM-dd form has no month name or
+        ' locale separator, so it reads the same whatever the locale. Between includes both end dates.
+        ds = cnDao.OpenRecordset("Select * From [CBCVoucher] Where TransactionType ='CBC Entry' And EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "#  Order By EntryDate,VchNo")
         Lv1.Items.Clear()
         Do While ds.EOF = False
             stritem = Lv1.Items.Count + 1
@@ -159,9 +161,11 @@ Public Class frmCBCRegister
             ds.MoveNext()
         Loop
         ds.Close()
+        ds = Nothing
         TotAmt()
         Exit Function
 ErrLoadFetch:
+        If Not ds Is Nothing Then ds.Close()
         MsgBox("Error " & Err.Number & vbCr & _
                Err.Description)
     End Function
