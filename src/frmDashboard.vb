@@ -87,6 +87,7 @@ Public Class frmDashboard
         BtnColumn2A.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         BtnColumn2A.HeaderText = "Edit"
         BtnColumn2A.Name = "btn"
+        BtnColumn2A.Text = "Edit"
         BtnColumn2A.UseColumnTextForButtonValue = True
 
 
@@ -97,6 +98,7 @@ Public Class frmDashboard
         BtnColumn2.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         BtnColumn2.HeaderText = "Make"
         BtnColumn2.Name = "btn"
+        BtnColumn2.Text = "Make"
         BtnColumn2.UseColumnTextForButtonValue = True
 
 
@@ -152,6 +154,7 @@ Public Class frmDashboard
         BtnColumn3.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         BtnColumn3.HeaderText = "Edit"
         BtnColumn3.Name = "btn"
+        BtnColumn3.Text = "Edit"
         BtnColumn3.UseColumnTextForButtonValue = True
 
         ' Adding One Button Column in a DataGridView
@@ -161,6 +164,7 @@ Public Class frmDashboard
         BtnColumn33.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         BtnColumn33.HeaderText = "Copy"
         BtnColumn33.Name = "btn"
+        BtnColumn33.Text = "Copy"
         BtnColumn33.UseColumnTextForButtonValue = True
 
         ' Adding One Button Column in a DataGridView
@@ -171,6 +175,7 @@ Public Class frmDashboard
         BtnColumn4.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         BtnColumn4.HeaderText = "Print"
         BtnColumn4.Name = "btn"
+        BtnColumn4.Text = "Print"
         BtnColumn4.UseColumnTextForButtonValue = True
 
         ' Adding One Button Column in a DataGridView
@@ -180,6 +185,7 @@ Public Class frmDashboard
         BtnColumn5.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
         BtnColumn5.HeaderText = "Whatsapp"
         BtnColumn5.Name = "btn"
+        BtnColumn5.Text = "Whatsapp"
         BtnColumn5.UseColumnTextForButtonValue = True
 
         ' The order matters. The date range is set first, so the latest entry date can be applied
@@ -198,6 +204,7 @@ Public Class frmDashboard
         ' MinDate and MaxDate.
         Rs2 = cnDao.OpenRecordset("Select * From [FinancialYear]")
         Do While Not Rs2.EOF
+            dtpDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpDate.MinDate = Rs2.Fields("StartDate").Value
             dtpDate.MaxDate = Rs2.Fields("EndDate").Value
             Rs2.MoveNext()
@@ -302,16 +309,16 @@ Public Class frmDashboard
     Private Sub Grid1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles Grid1.CellContentClick
         ' Grid1 has 10 text columns (0 to 9), so the button columns added in Load sit at 10
         ' ("Edit") and 11 ("Make"). Adding or removing a text column shifts both indexes.
-        If e.ColumnIndex = 10 Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = 10 Then
             ' Column 0 is hidden and holds the VoucherID, so LyEdit gets the voucher key rather
             ' than the lab number shown in column 1.
-            LyEdit = Grid1.Rows(Grid1.CurrentRow.Index).Cells(0).Value
+            LyEdit = Grid1.Rows(e.RowIndex).Cells(0).Value
             EditModifyVoucher()
         End If
 
         ' Index 11 is the "Make" button column.
-        If e.ColumnIndex = 11 Then
-            LyEdit = Grid1.Rows(Grid1.CurrentRow.Index).Cells(0).Value
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = 11 Then
+            LyEdit = Grid1.Rows(e.RowIndex).Cells(0).Value
             LvEditTestReport()
         End If
     End Sub
