@@ -130,7 +130,7 @@ Public Class frmDoctor
     ''' </summary>
     Function recordentry() As Boolean
         Dim rs As DAO.Recordset
-        rs = cnDao.OpenRecordset("select *  from [Transaction]  where DoctorID  = '" & Val(txtDoctorID.Text) & "'")
+        rs = cnDao.OpenRecordset("select *  from [Transaction]  where DoctorID  = " & Val(txtDoctorID.Text) & "")
         If rs.EOF = False Then
             If MsgBox("This Master has been use in Transaction Can't be Deleted", vbCritical, "Can't be Delete") = vbOK Then
                 txtDoctorName.Focus()
@@ -138,6 +138,7 @@ Public Class frmDoctor
         Else
             recordentry = True
         End If
+        rs.Close()
     End Function
 
     ''' <summary>
@@ -153,9 +154,11 @@ Public Class frmDoctor
                 If MsgBox("Doctor Already Exits", vbInformation, "") = vbOK Then
                     txtDoctorName.Focus()
                 End If
+                rs.Close()
                 Exit Function
             End If
         End If
+        rs.Close()
         already = True
     End Function
 
@@ -194,7 +197,7 @@ Public Class frmDoctor
                 ' The new name is copied into Voucher and Transaction before the Account row is
                 ' deleted. Rows that store the doctor's name then match the re-added account.
                 cnDao.Execute("Update Voucher Set DoctorName='" & Replace(txtDoctorName.Text, "'", "''") & "' Where DoctorID=" & Val(txtDoctorID.Text) & "")
-                cnDao.Execute("Update Transaction Set DoctorName='" & Replace(txtDoctorName.Text, "'", "''") & "' Where DoctorID=" & Val(txtDoctorID.Text) & "")
+                cnDao.Execute("Update [Transaction] Set DoctorName='" & Replace(txtDoctorName.Text, "'", "''") & "' Where DoctorID=" & Val(txtDoctorID.Text) & "")
                 ' The delete must come before AddNew below, because the same AccountID is inserted
                 ' again.
                 cnDao.Execute("delete From Account Where AccountID=" & Val(txtDoctorID.Text) & "")
@@ -234,6 +237,11 @@ Public Class frmDoctor
         Exit Sub
     m:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, vbInformation, "")
+        Resume n
+    n:
+        On Error Resume Next
+        rp1.Close()
+        rp.Close()
     End Sub
 
     Function CleanBox()
