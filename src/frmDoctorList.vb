@@ -73,7 +73,7 @@ Public Class frmDoctorList
         ' Only accounts with AccountsGroupID 50 are listed. Each search box is bound to a query
         ' parameter, so its text is never spliced into the SQL. The boxes map in order to
         ' AccountName, OT1, OT2, OT4, address and phone.
-        QdList = cnDao.CreateQueryDef("", "PARAMETERS pName Text, pOT1 Text, pOT2 Text, pOT4 Text, pAddress Text, pPhone Text; Select * From Account Where AccountsGroupID=50 And AccountName Like pName And OT1 Like pOT1 And OT2 Like pOT2 And OT4 Like pOT4 And address Like pAddress And phone Like pPhone Order By AccountName")
+        QdList = cnDao.CreateQueryDef("", "PARAMETERS pName Text, pOT1 Text, pOT2 Text, pOT4 Text, pAddress Text, pPhone Text; Select * From Account Where AccountsGroupID=50 And IIf(AccountName Is Null,'',AccountName) Like pName And IIf(OT1 Is Null,'',OT1) Like pOT1 And IIf(OT2 Is Null,'',OT2) Like pOT2 And IIf(OT4 Is Null,'',OT4) Like pOT4 And IIf(address Is Null,'',address) Like pAddress And IIf(phone Is Null,'',phone) Like pPhone Order By AccountName")
         ' Appending "*" makes each box a prefix match: "Sm" becomes "Sm*", and an empty box
         ' becomes "*".
         QdList.Parameters("pName").Value = txtSearch.Text & "*"

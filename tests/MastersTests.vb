@@ -206,8 +206,9 @@ Public Class MastersTests
         cnDao.Execute("Insert Into Account (AccountID, AccountName, AccountsGroupID, OT1, OT2, OT4, Address, Phone) Values (1001, 'Asha Verma', 50, 'MD', '12 Park Street', 'Sample City', 'asha@example.com', '98765')")
         cnDao.Execute("Insert Into Account (AccountID, AccountName, AccountsGroupID, OT1, OT2, OT4, Address, Phone) Values (1002, 'Amit Rao', 50, 'MBBS', '4 Lake Road', 'Other Town', 'amit@example.com', '91234')")
         cnDao.Execute("Insert Into Account (AccountID, AccountName, AccountsGroupID, OT1, OT2, OT4, Address, Phone) Values (1003, 'Ankit Shah', 99, 'MD', '1 Hill Road', 'Sample City', 'a@example.com', '9')")
+        cnDao.Execute("Insert Into Account (AccountID, AccountName, AccountsGroupID) Values (1004, 'Bina Das', 50)")
         Dim List As frmDoctorList = ShowChild(FensaTia.My.MyProject.Forms.frmDoctorList)
-        Assert.Equal(2, List.Grid.Rows.Count)
+        Assert.Equal(3, List.Grid.Rows.Count)
         List.txtSearch.Text = "A"
         List.txtSearch3.Text = "sam"
         Assert.Equal(1, List.Grid.Rows.Count)
