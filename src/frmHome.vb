@@ -327,6 +327,7 @@ Public Class frmHome
             ms = New MemoryStream(LogoBytes)
             ImgLogo.BackgroundImage = Image.FromStream(ms)
         End If
+        cn.Close()
         Err.Clear()
     End Sub
     Private Sub lblClose3_Click(sender As Object, e As EventArgs) Handles lblClose3.Click
@@ -373,7 +374,7 @@ Public Class frmHome
             Mobile = "" & rsInfo.Fields("mobile").Value & ""
         End If
         rsInfo.Close()
-        URL = "http://labsoft.example/test/json.php?type=getwatchvideo&companyid=" & Val(CustomerID) & "&keyno=" & Val(Keyno) & "&coname=" & CompanyName & "&mobile=" & Mobile & "&phone=" & Phone & "&cocity=" & City & "&coemail=" & Email & "&software=smartlab2&videoid=" & Val(lblVideoID.Text) & ""
+        URL = "http://labsoft.example/test/json.php?type=getwatchvideo&companyid=" & Val(CustomerID) & "&keyno=" & Val(Keyno) & "&coname=" & Uri.EscapeDataString(CompanyName & "") & "&mobile=" & Uri.EscapeDataString(Mobile & "") & "&phone=" & Uri.EscapeDataString(Phone & "") & "&cocity=" & Uri.EscapeDataString(City & "") & "&coemail=" & Uri.EscapeDataString(Email & "") & "&software=smartlab2&videoid=" & Val(lblVideoID.Text) & ""
         htmlcodes = ""
         htmlcodes = postdata(URL, htmlcodes)
     End Sub
