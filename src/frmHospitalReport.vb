@@ -56,8 +56,10 @@ Public Class frmHospitalReport
         Dim RsA As DAO.Recordset
         RsA = cnDao.OpenRecordset("Select * From [FinancialYear]")
         Do While Not RsA.EOF
+            dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = RsA!StartDate
             dtpFromDate.MaxDate = RsA!EndDate
+            dtpToDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpToDate.MinDate = RsA!StartDate
             dtpToDate.MaxDate = RsA!EndDate
             RsA.MoveNext()
