@@ -16,6 +16,7 @@ Public Class frmOptions
     Function GetOptions()
         Dim rsGet As DAO.Recordset
         rsGet = cnDao.OpenRecordset("Select * From Options")
+        Try
         ' Every row is read in turn, so the last row's values are the ones shown.
         Do While Not rsGet.EOF
             cboSoftware.SelectedIndex = IIf(rsGet.Fields("ON5").Value Is NULL, 0, rsGet.Fields("ON5").Value)
@@ -39,8 +40,8 @@ Public Class frmOptions
 
             ' These fields hold the mobile and Widal flags despite their names, and cmdApply
             ' writes them back to the same columns.
-            If rsGet.Fields("ClosingStockValuation").Value = "Y" Then chkMobile.Checked = True
-            If rsGet.Fields("ItemValuationPrice").Value = "Y" Then chkWidal.Checked = True
+            If (rsGet.Fields("ClosingStockValuation").Value & "") = "Y" Then chkMobile.Checked = True
+            If (rsGet.Fields("ItemValuationPrice").Value & "") = "Y" Then chkWidal.Checked = True
             ' Checks are only ever set here, never cleared, so this relies on the boxes starting
             ' unchecked.
             If IIf(rsGet.Fields("OT5").Value Is NULL, "", rsGet.Fields("OT5").Value) = "Y" Then chkDisableMenuBar.Checked = True
@@ -54,7 +55,7 @@ Public Class frmOptions
 
             ' The saved value is the item's caption, so renaming an item in the designer stops
             ' older saved settings from selecting it.
-            If rsGet.Fields("AskForSlipPrinting").Value = "Y" Then
+            If (rsGet.Fields("AskForSlipPrinting").Value & "") = "Y" Or IsDBNull(rsGet.Fields("AskForSlipPrinting").Value) Then
                 GoTo 3
             Else
                 cboAskForPrinting.Text = rsGet.Fields("AskForSlipPrinting").Value & ""
@@ -62,7 +63,9 @@ Public Class frmOptions
 3:
             rsGet.MoveNext()
         Loop
+        Finally
         rsGet.Close()
+        End Try
     End Function
 
     Private Sub cmdApply_Click(sender As Object, e As EventArgs) Handles cmdApply.Click
