@@ -73,23 +73,25 @@ Public Class frmPackage
 
     Private Sub lblTestUp_Click(sender As Object, e As EventArgs) Handles lblTestUp.Click
         ' Row 0 cannot move up.
-        If (Grid.CurrentCell.RowIndex > 0) Then MoveRow(-1)
+        If Grid.CurrentCell IsNot Nothing AndAlso (Grid.CurrentCell.RowIndex > 0) Then MoveRow(-1)
     End Sub
 
     Private Sub lblTestDown_Click(sender As Object, e As EventArgs) Handles lblTestDown.Click
         ' The last row cannot move down.
-        If (Grid.CurrentCell.RowIndex < (Grid.Rows.Count - 1)) Then MoveRow(1)
+        If Grid.CurrentCell IsNot Nothing AndAlso (Grid.CurrentCell.RowIndex < (Grid.Rows.Count - 1)) Then MoveRow(1)
     End Sub
 
     Private Function GetSubGroupID()
         Dim DbRs As DAO.Recordset
 
         ' Quotes are doubled so names containing an apostrophe still match. If no name matches,
-        ' txtSubGroupID keeps its previous value.
+        ' txtSubGroupID is cleared.
         DbRs = cnDao.OpenRecordset("Select SubGroupID From SubGroup Where SubGroupName Like '" & Replace(cboSubGroupName.Text, "'", "''") & "'")
         If DbRs.EOF = False Then
 
             txtSubGroupID.Text = DbRs!SubGroupID & ""
+        Else
+            txtSubGroupID.Text = ""
         End If
     End Function
 
@@ -232,6 +234,7 @@ Err_Handler:
 
     Public Function Clean()
         Grid.Rows.Clear()
+        txtPackageID.Text = ""
         txtPackageName.Text = ""
         txtCost.Text = ""
         ' The caption is reset so the next save inserts a new package.
@@ -269,9 +272,11 @@ Err_Handler:
 
         Do While Not rsRecord.EOF
 
-            itmX = Lv1.Items.Add(rsRecord!SubGroupID)
-            itmX.Font = New Font(itmX.Font, FontStyle.Regular)
-            itmX.SubItems.Add(rsRecord!SubGroupName)
+            If InStr(1, rsRecord!SubGroupName & "", txtSearch.Text, CompareMethod.Text) > 0 Then
+                itmX = Lv1.Items.Add(rsRecord!SubGroupID)
+                itmX.Font = New Font(itmX.Font, FontStyle.Regular)
+                itmX.SubItems.Add(rsRecord!SubGroupName)
+            End If
 
             rsRecord.MoveNext()
         Loop
