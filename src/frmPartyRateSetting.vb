@@ -138,6 +138,7 @@ err:
         Else
             txtAccountName.Focus()
         End If
+        RstSales.Close()
     End Function
     Private Function GetPickAccountIDWise()
         Dim RstSales As DAO.Recordset
@@ -151,6 +152,7 @@ err:
         Else
             txtAccountName.Focus()
         End If
+        RstSales.Close()
     End Function
     ''' <summary>
     ''' Matches the exact name because there is no wildcard. If nothing matches, txtAccountID keeps
@@ -162,6 +164,7 @@ err:
         If Not RstSales.EOF Then
             txtAccountID.Text = RstSales.Fields("AccountID").Value & ""
         End If
+        RstSales.Close()
     End Function
     
     ''' <summary>
@@ -174,6 +177,7 @@ err:
         If Not RstSales.EOF Then
             txtPartyID.Text = RstSales.Fields("AccountID").Value & ""
         End If
+        RstSales.Close()
     End Function
 
     Private Sub LvAccount_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LvAccount.KeyDown
