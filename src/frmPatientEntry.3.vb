@@ -65,7 +65,7 @@ ErrHand:
                         Case Is = "MCH"
                             GridTest.Rows(Lnbr).Cells(3).Value = rsTest.Fields("MCHNormalRange").Value & ""
                         Case Else
-                            If rsTest.Fields("FNormalRange").Value = "" Then
+                            If rsTest.Fields("FNormalRange").Value & "" = "" Then
                                 GridTest.Rows(Lnbr).Cells(3).Value = rsTest.Fields("NormalRange").Value & ""
                             Else
                                 GridTest.Rows(Lnbr).Cells(3).Value = rsTest.Fields("FNormalRange").Value & ""
@@ -402,6 +402,8 @@ ErrHand:
                     ' set as its source.
                     Report.DiscardSavedData()
                     Report.PrintOut(False, 1)
+                    rsPath.Close()
+                    Report = Nothing
                 End If
             End If
         End If
