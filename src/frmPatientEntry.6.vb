@@ -7,12 +7,12 @@ Partial Public Class frmPatientEntry
         If e.KeyCode = Keys.Up Then
             If Val(LvPatient.Items.Count) > 0 Then
                 ' Only the first row hands focus back to the name box.
-                If Val(LvPatient.FocusedItem.Index) = 0 Then
+                If LvPatient.FocusedItem IsNot Nothing AndAlso Val(LvPatient.FocusedItem.Index) = 0 Then
                     txtPatientName.Focus()
                 End If
             End If
         ElseIf e.KeyCode = Keys.Return Then
-            If Val(LvPatient.Items.Count) > 0 Then
+            If Val(LvPatient.SelectedItems.Count) > 0 Then
                 ' Index 0 holds PatientID, so these indexes must follow the SubItems order in
                 ' LvPatientLoad.
                 txtPatientName.Text = LvPatient.SelectedItems(0).SubItems(1).Text & ""
