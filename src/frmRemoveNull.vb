@@ -49,14 +49,14 @@ Public Class frmRemoveNull
             If s = "0" Then
             ElseIf s = "" Then
             ElseIf s = "123456789" Then
-                ' Both dates are sent as dd-MMM-yy inside # literals, and Between includes both
+                ' Both dates are sent as yyyy-MM-dd inside # literals, and Between includes both
                 ' end days. Entry tables are cleared one at a time, so a failure partway leaves
                 ' the earlier tables already cleared for the range.
-                cnDao.Execute("Delete * From [BillMaster] Where EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "#")
-                cnDao.Execute("Delete * From [Transaction] Where EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "#")
-                cnDao.Execute("Delete * From [Transaction1] Where EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "#")
-                cnDao.Execute("Delete * From [Voucher] Where EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "#")
-                cnDao.Execute("Delete * From [Ledger] Where EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "#")
+                cnDao.Execute("Delete * From [BillMaster] Where EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "#")
+                cnDao.Execute("Delete * From [Transaction] Where EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "#")
+                cnDao.Execute("Delete * From [Transaction1] Where EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "#")
+                cnDao.Execute("Delete * From [Voucher] Where EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "#")
+                cnDao.Execute("Delete * From [Ledger] Where EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "#")
                 MsgBox("Delete All Record", vbInformation, "")
             End If
         End If
@@ -88,12 +88,12 @@ Public Class frmRemoveNull
         On Error Resume Next
         Dim rs As DAO.Recordset
         rs = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher]")
-        If rs.EOF = False Then
-            dtpFromDate.Value = Format(Now(), "dd-MM-yyyy")
-            dtpToDate.Value = Format(Now(), "dd-MM-yyyy")
+        If rs.EOF = True OrElse IsDBNull(rs.Fields("a").Value) Then
+            dtpFromDate.Value = Today
+            dtpToDate.Value = Today
         Else
-            dtpFromDate.Value = IIf(rs.Fields("a").Value = NULL, 0, rs.Fields("a").Value)
-            dtpToDate.Value = IIf(rs.Fields("a").Value = NULL, 0, rs.Fields("a").Value)
+            dtpFromDate.Value = rs.Fields("a").Value
+            dtpToDate.Value = rs.Fields("a").Value
         End If
         rs.Close()
     End Function
