@@ -62,6 +62,7 @@ Partial Public Class frmSampleEntry
         If Not rsL.EOF Then
             txtTestID.Text = IIf(rsL.Fields("TestID").Value Is NULL, 0, rsL.Fields("TestID").Value)
             txtTestName.Text = rsL.Fields("TestName").Value
+            rsL.Close()
 
             GetTestRate()
 
@@ -80,6 +81,7 @@ Partial Public Class frmSampleEntry
         If Not rsL.EOF Then
             txtTestID.Text = IIf(rsL.Fields("TestID").Value Is NULL, 0, rsL.Fields("TestID").Value)
             txtTestName.Text = rsL.Fields("TestName").Value
+            rsL.Close()
 
             GetTestRate()
 
@@ -203,6 +205,7 @@ Partial Public Class frmSampleEntry
         Else
             txtAccountName.Focus()
         End If
+        rsL.Close()
     End Function
     Private Function GetPickAccountIDWise()
         Dim rsL As DAO.Recordset = cnDao.OpenRecordset("Select AccountID,AccountName,Phone From Account Where AccountID =" & Val(Me.txtAccountID.Text) & "")
@@ -215,6 +218,7 @@ Partial Public Class frmSampleEntry
         Else
             txtAccountName.Focus()
         End If
+        rsL.Close()
     End Function
     Private Sub txtAccountName_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtAccountName.KeyDown
         If e.KeyCode = Keys.Enter Then
