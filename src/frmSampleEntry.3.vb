@@ -79,10 +79,10 @@ ErrHand:
     End Function
     Function GetPartyID()
         Dim Rs As DAO.Recordset
-        ' With no wildcard, Like compares the whole name. If nothing matches, txtPartyID keeps its
-        ' previous value, while GetDoctorID resets to "0".
+        ' With no wildcard, Like compares the whole name. If nothing matches, txtPartyID is reset
+        ' to "0", as GetDoctorID does.
         Rs = cnDao.OpenRecordset("Select AccountID From Account Where AccountName Like '" & Replace(cboPartyName.Text, "'", "''") & "'")
-        If Rs.EOF = False Then txtPartyID.Text = Rs.Fields("AccountID").Value & ""
+        If Rs.EOF = False Then txtPartyID.Text = Rs.Fields("AccountID").Value & "" Else txtPartyID.Text = "0"
         Rs.Close()
     End Function
     Function GetDoctorID()
@@ -108,7 +108,7 @@ ErrHand:
         End If
         ' KeyData carries modifier bits, so a letter pressed with Shift or Ctrl falls outside
         ' 65–90. Typing while the list has focus feeds the search box instead of the list.
-        If e.KeyCode = Keys.Space Or e.KeyCode = Keys.Back Or e.KeyCode = Keys.Decimal Or (e.KeyData > 64 And e.KeyData < 91) Or (e.KeyData > 96 And e.KeyData < 123) Then
+        If e.KeyCode = Keys.Space Or e.KeyCode = Keys.Back Or (e.KeyData > 64 And e.KeyData < 91) Then
             e.Handled = True
             If e.KeyCode = Keys.Back Then
                 ' Backspace clears the whole search term, not just one character.
@@ -191,6 +191,7 @@ ErrHand:
         Rs1 = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
         ' Every financial year row is applied, so the last row read sets the final date range.
         Do While Rs1.EOF = False
+            dtpDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpDate.MinDate = Rs1.Fields("StartDate").Value
             dtpDate.MaxDate = Rs1.Fields("EndDate").Value
             Rs1.MoveNext()
@@ -216,7 +217,7 @@ ErrHand:
                     maxtypedaterecord()
                 Else
                     If Rs.Fields("OT2").Value = "Show Current Date" Then
-                        dtpDate.Value = Format(Now, "dd-MM-yyyy")
+                        dtpDate.Value = Today
                     End If
                 End If
             End If
