@@ -108,7 +108,7 @@ Errhand:
         If recordentry() = False Then Exit Sub
 
         If MsgBox("TestGroup Name : " & txtTestGroupName.Text & vbCr & "Are you sure you want to Delete this TestGroup?", vbQuestion + vbYesNo, "") = vbYes Then
-            cnDao.Execute("delete * From TestGroup Where TestGroupID=" & Int(txtTestGroupID.Text) & "")
+            cnDao.Execute("delete * From TestGroup Where TestGroupID=" & Val(txtTestGroupID.Text) & "")
             MsgBox("TestGroup Delete", vbInformation, "")
             CleanBox()
         Else
@@ -131,6 +131,7 @@ Errhand:
         Else
             recordentry = True
         End If
+        Rsa.Close()
     End Function
     ''' <summary>
     ''' Returns True when the name may be saved. It returns False, after a message, only for a
@@ -147,9 +148,11 @@ Errhand:
             If Val(txtTestGroupID.Text) = 0 Then
 
                 If MsgBox("Test Group Already Exits", vbInformation, "") = vbOK Then txtTestGroupName.Focus()
+                Rs.Close()
                 Exit Function
             End If
         End If
+        Rs.Close()
         already = True
     End Function
     ''' <summary>
