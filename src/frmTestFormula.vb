@@ -148,6 +148,8 @@ Err_LoadNameList:
         rs = cnDao.OpenRecordset("select * From Test Where SubGroupName like '" & Replace(cboSubGroupName.Text, "'", "''") & "' And  TestName like '" & Replace(cboTestName.Text, "'", "''") & "'")
         If rs.EOF = False Then
             txtTestID.Text = rs.Fields("TestID").Value & ""
+        Else
+            txtTestID.Text = ""
         End If
         rs.Close()
     End Function
@@ -159,14 +161,17 @@ Err_LoadNameList:
             MsgBox("Enter Formula", vbInformation)
             Exit Sub
         End If
-        ' Removes any formula stored under the test ID now in txtTestID, so a test keeps one
-        ' formula row. This runs before GetTestID refreshes that box. Val of an empty box is 0, so
-        ' the delete then targets TestID=0.
-        cnDao.Execute("delete * From Formula Where TestID=" & Val(txtTestID.Text) & "")
         ' Fill the ID boxes from the current combo text so the new row gets the IDs that match the
         ' names saved beside them.
         GetSubGroupID()
         GetTestID()
+        If Trim(txtTestID.Text) = "" Then
+            MsgBox("Select a valid Test", vbInformation)
+            Exit Sub
+        End If
+        ' Removes any formula stored under the test ID now in txtTestID, so a test keeps one
+        ' formula row. This runs after GetTestID refreshes that box.
+        cnDao.Execute("delete * From Formula Where TestID=" & Val(txtTestID.Text) & "")
         Dim rs As Recordset
         rs = cnDao.OpenRecordset("Select * From Formula Order By TestID")
         rs.AddNew()

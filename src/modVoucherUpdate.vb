@@ -1022,10 +1022,10 @@ PsError:
         ' Formula rows are found by TestID, so LyEdit holds a test id here, not a formula id.
         rsTemp = cnDao.OpenRecordset("select * From Formula Where TestID =" & Val(LyEdit) & "")
         Do While rsTemp.EOF = False
-            ' The sub group name is set before the two Load calls and the test name after them, so
-            ' moving these lines changes which values those calls run with.
-            frmTestFormula.cboSubGroupName.Text = rsTemp.Fields("SubGroupName").Value
+            ' The sub group name is set after LoadAllSubGroups, which selects the first group, and
+            ' before LoadAllTests, which lists that group's tests; the test name is set after them.
             frmTestFormula.LoadAllSubGroups()
+            frmTestFormula.cboSubGroupName.Text = rsTemp.Fields("SubGroupName").Value
             frmTestFormula.LoadAllTests()
             frmTestFormula.cboTestName.Text = rsTemp.Fields("TestName").Value & ""
             frmTestFormula.txtFormulaName.Text = rsTemp.Fields("FormulaName").Value & ""
