@@ -96,7 +96,7 @@ loadErr:
     Private Sub cmdDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         If recordentry() = False Then Exit Sub
         If MsgBox("TestGroup Name : " & txtTestGroupName.Text & vbCr & "Are you sure you want to Delete this TestGroup?", vbYesNo + vbQuestion, "") = vbYes Then
-            cnDao.Execute("delete * From TestGroup Where TestGroupID=" & Int(txtTestGroupID.Text) & "")
+            cnDao.Execute("delete * From TestGroup Where TestGroupID=" & Val(txtTestGroupID.Text) & "")
             MsgBox("TestGroup Delete", MsgBoxStyle.Information, "")
             Call CleanBox()
         Else
@@ -112,23 +112,27 @@ loadErr:
         Dim rs As DAO.Recordset
         rs = cnDao.OpenRecordset("select *  from [Test]  where TestGroupID  = " & Val(txtTestGroupID.Text) & "")
         If rs.EOF = False Then
+            rs.Close()
             If MsgBox("This Master has been use in Transaction Can't be Deleted", MsgBoxStyle.Critical, "Can't be Delete") = vbOK Then txtTestGroupName.Focus()
         Else
+            rs.Close()
             Return True
         End If
     End Function
 
     Function already() As Boolean
         Dim rs As DAO.Recordset
-        ' There is no wildcard here, so this is a whole-name match. A matching name blocks only
-        ' new entries (ID 0), so an edit can keep its own name.
+        ' There is no wildcard here, so this is a whole-name match. A matching name blocks the
+        ' save only when it belongs to a different group, so an edit can keep its own name.
         rs = cnDao.OpenRecordset("select * from TestGroup where TestGroupName like '" & Replace(Trim(txtTestGroupName.Text), "'", "''") & "'")
         If rs.EOF = False Then
-            If Val(txtTestGroupID.Text) = 0 Then
+            If Val(txtTestGroupID.Text) = 0 Or Val(rs.Fields("TestGroupID").Value) <> Val(txtTestGroupID.Text) Then
+                rs.Close()
                 If MsgBox("Master Already Exits", MsgBoxStyle.Information, "") = vbOK Then txtTestGroupName.Focus()
                 Exit Function
             End If
         End If
+        rs.Close()
         Return True
     End Function
 
