@@ -282,6 +282,7 @@ Partial Public Class frmTestReport
         On Error Resume Next
         Dim mrs As DAO.Recordset
         mrs = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
+        If mrs Is Nothing Then Exit Function
         ' Each row overwrites both bounds, so when the table has several rows the last one read
         ' sets the range. An empty table leaves the bounds unchanged.
         While mrs.EOF = False
