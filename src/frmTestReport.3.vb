@@ -11,7 +11,7 @@ Partial Public Class frmTestReport
         Dim rs As DAO.Recordset
         ' Every row of Options is read, and the last row's values win for each setting.
         rs = cnDao.OpenRecordset("Select * From [Options]")
-        Do While rs.EOF = False
+        Do While Not rs Is Nothing AndAlso rs.EOF = False
             If rs.Fields("OT2").Value = "Show Max Date" Then
                 maxdaterecord()
             ElseIf rs.Fields("OT2").Value = "Show Last Voucher Date" Then
@@ -42,10 +42,10 @@ Partial Public Class frmTestReport
         On Error Resume Next
         Dim rs As DAO.Recordset
         rs = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher]")
-        If rs.EOF = False Then
+        If rs.EOF = True Then
             dtpDate.Value = Format(Now, "dd-MM-yyyy")
         Else
-            dtpDate.Value = IIf(rs.Fields("a").Value = NULL, 0, rs.Fields("a").Value)
+            dtpDate.Value = IIf(rs.Fields("a").Value Is NULL, 0, rs.Fields("a").Value)
         End If
         rs.Close()
     End Function
@@ -53,10 +53,10 @@ Partial Public Class frmTestReport
         On Error Resume Next
         Dim rs As DAO.Recordset
         rs = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher] Where TransactionType = '" & Replace(txtTransactionType.Text, "'", "''") & "'")
-        If rs.EOF = False Then
+        If rs.EOF = True Then
             dtpDate.Value = Format(Now, "dd-MM-yyyy")
         Else
-            dtpDate.Value = IIf(rs.Fields("a").Value = NULL, 0, rs.Fields("a").Value)
+            dtpDate.Value = IIf(rs.Fields("a").Value Is NULL, 0, rs.Fields("a").Value)
         End If
         rs.Close()
     End Function
