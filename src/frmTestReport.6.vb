@@ -3,6 +3,8 @@ Partial Public Class frmTestReport
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         Dim strPass As String
+        Dim wsDao As DAO.Workspace
+        Dim blnTrans As Boolean
         On Error GoTo L0
 
         strPass = InputBox("Enter Delete Password")
@@ -10,14 +12,19 @@ Partial Public Class frmTestReport
         ' InputBox returns an empty string, which does nothing.
         If strPass = "1" Then
             If MsgBox("Date: " & Format(dtpDate.Value, "dd-MM-yyyy") & vbCr & "Type: Patient Entry" & vbCr & "Are you sure you want to Delete this Voucher?", vbQuestion + vbYesNo) = vbYes Then
-                ' An error in any of these statements jumps to L0, and the deletes already run
-                ' stay done. Val gives 0 for empty or non-numeric text, so the WHERE clause then
+                ' An error in any of these statements jumps to L0, where the deletes already run
+                ' are rolled back. Val gives 0 for empty or non-numeric text, so the WHERE clause then
                 ' matches VoucherID=0.
+                wsDao = New DAO.DBEngine().Workspaces(0)
+                wsDao.BeginTrans()
+                blnTrans = True
                 cnDao.Execute("delete * From BillMaster Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Voucher Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Transaction Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Transaction1 Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Ledger Where VoucherID=" & Val(txtVoucherID.Text) & "")
+                wsDao.CommitTrans()
+                blnTrans = False
                 MsgBox("Test Report Deleted", vbInformation)
                 CleanBox()
             End If
@@ -25,6 +32,10 @@ Partial Public Class frmTestReport
         Exit Sub
 L0:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description)
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
     End Sub
 
     Private Sub cmdLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLast.Click

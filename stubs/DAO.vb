@@ -15,6 +15,39 @@ Namespace DAO
         Public Function CreateDatabase(ByVal Name As String, ByVal Locale As String) As Database
             Return New Database(Name, True)
         End Function
+
+        Public ReadOnly Property Workspaces(ByVal Index As Integer) As Workspace
+            Get
+                Return New Workspace
+            End Get
+        End Property
+    End Class
+
+    ' The default workspace: after BeginTrans, every database written to stays in one transaction
+    ' until CommitTrans or Rollback.
+    Public Class Workspace
+        Friend Shared Active As Boolean
+        Friend Shared ReadOnly Pending As New Dictionary(Of Database, SqliteTransaction)
+
+        Public Sub BeginTrans()
+            Active = True
+        End Sub
+
+        Public Sub CommitTrans()
+            EndTrans(True)
+        End Sub
+
+        Public Sub Rollback()
+            EndTrans(False)
+        End Sub
+
+        Private Shared Sub EndTrans(ByVal Commit As Boolean)
+            For Each oTrans As SqliteTransaction In Pending.Values
+                If Commit Then oTrans.Commit() Else oTrans.Rollback()
+            Next
+            Pending.Clear()
+            Active = False
+        End Sub
     End Class
 
     Public Class Database
@@ -33,14 +66,14 @@ Namespace DAO
 
         Public Sub Execute(ByVal Query As String, Optional ByVal Options As Object = Nothing)
             Dim oSql As JetSql = JetSql.Translate(Query)
-            Dim oTrans As SqliteTransaction = Conn.BeginTransaction()
+            Dim oTrans As SqliteTransaction = If(Workspace.Active, Nothing, Conn.BeginTransaction())
             Try
                 For Each sStatement As String In oSql.Statements
                     RunCommand(sStatement, Nothing, oSql).ExecuteNonQuery()
                 Next
-                oTrans.Commit()
+                oTrans?.Commit()
             Catch ex As SqliteException
-                oTrans.Rollback()
+                oTrans?.Rollback()
                 Throw New InvalidOperationException(ex.Message & " in: " & Query, ex)
             End Try
             If oSql.IsDdl Then TableColumns.Clear()
@@ -55,6 +88,7 @@ Namespace DAO
         End Function
 
         Friend Function RunCommand(ByVal sSql As String, ByVal Values As Dictionary(Of String, Object), ByVal oSql As JetSql) As SqliteCommand
+            If Workspace.Active AndAlso Not Workspace.Pending.ContainsKey(Me) Then Workspace.Pending(Me) = Conn.BeginTransaction()
             Dim cmd As New SqliteCommand(sSql, Conn)
             If Values IsNot Nothing Then
                 For Each kv As KeyValuePair(Of String, Object) In Values
