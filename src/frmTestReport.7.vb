@@ -79,6 +79,7 @@ Partial Public Class frmTestReport
             R.Update()
         Next X
         R.Close()
+        lR.Close()
     End Function
     Function GetPrintLoadTestGroup() As Object
         Dim R As DAO.Recordset, LVI As ListViewItem
@@ -234,6 +235,7 @@ Partial Public Class frmTestReport
         Next I
 
         R.Close()
+        lR.Close()
     End Function
     Private Sub lblClose6_Click(sender As Object, e As EventArgs) Handles lblClose6.Click
         fraPrint.Visible = False
