@@ -98,7 +98,7 @@ Public Class frmTransactionRegister
 
     Function Lv1Load()
         On Error GoTo ER
-        Dim LcNo As String, rs1 As DAO.Recordset, i As Integer
+        Dim LcNo As String, rs1 As DAO.Recordset, rsr As DAO.Recordset, i As Integer
         Dim lgstr As String, lgstr1 As String
 
         If cboSearch.Text = "PatientName" Then
@@ -187,23 +187,27 @@ Public Class frmTransactionRegister
             Lis.SubItems(7).Text = rs1("Units").Value & ""
             Lis.SubItems(8).Text = rs1("DoctorName").Value & ""
 
-            Dim rsr As DAO.Recordset = cnDao.OpenRecordset("Select * From Voucher Where VoucherID =" & rs1("VoucherID").Value & "")
+            rsr = cnDao.OpenRecordset("Select * From Voucher Where VoucherID =" & rs1("VoucherID").Value & "")
             If Not rsr.EOF Then
-                Lis.SubItems(9).Text = rsr("Address").Value
-                Lis.SubItems(10).Text = rsr("City").Value
-                Lis.SubItems(11).Text = rsr("ContactNo").Value
-                Lis.SubItems(12).Text = rsr("Age").Value
-                Lis.SubItems(13).Text = rsr("Sex").Value
+                Lis.SubItems(9).Text = rsr("Address").Value & ""
+                Lis.SubItems(10).Text = rsr("City").Value & ""
+                Lis.SubItems(11).Text = rsr("ContactNo").Value & ""
+                Lis.SubItems(12).Text = rsr("Age").Value & ""
+                Lis.SubItems(13).Text = rsr("Sex").Value & ""
             End If
             rsr.Close()
+            rsr = Nothing
             rs1.MoveNext()
         Loop
         rs1.Close()
+        rs1 = Nothing
         TotAmt()
         Exit Function
 ER:
         ' Rows added before the error stay in the list, and the count and total are not refreshed.
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description)
+        If rsr IsNot Nothing Then rsr.Close()
+        If rs1 IsNot Nothing Then rs1.Close()
 
     End Function
     Function TotAmt()
