@@ -305,9 +305,8 @@ PsError:
             ' Quick Payment and Quick Receipt share this form, and the header shows the stored
             ' type in capitals.
             frmQuickPayment.lblHeader.Text = UCase(rsTemp.Fields("TransactionType").Value)
-            ' The formatted string is turned back into a Date when assigned, so the time of day is
-            ' dropped and the text is parsed under the current culture's date order.
-            frmQuickPayment.dtpDate.Value = Format(rsTemp.Fields("EntryDate").Value, "dd-MM-yyyy")
+            ' Only the date part of the stored value is assigned, so the time of day is dropped.
+            frmQuickPayment.dtpDate.Value = CDate(rsTemp.Fields("EntryDate").Value).Date
             frmQuickPayment.txtVchNo.Text = rsTemp.Fields("VchNo").Value
             ' ON5 and OT5 hold the second account's id and name, and ON8, ON9 and ON10 hold the
             ' amount, discount and payment. A null amount shows 0.
@@ -564,8 +563,8 @@ PsError:
             End If
             rsTemp1.Close()
             itmX.SubItems(5).Text = rsTemp.Fields("BillSundryType").Value & ""
-            ' Amount has no null guard, so a null here jumps to PsError partway through the list.
-            itmX.SubItems(6).Text = rsTemp.Fields("Amount").Value
+            ' Appending "" turns a null amount into an empty string.
+            itmX.SubItems(6).Text = rsTemp.Fields("Amount").Value & ""
             rsTemp.MoveNext()
         Loop
         rsTemp.Close()
