@@ -96,9 +96,11 @@ LoadAllDoctor_Error:
         Dim cnrsdate As DAO.Recordset
         cnrsdate = cnDao.OpenRecordset("Select * From [FinancialYear]")
         While Not cnrsdate.EOF
+            Me.dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             Me.dtpFromDate.MinDate = cnrsdate.Fields("StartDate").Value
             Me.dtpFromDate.MaxDate = cnrsdate.Fields("EndDate").Value
             Me.dtpFromDate.Value = cnrsdate.Fields("StartDate").Value
+            Me.dtpToDate.MaxDate = DateTimePicker.MaximumDateTime
             Me.dtpToDate.MinDate = cnrsdate.Fields("StartDate").Value
             Me.dtpToDate.MaxDate = cnrsdate.Fields("EndDate").Value
 

@@ -220,9 +220,8 @@ Partial Public Class frmPatientEntry
 
     End Sub
     Public Function datepickaa()
-        ' On Error Resume Next skips any failing line and carries on. If the financial year's
-        ' StartDate lies after the picker's current MaxDate, setting MinDate raises an error that
-        ' is skipped, and MaxDate is still applied.
+        ' On Error Resume Next skips any failing line and carries on. MaxDate is lifted first, so
+        ' a financial year starting after the picker's current MaxDate still sets MinDate.
         On Error Resume Next
         Dim cdo As DAO.Recordset
         cdo = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
@@ -230,6 +229,7 @@ Partial Public Class frmPatientEntry
         ' read wins.
         While cdo.EOF = False
 
+            dtpDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpDate.MinDate = cdo.Fields("StartDate").Value
             dtpDate.MaxDate = cdo.Fields("EndDate").Value
             cdo.MoveNext()

@@ -22,6 +22,7 @@ Public Class frmBankEntry
         On Error Resume Next
         Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
         Do While rs.EOF = False
+            dtpDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpDate.MinDate = rs.Fields("StartDate").Value
             dtpDate.MaxDate = rs.Fields("EndDate").Value
             rs.MoveNext()

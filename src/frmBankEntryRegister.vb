@@ -18,8 +18,10 @@ Public Class frmBankEntryRegister
         On Error Resume Next
         Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From [FinancialYear]")
         Do While rs.EOF = False
+            dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = rs.Fields("StartDate").Value
             dtpFromDate.MaxDate = rs.Fields("EndDate").Value
+            dtpToDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpToDate.MinDate = rs.Fields("StartDate").Value
             dtpToDate.MaxDate = rs.Fields("EndDate").Value
             dtpFromDate.Value = rs.Fields("StartDate").Value

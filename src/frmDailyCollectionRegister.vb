@@ -49,8 +49,10 @@ Public Class frmDailyCollectionRegister
         ' picker rejects is skipped by On Error Resume Next.
         rsCount = cnDao.OpenRecordset("Select * From [FinancialYear]",,)
         Do While Not rsCount.EOF
+            dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = rsCount.Fields("StartDate").Value
             dtpFromDate.MaxDate = rsCount.Fields("EndDate").Value
+            dtpToDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpToDate.MinDate = rsCount.Fields("StartDate").Value
             dtpToDate.MaxDate = rsCount.Fields("EndDate").Value
             rsCount.MoveNext()

@@ -30,6 +30,7 @@ Public Class frmQuickPayment
         Rs1 = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
         ' Every financial year row is applied, so the last row read sets the final date range.
         Do While Rs1.EOF = False
+            dtpDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpDate.MinDate = Rs1.Fields("StartDate").Value
             dtpDate.MaxDate = Rs1.Fields("EndDate").Value
             Rs1.MoveNext()

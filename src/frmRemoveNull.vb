@@ -73,11 +73,13 @@ Public Class frmRemoveNull
         On Error Resume Next
         Dim rs As DAO.Recordset
         rs = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
-        ' With several financial-year rows the last one's bounds win. A MinDate above the current
-        ' MaxDate throws and is skipped.
+        ' With several financial-year rows the last one's bounds win. MaxDate is lifted first, so
+        ' a MinDate above the current MaxDate is still applied.
         While rs.EOF = False
+            dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = rs.Fields("StartDate").Value
             dtpFromDate.MaxDate = rs.Fields("EndDate").Value
+            dtpToDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpToDate.MinDate = rs.Fields("StartDate").Value
             dtpToDate.MaxDate = rs.Fields("EndDate").Value
             rs.MoveNext()

@@ -42,8 +42,10 @@ Public Class frmSampleRegister
         On Error Resume Next
         Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From [FinancialYear]")
         Do While rs.EOF = False
+            dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = Format(rs.Fields("StartDate").Value)
             dtpFromDate.MaxDate = Format(rs.Fields("EndDate").Value)
+            dtpToDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpToDate.MinDate = Format(rs.Fields("StartDate").Value)
             dtpToDate.MaxDate = Format(rs.Fields("EndDate").Value)
             rs.MoveNext()

@@ -286,8 +286,9 @@ Partial Public Class frmTestReport
         ' Each row overwrites both bounds, so when the table has several rows the last one read
         ' sets the range. An empty table leaves the bounds unchanged.
         While mrs.EOF = False
-            ' The DateTimePicker rejects a MinDate later than its current MaxDate. Under Resume
-            ' Next that assignment is skipped and the old minimum stays.
+            ' The DateTimePicker rejects a MinDate later than its current MaxDate, so MaxDate is
+            ' lifted first.
+            dtpDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpDate.MinDate = mrs.Fields("StartDate").Value
             dtpDate.MaxDate = mrs.Fields("EndDate").Value
             mrs.MoveNext()

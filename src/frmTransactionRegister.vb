@@ -46,16 +46,18 @@ Public Class frmTransactionRegister
         SetAlternateColor(Lv1, Color.White, Color.FromArgb(234, 237, 247))
     End Sub
     ''' <summary>
-    ''' Each Financial Year row overwrites the limits, so the last row read wins. Errors are
-    ''' skipped, so a MinDate above the current MaxDate is left unapplied.
+    ''' Each Financial Year row overwrites the limits, so the last row read wins. MaxDate is
+    ''' lifted first, so a MinDate above the current MaxDate is still applied.
     ''' </summary>
     Function datepickaa()
         On Error Resume Next
         Dim RsCom As DAO.Recordset
         RsCom = cnDao.OpenRecordset("Select * From [FinancialYear]", , )
         Do While RsCom.EOF = False
+            dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = RsCom("StartDate").Value
             dtpFromDate.MaxDate = RsCom("EndDate").Value
+            dtpToDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpToDate.MinDate = RsCom("StartDate").Value
             dtpToDate.MaxDate = RsCom("EndDate").Value
             RsCom.MoveNext()
