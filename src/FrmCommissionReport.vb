@@ -95,6 +95,7 @@ LoadAllDoctor_Error:
         On Error Resume Next
         Dim cnrsdate As DAO.Recordset
         cnrsdate = cnDao.OpenRecordset("Select * From [FinancialYear]")
+        If cnrsdate Is Nothing Then Exit Function
         While Not cnrsdate.EOF
             Me.dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             Me.dtpFromDate.MinDate = cnrsdate.Fields("StartDate").Value

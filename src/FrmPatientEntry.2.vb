@@ -225,6 +225,7 @@ Partial Public Class frmPatientEntry
         On Error Resume Next
         Dim cdo As DAO.Recordset
         cdo = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
+        If cdo Is Nothing Then Exit Function
         ' If FinancialYear holds several rows, each pass overwrites the limits, so the last row
         ' read wins.
         While cdo.EOF = False

@@ -41,6 +41,7 @@ Public Class frmBalanceList
         On Error Resume Next
         Dim rsYear As DAO.Recordset
         rsYear = cnDao.OpenRecordset("Select * From [FinancialYear]")
+        If rsYear Is Nothing Then Exit Function
         ' Each row overwrites the ranges, so the last FinancialYear row read sets the allowed
         ' dates.
         Do While Not rsYear.EOF = True

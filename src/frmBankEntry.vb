@@ -21,6 +21,7 @@ Public Class frmBankEntry
     Function datepickaa()
         On Error Resume Next
         Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
+        If rs Is Nothing Then Exit Function
         Do While rs.EOF = False
             dtpDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpDate.MinDate = rs.Fields("StartDate").Value

@@ -46,6 +46,7 @@ Public Class frmCBCRegister
 
         Dim ds4 As DAO.Recordset
         ds4 = cnDao.OpenRecordset("Select * From [FinancialYear]")
+        If ds4 Is Nothing Then Exit Function
 
         ' Each row overwrites the limits, so the last row returned sets the range.
         Do While ds4.EOF = False

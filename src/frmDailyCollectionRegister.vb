@@ -48,6 +48,7 @@ Public Class frmDailyCollectionRegister
         ' When there are several rows, the last one read sets the picker range. Any value the
         ' picker rejects is skipped by On Error Resume Next.
         rsCount = cnDao.OpenRecordset("Select * From [FinancialYear]",,)
+        If rsCount Is Nothing Then Exit Function
         Do While Not rsCount.EOF
             dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = rsCount.Fields("StartDate").Value

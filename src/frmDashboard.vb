@@ -203,6 +203,7 @@ Public Class frmDashboard
         ' When there are several rows, each one overwrites the range, so the last row read sets
         ' MinDate and MaxDate.
         Rs2 = cnDao.OpenRecordset("Select * From [FinancialYear]")
+        If Rs2 Is Nothing Then Exit Function
         Do While Not Rs2.EOF
             dtpDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpDate.MinDate = Rs2.Fields("StartDate").Value

@@ -55,6 +55,7 @@ Public Class frmHospitalReport
         On Error Resume Next
         Dim RsA As DAO.Recordset
         RsA = cnDao.OpenRecordset("Select * From [FinancialYear]")
+        If RsA Is Nothing Then Exit Function
         Do While Not RsA.EOF
             dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = RsA!StartDate

@@ -22,6 +22,7 @@ Public Class frmJournal
     Function datepickaa()
         On Error Resume Next
         Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
+        If rs Is Nothing Then Exit Function
         Do While rs.EOF = False
             dtpDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpDate.MinDate = rs.Fields("StartDate").Value

@@ -28,6 +28,7 @@ Public Class frmQuickPayment
         On Error Resume Next
         Dim Rs1 As DAO.Recordset
         Rs1 = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
+        If Rs1 Is Nothing Then Exit Function
         ' Every financial year row is applied, so the last row read sets the final date range.
         Do While Rs1.EOF = False
             dtpDate.MaxDate = DateTimePicker.MaximumDateTime

@@ -17,6 +17,7 @@ Public Class frmQuickPaymentRegister
     Function datepickaa()
         On Error Resume Next
         Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From [FinancialYear]")
+        If rs Is Nothing Then Exit Function
         Do While rs.EOF = False
             dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = rs.Fields("StartDate").Value

@@ -73,6 +73,7 @@ Public Class frmRemoveNull
         On Error Resume Next
         Dim rs As DAO.Recordset
         rs = cnDao.OpenRecordset("Select StartDate,EndDate From [FinancialYear]")
+        If rs Is Nothing Then Exit Function
         ' With several financial-year rows the last one's bounds win. MaxDate is lifted first, so
         ' a MinDate above the current MaxDate is still applied.
         While rs.EOF = False

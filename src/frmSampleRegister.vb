@@ -41,6 +41,7 @@ Public Class frmSampleRegister
         ' range. A limit that conflicts with the current one raises an error, which is skipped.
         On Error Resume Next
         Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From [FinancialYear]")
+        If rs Is Nothing Then Exit Function
         Do While rs.EOF = False
             dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = Format(rs.Fields("StartDate").Value)

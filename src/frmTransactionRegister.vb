@@ -53,6 +53,7 @@ Public Class frmTransactionRegister
         On Error Resume Next
         Dim RsCom As DAO.Recordset
         RsCom = cnDao.OpenRecordset("Select * From [FinancialYear]", , )
+        If RsCom Is Nothing Then Exit Function
         Do While RsCom.EOF = False
             dtpFromDate.MaxDate = DateTimePicker.MaximumDateTime
             dtpFromDate.MinDate = RsCom("StartDate").Value
