@@ -143,7 +143,7 @@ LoadAllDoctor_Error:
         LoadedDoctorID = Me.txtDoctorID.Text
         LoadedDoctorName = Me.cboDoctorName.Text
         ' Between includes both end dates. Both bill types count toward the doctor's share.
-        cnrs = cnDao.OpenRecordset("Select * From Voucher Where TransactionType In ('Test Report','Patient Entry') and DoctorID = " & Val(Me.txtDoctorID.Text) & " And EntryDate Between #" & Format(Me.dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(Me.dtpToDate.Value, "dd-MMM-yy") & "# Order By EntryDate,VchNo")
+        cnrs = cnDao.OpenRecordset("Select * From Voucher Where TransactionType In ('Test Report','Patient Entry') and DoctorID = " & Val(Me.txtDoctorID.Text) & " And EntryDate Between #" & Format(Me.dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(Me.dtpToDate.Value, "yyyy-MM-dd") & "# Order By EntryDate,VchNo")
         Me.Lv1.Items.Clear()
         If Not cnrs.EOF Then cnrs.MoveLast() : cnrs.MoveFirst()
         ProgressBar1.Maximum = cnrs.RecordCount

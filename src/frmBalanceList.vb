@@ -136,9 +136,9 @@ Public Class frmBalanceList
 
         Dim rsVr As DAO.Recordset
         ' Both search conditions are always ANDed in, and zero-cost vouchers are left out. The
-        ' dates go into Jet # literals as dd-MMM-yy, which spells out the month so the day and
-        ' month cannot be swapped.
-        rsVr = cnDao.OpenRecordset("Select * From Voucher Where TransactionType In ('Test Report','Patient Entry')  And EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "# And " & srch & " And " & srch1 & " And TotalAmount <>0 Order By EntryDate,VchNo")
+        ' dates go into Jet # literals as yyyy-MM-dd, which has no month name or locale order, so
+        ' the day and month cannot be swapped.
+        rsVr = cnDao.OpenRecordset("Select * From Voucher Where TransactionType In ('Test Report','Patient Entry')  And EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "# And " & srch & " And " & srch1 & " And TotalAmount <>0 Order By EntryDate,VchNo")
         Lv1.Items.Clear()
         Do While Not rsVr.EOF = True
             Dim Itmx As String

@@ -144,12 +144,12 @@ Public Class frmDailyCollectionRegister
         ElseIf cboSearch1.Text = "Result" Then
             Select1 = "VoucherID In (Select VoucherID From Transaction Where Result Like '" & SearchText1 & "*')"
         End If
-        ' Both filters are joined with And, so a row must match both. Dates are written with a
-        ' month name, e.g. #05-Mar-24#, so Jet cannot mistake day for month. Between includes both
+        ' Both filters are joined with And, so a row must match both. Dates are written as
+        ' yyyy-MM-dd, e.g. #2024-03-05#, so Jet cannot mistake day for month. Between includes both
         ' end dates.
         Rs = cnDao.OpenRecordset("Select * From Voucher Where TransactionType In ('Test Report','Patient Entry') " & _
-                                " And EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & _
-                                Format(dtpToDate.Value, "dd-MMM-yy") & "# And " & SelectStr & " And " & Select1 & _
+                                " And EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & _
+                                Format(dtpToDate.Value, "yyyy-MM-dd") & "# And " & SelectStr & " And " & Select1 & _
                                 " Order By EntryDate,VchNo",,)
         Lv1.Items.Clear()
         Do While Not Rs.EOF

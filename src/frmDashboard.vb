@@ -232,7 +232,7 @@ Public Class frmDashboard
         Dim Rs1 As DAO.Recordset ' Vouch
         ' Only rows whose EntryDate equals the picked day are listed. Patient Entry rows are the
         ' pending reports.
-        Rs1 = cnDao.OpenRecordset("Select * From Voucher Where EntryDate = #" & Format(dtpDate.Value, "dd-MMM-yy") & "#" & " And TransactionType = 'Patient Entry' " & " Order By VchNo")
+        Rs1 = cnDao.OpenRecordset("Select * From Voucher Where EntryDate = #" & Format(dtpDate.Value, "yyyy-MM-dd") & "#" & " And TransactionType = 'Patient Entry' " & " Order By VchNo")
         Dim i As String
         ' The grid is cleared first so that pressing OK again does not append duplicate rows.
         Grid1.Rows.Clear()
@@ -258,7 +258,7 @@ Public Class frmDashboard
 
         Dim Rs2 As DAO.Recordset
         ' Test Report rows are the completed reports shown in the lower grid.
-        Rs2 = cnDao.OpenRecordset("Select * From Voucher Where EntryDate = #" & Format(dtpDate.Value, "dd-MMM-yy") & "#" & " And TransactionType = 'Test Report' " & " Order By VchNo")
+        Rs2 = cnDao.OpenRecordset("Select * From Voucher Where EntryDate = #" & Format(dtpDate.Value, "yyyy-MM-dd") & "#" & " And TransactionType = 'Test Report' " & " Order By VchNo")
         Grid2.Rows.Clear()
         Do While Not Rs2.EOF
             ' As in Grid1, the single value goes into the hidden column 0.
@@ -275,25 +275,25 @@ Public Class frmDashboard
 
         Dim Rs77 As DAO.Recordset
         ' This counts both types, so it equals pending plus completed, for example 7 + 5 = 12.
-        Rs77 = cnDao.OpenRecordset("Select Count(VoucherID)as a From Voucher Where EntryDate = #" & Format(dtpDate.Value, "dd-MMM-yy") & "#" & " And TransactionType In ('Patient Entry','Test Report')")
+        Rs77 = cnDao.OpenRecordset("Select Count(VoucherID)as a From Voucher Where EntryDate = #" & Format(dtpDate.Value, "yyyy-MM-dd") & "#" & " And TransactionType In ('Patient Entry','Test Report')")
         If Not Rs77.EOF Then lblTotalReports.Text = IIf(Rs77.Fields("a").Value Is NULL, 0, Rs77.Fields("a").Value)
         Rs77.Close()
 
         Dim Rs88 As DAO.Recordset
         ' This counts pending entries only and matches the row count of Grid1.
-        Rs88 = cnDao.OpenRecordset("Select Count(VoucherID)as a From Voucher Where EntryDate = #" & Format(dtpDate.Value, "dd-MMM-yy") & "#" & " And TransactionType In ('Patient Entry')")
+        Rs88 = cnDao.OpenRecordset("Select Count(VoucherID)as a From Voucher Where EntryDate = #" & Format(dtpDate.Value, "yyyy-MM-dd") & "#" & " And TransactionType In ('Patient Entry')")
         If Not Rs88.EOF Then lblTotalPending.Text = IIf(Rs88.Fields("a").Value Is NULL, 0, Rs88.Fields("a").Value)
         Rs88.Close()
 
         Dim Rs99 As DAO.Recordset
         ' This counts completed reports only and matches the row count of Grid2.
-        Rs99 = cnDao.OpenRecordset("Select Count(VoucherID)as a From Voucher Where EntryDate = #" & Format(dtpDate.Value, "dd-MMM-yy") & "#" & " And TransactionType In ('Test Report')")
+        Rs99 = cnDao.OpenRecordset("Select Count(VoucherID)as a From Voucher Where EntryDate = #" & Format(dtpDate.Value, "yyyy-MM-dd") & "#" & " And TransactionType In ('Test Report')")
         If Not Rs99.EOF Then lblTotalComplete.Text = IIf(Rs99.Fields("a").Value Is NULL, 0, Rs99.Fields("a").Value)
         Rs99.Close()
 
         Dim Rs100 As DAO.Recordset
         ' Sum returns NULL when the day has no rows, so the label then shows 0.
-        Rs100 = cnDao.OpenRecordset("Select Sum(NetAmount)as a From Voucher Where EntryDate = #" & Format(dtpDate.Value, "dd-MMM-yy") & "#" & " And TransactionType In ('Patient Entry','Test Report')")
+        Rs100 = cnDao.OpenRecordset("Select Sum(NetAmount)as a From Voucher Where EntryDate = #" & Format(dtpDate.Value, "yyyy-MM-dd") & "#" & " And TransactionType In ('Patient Entry','Test Report')")
         If Not Rs100.EOF Then lblTotalCollection.Text = IIf(Rs100.Fields("a").Value Is NULL, 0, Rs100.Fields("a").Value)
         Rs100.Close()
     End Function

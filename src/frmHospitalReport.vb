@@ -162,7 +162,7 @@ Public Class frmHospitalReport
 
         ' Month names in the date literals avoid day/month ambiguity in Jet. Between includes both
         ' end dates, and the two filters are combined with And.
-        Rs = cnDao.OpenRecordset("Select * From Transaction1 Where TransactionType In ('Test Report','Patient Entry')  And EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "# And " & strSearch & " And " & strSearch1 & " Order By EntryDate,VchNo")
+        Rs = cnDao.OpenRecordset("Select * From Transaction1 Where TransactionType In ('Test Report','Patient Entry')  And EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "# And " & strSearch & " And " & strSearch1 & " Order By EntryDate,VchNo")
         Lv1.Items.Clear()
         Do While Not Rs.EOF
             Dim Srl As String = Lv1.Items.Count + 1

@@ -336,8 +336,8 @@ ErrHand:
         If GetVchNumbering = "Automatic" Then
             rsVchNo = cnDao.OpenRecordset("select Top 1 VchNo from BillMaster Where TransactionType In ('Patient Entry','Test Report') Order by VchNo Desc")
         ElseIf GetVchNumbering = "Daily" Then
-            ' The date is written as a Jet date literal between # signs in dd-MMM-yy form.
-            rsVchNo = cnDao.OpenRecordset("select Top 1 VchNo from BillMaster Where TransactionType In ('Patient Entry','Test Report') And EntryDate =#" & Format(dtpDate.Value, "dd-MMM-yy") & "# Order by VchNo Desc")
+            ' The date is written as a Jet date literal between # signs in yyyy-MM-dd form.
+            rsVchNo = cnDao.OpenRecordset("select Top 1 VchNo from BillMaster Where TransactionType In ('Patient Entry','Test Report') And EntryDate =#" & Format(dtpDate.Value, "yyyy-MM-dd") & "# Order by VchNo Desc")
         Else
             rsVchNo = cnDao.OpenRecordset("select Top 1 VchNo from BillMaster Where TransactionType In ('Patient Entry','Test Report') Order by VchNo Desc")
         End If

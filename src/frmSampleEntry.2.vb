@@ -173,7 +173,7 @@ Partial Public Class frmSampleEntry
         ' summed, so this voucher and any later ones stay out of the balance shown. A new
         ' voucher takes the next VoucherID, as browsing does, so every earlier one counts.
         If Val(txtVoucherID.Text) = 0 Then txtVoucherID.Text = GetGenerateVoucherID()
-        rsL = cnDao.OpenRecordset("Select  Sum(Amount1) as a From Ledger Where EntryDate <=#" & Format(dtpDate.Value, "dd-MMM-yy") & "# And  AccountID=" & Val(txtAccountID.Text) & " And VoucherID <" & Val(txtVoucherID.Text) & "")
+        rsL = cnDao.OpenRecordset("Select  Sum(Amount1) as a From Ledger Where EntryDate <=#" & Format(dtpDate.Value, "yyyy-MM-dd") & "# And  AccountID=" & Val(txtAccountID.Text) & " And VoucherID <" & Val(txtVoucherID.Text) & "")
         ' Sum returns null when no ledger rows match, so this adds 0 and the opening balance
         ' stands alone.
         If rsL.EOF = False Then AccountBal = Val(AccountBal) + IIf(rsL.Fields("a").Value Is NULL, 0, rsL.Fields("a").Value)

@@ -120,7 +120,7 @@ Public Class frmSampleRegister
 
         ' Both filters are always ANDed in. An empty search box gives "Like '*'", which still
         ' drops rows whose field is Null. Between is inclusive of both picker dates.
-        Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From [Transaction] Where TransactionType ='Sample Entry' And EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "# And " & Strsearch & " And " & Strsearch1 & " Order By EntryDate,VchNo,TransactionID")
+        Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From [Transaction] Where TransactionType ='Sample Entry' And EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "# And " & Strsearch & " And " & Strsearch1 & " Order By EntryDate,VchNo,TransactionID")
         Lv1.Items.Clear()
         Do While rs.EOF = False
             Dim Lno As String = Lv1.Items.Count + 1

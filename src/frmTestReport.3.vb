@@ -556,7 +556,7 @@ ErrHandler:
         ElseIf GetVchNumbering = "Daily" Then
             ' In Daily mode only vouchers dated on dtpDate count, so numbering restarts at 1 each
             ' day.
-            rsVoucher = cnDao.OpenRecordset("select Top 1 VchNo from BillMaster Where TransactionType In ('Patient Entry','Test Report') And EntryDate =#" & Format(dtpDate.Value, "dd-MMM-yy") & "# Order by VchNo Desc")
+            rsVoucher = cnDao.OpenRecordset("select Top 1 VchNo from BillMaster Where TransactionType In ('Patient Entry','Test Report') And EntryDate =#" & Format(dtpDate.Value, "yyyy-MM-dd") & "# Order by VchNo Desc")
         Else
             rsVoucher = cnDao.OpenRecordset("select Top 1 VchNo from BillMaster Where TransactionType In ('Patient Entry','Test Report') Order by VchNo Desc")
         End If

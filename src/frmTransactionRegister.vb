@@ -158,7 +158,7 @@ Public Class frmTransactionRegister
         ' Both filters are always joined in. A combo entry with no branch above leaves its filter
         ' empty, the query text fails, and the handler below reports it. An empty search box gives
         ' Like '*', which still drops rows where that column is Null.
-        rs1 = cnDao.OpenRecordset("Select * From Transaction Where   " & lgstr & "  And  " & lgstr1 & "  And TransactionType In ('Patient Entry','Test Report') And EntryDate Between #" & Format(dtpFromDate.Value, "dd-MMM-yy") & "#And#" & Format(dtpToDate.Value, "dd-MMM-yy") & "# Order By EntryDate,VchNo,SubGroupName", , )
+        rs1 = cnDao.OpenRecordset("Select * From Transaction Where   " & lgstr & "  And  " & lgstr1 & "  And TransactionType In ('Patient Entry','Test Report') And EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "# Order By EntryDate,VchNo,SubGroupName", , )
         Lv1.Items.Clear()
 
         Do While Not rs1.EOF
