@@ -116,7 +116,7 @@ LoadAllDoctor_Error:
         Dim NULL As DBNull = DBNull.Value
         cnrs = cnDao.OpenRecordset("Select Max(EntryDate) From [Voucher]")
         If cnrs.EOF Then
-            Me.dtpToDate.Value = Format(Now, "dd-MM-yyyy")
+            Me.dtpToDate.Value = Today
         Else
             ' The To date defaults to the latest voucher entry date rather than today.
             Me.dtpToDate.Value = IIf(cnrs.Fields(0).Value Is NULL, 0, cnrs.Fields(0).Value)

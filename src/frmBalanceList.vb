@@ -61,8 +61,8 @@ Public Class frmBalanceList
         Dim rsMaxDate As DAO.Recordset
         rsMaxDate = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher]")
         If rsMaxDate.EOF Then
-            dtpFromDate.Value = Format(Now, "dd-MM-yyyy")
-            dtpToDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpFromDate.Value = Today
+            dtpToDate.Value = Today
         Else
             ' Both pickers start on the latest entry date, so the first list covers a single day.
             dtpFromDate.Value = IIf(rsMaxDate.Fields("a").Value Is NULL, 0, rsMaxDate.Fields("a").Value)

@@ -68,8 +68,8 @@ Public Class frmCBCRegister
 
         ds1 = cnDao.OpenRecordset("Select Max(EntryDate)as a From [CBCVoucher]")
         If ds1.EOF = True Then
-            dtpFromDate.Value = Format(Now, "dd-MM-yyyy")
-            dtpToDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpFromDate.Value = Today
+            dtpToDate.Value = Today
         Else
             ' Both pickers start on the latest entry date, so the first OK lists that day's
             ' entries.

@@ -67,8 +67,8 @@ Public Class frmDailyCollectionRegister
         ' when there are no vouchers.
         Rs = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher]",,)
         If Rs.EOF = True Then
-            dtpFromDate.Value = Format(Now, "dd-MM-yyyy")
-            dtpToDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpFromDate.Value = Today
+            dtpToDate.Value = Today
         Else
             ' Both pickers start on the latest entry date, so the first list shows that day only.
             dtpFromDate.Value = IIf(Rs.Fields("a").Value Is NULL, 0, Rs.Fields("a").Value)

@@ -221,7 +221,7 @@ Public Class frmDashboard
         ' picker on its previous date.
         rs = cnDao.OpenRecordset("Select Max(EntryDate) From [Voucher]")
         If rs.EOF Then
-            dtpDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpDate.Value = Today
         Else
             dtpDate.Value = IIf(rs.Fields(0).Value Is Dt, 0, rs.Fields(0).Value)
         End If

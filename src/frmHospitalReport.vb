@@ -76,8 +76,8 @@ Public Class frmHospitalReport
         Dim RsDT1 As DAO.Recordset
         RsDT1 = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher]")
         If RsDT1.EOF Then
-            dtpFromDate.Value = Format(Now, "dd-MM-yyyy")
-            dtpToDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpFromDate.Value = Today
+            dtpToDate.Value = Today
         Else
             dtpFromDate.Value = IIf(RsDT1!a Is NULL, 0, RsDT1!a)
             dtpToDate.Value = IIf(RsDT1!a Is NULL, 0, RsDT1!a)

@@ -72,7 +72,7 @@ ErrHandler:
         Dim Rs6 As DAO.Recordset
         Rs6 = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher]")
         If Rs6.EOF = True Then
-            dtpDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpDate.Value = Today
         Else
             dtpDate.Value = IIf(Rs6.Fields("a").Value Is NULL, Now, Rs6.Fields("a").Value)
         End If
@@ -87,7 +87,7 @@ ErrHandler:
         QdMax.Parameters("pType").Value = txtTransactionType.Text
         Rs6 = QdMax.OpenRecordset()
         If Rs6.EOF = True Then
-            dtpDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpDate.Value = Today
         Else
             dtpDate.Value = IIf(Rs6.Fields("a").Value Is NULL, Now, Rs6.Fields("a").Value)
         End If

@@ -238,7 +238,7 @@ ErrHand:
         ' An aggregate query always returns one row, so an empty table reaches the Else branch
         ' with a Null maximum.
         If Rs6.EOF = True Then
-            dtpDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpDate.Value = Today
         Else
             dtpDate.Value = IIf(Rs6.Fields("a").Value Is NULL, 0, Rs6.Fields("a").Value)
         End If
@@ -250,7 +250,7 @@ ErrHand:
 
         Rs6 = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher] Where TransactionType = '" & Replace(txtTransactionType.Text, "'", "''") & "'")
         If Rs6.EOF = True Then
-            dtpDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpDate.Value = Today
         Else
             dtpDate.Value = IIf(Rs6.Fields("a").Value Is NULL, 0, Rs6.Fields("a").Value)
         End If

@@ -61,8 +61,8 @@ Public Class frmSampleRegister
         On Error Resume Next
         Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher]")
         If rs.EOF = True Then
-            dtpFromDate.Value = Format(Now, "dd-MM-yyyy")
-            dtpToDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpFromDate.Value = Today
+            dtpToDate.Value = Today
         Else
             dtpFromDate.Value = IIf(rs.Fields("a").Value Is NULL, 0, rs.Fields("a").Value)
             dtpToDate.Value = IIf(rs.Fields("a").Value Is NULL, 0, rs.Fields("a").Value)

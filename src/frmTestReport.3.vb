@@ -17,7 +17,7 @@ Partial Public Class frmTestReport
             ElseIf rs.Fields("OT2").Value = "Show Last Voucher Date" Then
                 maxtypedaterecord()
             ElseIf rs.Fields("OT2").Value = "Show Current Date" Then
-                dtpDate.Value = Format(Now, "dd-MM-yyyy")
+                dtpDate.Value = Today
             End If
             ' Appending "" turns a Null field into an empty string, so the Get… settings are never
             ' Null.
@@ -43,7 +43,7 @@ Partial Public Class frmTestReport
         Dim rs As DAO.Recordset
         rs = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher]")
         If rs.EOF = True Then
-            dtpDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpDate.Value = Today
         Else
             dtpDate.Value = IIf(rs.Fields("a").Value Is NULL, 0, rs.Fields("a").Value)
         End If
@@ -54,7 +54,7 @@ Partial Public Class frmTestReport
         Dim rs As DAO.Recordset
         rs = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher] Where TransactionType = '" & Replace(txtTransactionType.Text, "'", "''") & "'")
         If rs.EOF = True Then
-            dtpDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpDate.Value = Today
         Else
             dtpDate.Value = IIf(rs.Fields("a").Value Is NULL, 0, rs.Fields("a").Value)
         End If
@@ -162,8 +162,8 @@ ErrHandler:
         ' reset to the voucher date and the times to now. This repeats every time focus leaves the
         ' patient name, replacing anything typed there before.
         If cmdSave.Text = "&Save" Then
-            dtpSampleDate.Value = Format(dtpDate.Value, "dd-MM-yyyy")
-            dtpReportingDate.Value = Format(dtpDate.Value, "dd-MM-yyyy")
+            dtpSampleDate.Value = dtpDate.Value.Date
+            dtpReportingDate.Value = dtpDate.Value.Date
             dtpSampleTime.Value = Now
             dtpReportingTime.Value = Now
         End If

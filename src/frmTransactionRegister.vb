@@ -76,8 +76,8 @@ Public Class frmTransactionRegister
 
         rs = cnDao.OpenRecordset("Select Max(EntryDate)as a From [Voucher]", , )
         If rs.EOF Then
-            dtpFromDate.Value = Format(Now, "dd-MM-yyyy")
-            dtpToDate.Value = Format(Now, "dd-MM-yyyy")
+            dtpFromDate.Value = Today
+            dtpToDate.Value = Today
         Else
             dtpFromDate.Value = IIf(rs("a").Value Is NULL, 0, rs("a").Value)
             dtpToDate.Value = IIf(rs("a").Value Is NULL, 0, rs("a").Value)

@@ -341,7 +341,7 @@ PsError:
         Do While rsTemp.EOF = False
             frmBankEntry.txtVoucherID.Text = rsTemp.Fields("VoucherID").Value
             frmBankEntry.txtTranType.Text = rsTemp.Fields("TransactionType").Value
-            frmBankEntry.dtpDate.Value = Format(rsTemp.Fields("EntryDate").Value, "dd-MM-yyyy")
+            frmBankEntry.dtpDate.Value = CDate(rsTemp.Fields("EntryDate").Value).Date
             ' Maps the short stored codes to the texts shown in cboEntryType. The codes match the
             ' bank list in EditModifyVoucher. An unknown code leaves the combo unchanged.
             If rsTemp.Fields("TransactionType").Value = "Chq Issd" Then
@@ -438,7 +438,7 @@ PsError:
             frmJournal.txtTranType.Text = rsTemp.Fields("TransactionType").Value
             frmJournal.txtVchNo.Text = rsTemp.Fields("VchNo").Value
             frmJournal.txtLongNarration.Text = rsTemp.Fields("LongNarration").Value & ""
-            frmJournal.dtpDate.Value = Format(rsTemp.Fields("EntryDate").Value, "dd-MM-yyyy")
+            frmJournal.dtpDate.Value = CDate(rsTemp.Fields("EntryDate").Value).Date
             frmJournal.txtOT1.Text = rsTemp.Fields("OT1").Value & ""
             rsTemp.MoveNext()
         Loop
@@ -533,7 +533,7 @@ PsError:
             frmSampleEntry.txtVoucherID.Text = rsTemp.Fields("VoucherID").Value
             frmSampleEntry.txtTransactionType.Text = rsTemp.Fields("TransactionType").Value
             frmSampleEntry.txtVchNo.Text = rsTemp.Fields("VchNo").Value
-            frmSampleEntry.dtpDate.Value = Format(rsTemp.Fields("EntryDate").Value, "dd-MM-yyyy")
+            frmSampleEntry.dtpDate.Value = CDate(rsTemp.Fields("EntryDate").Value).Date
             frmSampleEntry.txtAccountID.Text = rsTemp.Fields("AccountID").Value & ""
             frmSampleEntry.txtAccountName.Text = rsTemp.Fields("AccountName").Value & ""
             rsTemp.MoveNext()
@@ -710,7 +710,7 @@ PsError:
         Do While rsTemp.EOF = False
             frmPatientEntry.txtVoucherID.Text = rsTemp.Fields("VoucherID").Value
             frmPatientEntry.txtVchNo.Text = IIf(rsTemp.Fields("VchNo").Value Is MyData, 0, rsTemp.Fields("VchNo").Value)
-            frmPatientEntry.dtpDate.Value = Format(rsTemp.Fields("EntryDate").Value, "dd-MM-yyyy")
+            frmPatientEntry.dtpDate.Value = CDate(rsTemp.Fields("EntryDate").Value).Date
 
             frmPatientEntry.txtNarration.Text = rsTemp.Fields("LongNarration").Value & ""
 
@@ -741,11 +741,11 @@ PsError:
             frmPatientEntry.cboDepartment.Text = rsTemp.Fields("OT4").Value & ""
             frmPatientEntry.cboTitle.Text = rsTemp.Fields("OT5").Value & ""
             frmPatientEntry.txtWeight.Text = rsTemp.Fields("OT7").Value & ""
-            frmPatientEntry.dtpReportingDate.Value = Format(rsTemp.Fields("ReportingDate").Value, "dd-MM-yyyy")
+            frmPatientEntry.dtpReportingDate.Value = CDate(rsTemp.Fields("ReportingDate").Value).Date
             ' The time values go straight into the pickers with no null guard, so a null here
             ' jumps to PsError and leaves the grids below empty.
             frmPatientEntry.dtpReportingTime.Value = rsTemp.Fields("ReportingTime").Value
-            frmPatientEntry.dtpSampleDate.Value = Format(rsTemp.Fields("OD1").Value, "dd-MM-yyyy")
+            frmPatientEntry.dtpSampleDate.Value = CDate(rsTemp.Fields("OD1").Value).Date
             frmPatientEntry.dtpSampleTime.Value = rsTemp.Fields("OD2").Value
             frmPatientEntry.txtCashAmt.Text = IIf(rsTemp.Fields("CashAmt").Value Is MyData, 0, rsTemp.Fields("CashAmt").Value)
             frmPatientEntry.txtCardAmt.Text = IIf(rsTemp.Fields("CardAmt").Value Is MyData, 0, rsTemp.Fields("CardAmt").Value)
@@ -816,7 +816,7 @@ PsError:
         Do While rsTemp.EOF = False
             frmTestReport.txtVoucherID.Text = rsTemp.Fields("VoucherID").Value
             frmTestReport.txtVchNo.Text = IIf(rsTemp.Fields("VchNo").Value Is MyData, 0, rsTemp.Fields("VchNo").Value)
-            frmTestReport.dtpDate.Value = Format(rsTemp.Fields("EntryDate").Value, "dd-MM-yyyy")
+            frmTestReport.dtpDate.Value = CDate(rsTemp.Fields("EntryDate").Value).Date
 
             frmTestReport.txtNarration.Text = rsTemp.Fields("LongNarration").Value & ""
 
@@ -852,9 +852,9 @@ PsError:
             frmTestReport.cboDepartment.Text = rsTemp.Fields("OT4").Value & ""
             frmTestReport.cboTitle.Text = rsTemp.Fields("OT5").Value & ""
             frmTestReport.txtWeight.Text = rsTemp.Fields("OT7").Value & ""
-            frmTestReport.dtpReportingDate.Value = Format(rsTemp.Fields("ReportingDate").Value, "dd-MM-yyyy")
+            frmTestReport.dtpReportingDate.Value = CDate(rsTemp.Fields("ReportingDate").Value).Date
             frmTestReport.dtpReportingTime.Value = rsTemp.Fields("ReportingTime").Value
-            frmTestReport.dtpSampleDate.Value = Format(rsTemp.Fields("OD1").Value, "dd-MM-yyyy")
+            frmTestReport.dtpSampleDate.Value = CDate(rsTemp.Fields("OD1").Value).Date
             frmTestReport.dtpSampleTime.Value = rsTemp.Fields("OD2").Value
 
             ' CashAmt and CardAmt fill the boxes ending in 1, while CashAmt1 and CardAmt1 fill the
