@@ -73,8 +73,8 @@ Public Class frmCBCRegister
         Else
             ' Both pickers start on the latest entry date, so the first OK lists that day's
             ' entries.
-            dtpFromDate.Value = (IIf(ds1.Fields("a").Value = NULL, 0, ds1.Fields("a").Value))
-            dtpToDate.Value = (IIf(ds1.Fields("a").Value = NULL, 0, ds1.Fields("a").Value))
+            dtpFromDate.Value = (IIf(ds1.Fields("a").Value Is NULL, 0, ds1.Fields("a").Value))
+            dtpToDate.Value = (IIf(ds1.Fields("a").Value Is NULL, 0, ds1.Fields("a").Value))
         End If
         ds1.Close()
     End Function
