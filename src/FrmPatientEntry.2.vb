@@ -243,7 +243,7 @@ Partial Public Class frmPatientEntry
         cdo = cnDao.OpenRecordset("Select * From [Options]")
         ' Each Options row overwrites the same settings, so the last row read decides them. With
         ' no rows, none of these settings or labels change.
-        While cdo.EOF = False
+        While Not cdo Is Nothing AndAlso cdo.EOF = False
 
             If cdo.Fields("OT2").Value = "Show Max Date" Then
                 maxdaterecord()

@@ -99,7 +99,7 @@ ErrHandler:
         On Error Resume Next
         Dim cdo As DAO.Recordset
         cdo = cnDao.OpenRecordset("Select * From [Options]")
-        While cdo.EOF = False
+        While Not cdo Is Nothing AndAlso cdo.EOF = False
             GetMobile = cdo.Fields("ClosingStockValuation").Value & ""
             GetAskSlipPrint = cdo.Fields("AskForSlipPrinting").Value & ""
             GetAskTestReportEntry = cdo.Fields("OT4").Value & ""

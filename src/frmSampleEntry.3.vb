@@ -210,7 +210,7 @@ ErrHand:
 
         ' Every Options row is applied in turn, so the last row decides both the date and
         ' GetInputBarcodeNo. An OT2 value that matches none of these leaves the date unchanged.
-        Do While Rs.EOF = False
+        Do While Not Rs Is Nothing AndAlso Rs.EOF = False
             If Rs.Fields("OT2").Value = "Show Max Date" Then
                 maxdaterecord()
             Else
