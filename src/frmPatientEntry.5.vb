@@ -132,6 +132,8 @@ L0:
     Private Sub cmdDelete_Click(sender As Object, e As EventArgs) Handles cmdDelete.Click
         On Error GoTo L0
         Dim InputPassword As String
+        Dim wsDao As DAO.Workspace
+        Dim blnTrans As Boolean
         InputPassword = InputBox("Enter Delete Password")
         If InputPassword = "1" Then
 1:
@@ -139,8 +141,11 @@ L0:
             ' voucher untouched.
             If MsgBox("Date: " & Format(dtpDate.Value, "dd-MM-yyyy") & vbCr & "Type: Patient Entry" & vbCr & "Are you sure you want to Delete this Voucher?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = vbYes Then
 2:
-                ' The five deletes run one after another with no transaction. If one fails, On
-                ' Error jumps to L0 and the tables already emptied stay deleted.
+                ' The five deletes run in one transaction. If one fails, On Error jumps to L0,
+                ' where the deletes already run are rolled back.
+                wsDao = New DAO.DBEngine().Workspaces(0)
+                wsDao.BeginTrans()
+                blnTrans = True
                 cnDao.Execute("delete * From BillMaster Where VoucherID=" & Val(txtVoucherID.Text) & "")
 3:
                 cnDao.Execute("delete * From Voucher Where VoucherID=" & Val(txtVoucherID.Text) & "")
@@ -150,6 +155,8 @@ L0:
                 cnDao.Execute("delete * From Transaction1 Where VoucherID=" & Val(txtVoucherID.Text) & "")
 6:
                 cnDao.Execute("delete * From Ledger Where VoucherID=" & Val(txtVoucherID.Text) & "")
+                wsDao.CommitTrans()
+                blnTrans = False
 7:
                 MsgBox("Voucher Deleted", MsgBoxStyle.Information)
 8:
@@ -160,6 +167,10 @@ L0:
         Exit Sub
 L0:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description)
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
     End Sub
 
     Private Sub cmdLast_Click(sender As Object, e As EventArgs) Handles cmdLast.Click

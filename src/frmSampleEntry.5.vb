@@ -30,18 +30,25 @@ Partial Public Class frmSampleEntry
     Private Sub cmdDelete_Click(sender As System.Object, e As System.EventArgs) Handles cmdDelete.Click
         On Error GoTo Err_Renamed
         Dim A As String
+        Dim wsDao As DAO.Workspace
+        Dim blnTrans As Boolean
         ' Cancelling the prompt returns an empty string, so nothing is deleted unless the typed
         ' password matches and Yes is chosen.
         A = InputBox("Enter Delete Password")
         If A = "1" Then
             If MsgBox("Date: " & Format(dtpDate.Value, "dd-MM-yyyy") & vbCr & "Type: Retail Challan" & vbCr & "Are you sure you want to Delete this Voucher?", vbQuestion + vbYesNo, "") = vbYes Then
-                ' All five deletes key on the same VoucherID. An error jumps to the message, and
-                ' the deletes after the failing one do not run.
+                ' All five deletes key on the same VoucherID and run in one transaction. An error
+                ' jumps to the message, and the deletes already run are rolled back.
+                wsDao = New DAO.DBEngine().Workspaces(0)
+                wsDao.BeginTrans()
+                blnTrans = True
                 cnDao.Execute("delete * From BillMaster Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Voucher Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From BillSundryTransaction Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDao.Execute("delete * From Ledger Where VoucherID=" & Val(txtVoucherID.Text) & "")
                 cnDAO.Execute("delete * From [Transaction] Where VoucherID=" & Val(txtVoucherID.Text) & "")
+                wsDao.CommitTrans()
+                blnTrans = False
                 MsgBox("Voucher Deleted", MsgBoxStyle.Information, "")
                 CleanBox()
             End If
@@ -49,6 +56,10 @@ Partial Public Class frmSampleEntry
         Exit Sub
 Err_Renamed:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description)
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
     End Sub
     Private Sub dtpDate_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles dtpDate.KeyDown
         If e.KeyCode = Keys.Enter Then
