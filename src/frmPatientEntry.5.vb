@@ -248,7 +248,7 @@ L0:
                     ElseIf cboGender.Text = "MCH" Then
                         GridTest.Rows(ND).Cells(3).Value = RsTest.Fields("MCHNormalRange").Value & ""
                     Else
-                        If RsTest.Fields("FNormalRange").Value = "" Then
+                        If RsTest.Fields("FNormalRange").Value & "" = "" Then
                             GridTest.Rows(ND).Cells(3).Value = RsTest.Fields("NormalRange").Value & ""
                         Else
                             GridTest.Rows(ND).Cells(3).Value = RsTest.Fields("FNormalRange").Value & ""
