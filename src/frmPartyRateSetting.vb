@@ -182,7 +182,7 @@ err:
 
     Private Sub LvAccount_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LvAccount.KeyDown
         If e.KeyCode = 13 Then
-            If Val(LvAccount.Items.Count) > 0 Then
+            If Val(LvAccount.SelectedItems.Count) > 0 Then
                 txtAccountID.Text = Val(LvAccount.SelectedItems(0).SubItems(0).Text)
                 txtAccountName.Text = LvAccount.SelectedItems(0).SubItems(1).Text
                 GetPickAccountIDWise()
@@ -192,7 +192,7 @@ err:
         If e.KeyCode = Keys.Up Then
             If Val(LvAccount.Items.Count) > 0 Then
                 ' Up on the first row returns focus to the text box.
-                If Val(LvAccount.FocusedItem.Index) = 0 Then
+                If LvAccount.FocusedItem IsNot Nothing AndAlso Val(LvAccount.FocusedItem.Index) = 0 Then
                     txtAccountName.Focus()
                 End If
             End If

@@ -147,7 +147,7 @@ ErrHandler:
 
     Private Sub LvSubGroup_KeyDown(sender As Object, e As KeyEventArgs) Handles LvSubGroup.KeyDown
         If e.KeyCode = Keys.Up Then
-            If LvSubGroup.Items.Count > 0 AndAlso LvSubGroup.FocusedItem.Index = 0 Then txtSubGroupName.Focus()
+            If LvSubGroup.Items.Count > 0 AndAlso LvSubGroup.FocusedItem IsNot Nothing AndAlso LvSubGroup.FocusedItem.Index = 0 Then txtSubGroupName.Focus()
         ElseIf e.KeyCode = Keys.Return Then
             GetAddSubGroup()
         End If

@@ -98,7 +98,7 @@ ErrHand:
 
     Private Sub LvTest_KeyDown(sender As Object, e As KeyEventArgs) Handles LvTest.KeyDown
         If e.KeyCode = Keys.Enter Then
-            If Val(LvTest.Items.Count) > 0 Then
+            If Val(LvTest.SelectedItems.Count) > 0 Then
                 txtTestID.Text = Val(LvTest.SelectedItems(0).SubItems(0).Text)
 
                 GetItemPickItemID()
@@ -129,14 +129,14 @@ ErrHand:
     Private Sub LvAccount_KeyDown(sender As Object, e As KeyEventArgs) Handles LvAccount.KeyDown
 
         If e.KeyCode = Keys.Enter Then
-            If Val(LvAccount.Items.Count) > 0 Then
+            If Val(LvAccount.SelectedItems.Count) > 0 Then
                 txtAccountID.Text = Val(LvAccount.SelectedItems(0).SubItems(0).Text)
                 GetPickAccountIDWise()
                 fraLv.Visible = False
             End If
         End If
         ' Pressing Up on the first row sends focus back to the search box.
-        If e.KeyCode = Keys.Up Then If Val(LvAccount.Items.Count) > 0 Then If Val(LvAccount.FocusedItem.Index) = 0 Then txtAccountName.Focus()
+        If e.KeyCode = Keys.Up Then If Val(LvAccount.Items.Count) > 0 Then If LvAccount.FocusedItem IsNot Nothing AndAlso Val(LvAccount.FocusedItem.Index) = 0 Then txtAccountName.Focus()
     End Sub
 
 
