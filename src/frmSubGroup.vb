@@ -135,7 +135,7 @@ Errhand:
     End Function
     ''' <summary>
     ''' Returns True when the name may be saved. It returns False, after a message, only for a
-    ''' duplicate name on a new entry.
+    ''' name another group already has.
     ''' </summary>
     Function already() As Boolean
 
@@ -143,9 +143,8 @@ Errhand:
 
         Rs = cnDao.OpenRecordset("select * from TestGroup where TestGroupName like '" & Replace(Trim(txtTestGroupName.Text), "'", "''") & "'", , )
         If Rs.EOF = False Then
-            ' A matching name only blocks a new entry. While an ID is loaded for editing, a match
-            ' passes, even when it belongs to a different row.
-            If Val(txtTestGroupID.Text) = 0 Then
+            ' A matching name blocks the save unless it is the group being edited.
+            If Val(txtTestGroupID.Text) = 0 Or Val(Rs.Fields("TestGroupID").Value) <> Val(txtTestGroupID.Text) Then
 
                 If MsgBox("Test Group Already Exits", vbInformation, "") = vbOK Then txtTestGroupName.Focus()
                 Rs.Close()
