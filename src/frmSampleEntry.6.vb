@@ -291,8 +291,8 @@ L0:
             cmdContinue.Focus()
         End If
         ' KeyData carries modifier bits, so a letter pressed with Shift, Ctrl or Alt falls outside
-        ' these ranges and goes to the list as usual.
-        If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Decimal Or (e.KeyData > 64 And e.KeyData < 91) Or (e.KeyData > 96 And e.KeyData < 123) Then
+        ' this range and goes to the list as usual.
+        If e.KeyCode = Keys.Back Or (e.KeyData > 64 And e.KeyData < 91) Then
             e.Handled = True
             ' Backspace clears the whole search text, not just one character.
             If e.KeyCode = Keys.Back Then
