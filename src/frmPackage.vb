@@ -422,7 +422,7 @@ Err_Handler:
     Private Sub Grid_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles Grid.CellContentClick
         ' Column 2 is the Delete button column added after the two text columns in
         ' frmPackage_Load.
-        If e.ColumnIndex = 2 Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = 2 Then
             Grid.Rows.RemoveAt(e.RowIndex)
         End If
     End Sub

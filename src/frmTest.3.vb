@@ -388,14 +388,14 @@ Partial Public Class frmTest
     End Sub
     Private Sub lblTestUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTestUp.Click
         ' The first row cannot move up.
-        If Grid.CurrentCell.RowIndex > 0 Then
+        If Grid.CurrentCell IsNot Nothing AndAlso Grid.CurrentCell.RowIndex > 0 Then
             MoveRow(-1)
         End If
     End Sub
 
     Private Sub lblTestDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTestDown.Click
         ' The last row cannot move down.
-        If Grid.CurrentCell.RowIndex < Grid.Rows.Count - 1 Then
+        If Grid.CurrentCell IsNot Nothing AndAlso Grid.CurrentCell.RowIndex < Grid.Rows.Count - 1 Then
             MoveRow(1)
         End If
     End Sub
