@@ -250,7 +250,7 @@ ErrHand:
 
     Private Sub GridTest_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles GridTest.CellContentClick
         ' Column 9 is the remove-row button.
-        If e.ColumnIndex = 9 Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = 9 Then
             GridTest.Rows.RemoveAt(e.RowIndex)
             lblTestCount.Text = "Test Count : " & Val(GridTest.Rows.Count)
         End If

@@ -197,7 +197,7 @@ ErrHand:
     ' Column 4 removes a group with the tests ticked from it.
     Private Sub Grid_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles Grid.CellContentClick
         Dim J As Integer
-        If e.ColumnIndex = 4 Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = 4 Then
             For J = GridTest.Rows.Count - 1 To 0 Step -1
                 If Val(GridTest.Rows(J).Cells(5).Value) = Val(Grid.Rows(e.RowIndex).Cells(0).Value) Then
                     GridTest.Rows.Remove(GridTest.Rows(J))

@@ -277,7 +277,7 @@ err2:
         On Error GoTo err1
         ' Removing a row only changes the grid. The database changes on save, when the sub-group's
         ' Test rows are rewritten from the grid.
-        If e.ColumnIndex = 24 Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = 24 Then
             ' Rows whose TestID appears in Transaction cannot be removed.
             If recordentry(Val(Grid.Rows(e.RowIndex).Cells(0).Value)) = False Then Exit Sub
             If MsgBox("Test Name: " & Grid.Rows(e.RowIndex).Cells(1).Value & vbCrLf & "Are you sure you want to Delete this Test?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then

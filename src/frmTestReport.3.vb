@@ -254,7 +254,7 @@ ErrHandler:
         Dim rsControl As DAO.Recordset
         ' Column 17 opens the notes editor. Column 12 tells a group row from a test row, column 6
         ' holds the notes text, column 10 the subgroup ID and column 0 the TestID.
-        If e.ColumnIndex = 17 Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = 17 Then
             ' GetTempCol points at column 6, the notes column the editor writes back to.
             GetTempCol = 6
             GetTempRow = Grid.CurrentCell.RowIndex

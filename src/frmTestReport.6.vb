@@ -132,7 +132,7 @@ L0:
         Dim J As Integer
 
         ' Column 3 is the remove action for a test row; clicks in other columns do nothing here.
-        If e.ColumnIndex = 3 Then
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex = 3 Then
             ' This walks backwards so removing a row does not shift the next row under the index
             ' and skip it. Column 10 of a result row holds the id that column 0 of a test row
             ' carries.
