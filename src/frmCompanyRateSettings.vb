@@ -77,6 +77,7 @@ PROC_ERR:
         If rsDoc.EOF = False Then
             txtPartyID.Text = rsDoc.Fields("AccountID").Value & ""
         End If
+        rsDoc.Close()
     End Function
 
     Function LaodAllTestCompany()

@@ -130,7 +130,7 @@ Err_Handler:
         Else
             recordentry = True
         End If
-
+        rsSales.Close()
     End Function
 
     Private Sub cmdDelete_Click(sender As Object, e As EventArgs) Handles cmdDelete.Click
@@ -254,9 +254,11 @@ Err_Handler:
                 If MsgBox("Package Already Exits", vbInformation) = MsgBoxResult.Ok Then
                     txtPackageName.Focus()
                 End If
+                rsTestGroupMaster.Close()
                 Exit Function
             End If
         End If
+        rsTestGroupMaster.Close()
         already = True
     End Function
 

@@ -97,6 +97,7 @@ Partial Public Class frmPatientEntry
         Next
 
         RsPrint.Close()
+        RsCompany.Close()
 
         ' Always returns Nothing. Callers use it only for its side effect on Printing2.
         Return Nothing

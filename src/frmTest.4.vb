@@ -128,9 +128,11 @@ Partial Public Class frmTest
                 If MsgBox("Master Already Exits", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "") = MsgBoxResult.Ok Then
                     Call txtSubGroupName.Focus()
                 End If
+                rst.Close()
                 Exit Function
             End If
         End If
+        rst.Close()
         already = True
     End Function
     Private Sub cmdSave_Click(sender As System.Object, e As System.EventArgs) Handles cmdSave.Click
@@ -351,8 +353,10 @@ err1:
         Dim Test As Recordset
         Test = cnDao.OpenRecordset("select * from [Transaction] where [TestID] =" & Val(vTestID) & "")
         If Not Test.EOF Then
+            Test.Close()
             If MsgBox("This Test has been use in Transaction Can't be Deleted", MsgBoxStyle.Critical, "Can't be Delete") = MsgBoxResult.Ok Then Exit Function
         Else
+            Test.Close()
             recordentry = True
         End If
     End Function
@@ -367,6 +371,7 @@ err1:
         Else
             GetCheckSubGroupEntry = True
         End If
+        Test.Close()
     End Function
     Private Sub cmdDelete_Click(sender As System.Object, e As System.EventArgs) Handles cmdDelete.Click
         Dim QdDel As DAO.QueryDef

@@ -97,6 +97,7 @@ ErrHand:
         Else
             recordentry = True
         End If
+        mySet_Dao.Close()
     End Function
     Function already() As Boolean
 
@@ -108,9 +109,11 @@ ErrHand:
                 If MsgBox("Master Already Exits", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "") = vbOK Then
                     Me.txtTestName.Focus()
                 End If
+                mySet_Dao.Close()
                 Exit Function
             End If
         End If
+        mySet_Dao.Close()
         already = True
 
     End Function
