@@ -185,11 +185,13 @@ Public Class frmDailyCollectionRegister
 
         Loop
         Rs.Close()
+        Rs = Nothing
         Call TotAmt()
         Exit Function
 err1:
         ' On error, rows already added stay in the list and the totals are not updated.
         MsgBox("Error " & Err.Number & Chr(13) + Err.Description)
+        If Rs IsNot Nothing Then Rs.Close()
     End Function
 
     Public Function TotAmt()

@@ -186,10 +186,12 @@ Public Class frmHospitalReport
             Rs.MoveNext()
         Loop
         Rs.Close()
+        Rs = Nothing
         TotAmt()
         Exit Function
 Err1:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description)
+        If Rs IsNot Nothing Then Rs.Close()
     End Function
 
     Public Function TotAmt()

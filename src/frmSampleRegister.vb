@@ -149,11 +149,13 @@ Public Class frmSampleRegister
             rs.MoveNext()
         Loop
         rs.Close()
+        rs = Nothing
         TotAmt()
         Exit Function
 ' On error, rows already added stay in the list and the totals are not recalculated.
 L0:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description)
+        If rs IsNot Nothing Then rs.Close()
     End Function
 
     Function TotAmt()
