@@ -84,6 +84,17 @@ Public Class CBCEntryTests
         Assert.Equal({"D", "1", "200"}, {rs!DC.Value & "", rs!AccountID.Value & "", rs!Amount1.Value & ""})
         rs = cnDAOPrinting.OpenRecordset("Select * From Printing")
         Assert.Equal({"Sunita Sharma", "15-06-2026", "7200", "Sample Pathology Laboratory"}, {rs!T1.Value & "", rs!T10.Value & "", rs!T31.Value & "", rs!C1.Value & ""})
+
+        ' Saving the reopened voucher again replaces its ledger pair; deleting it takes the pair away.
+        LyEdit = 1
+        LvEditCBCEntry()
+        Answer("OK", "No")
+        FensaTia.My.MyProject.Forms.frmCBCEntry.cmdSave.PerformClick()
+        Assert.Equal(2, Count("Select * From Ledger Where VoucherID=1"))
+        LvEditCBCEntry()
+        Answer("1", "Yes", "OK")
+        FensaTia.My.MyProject.Forms.frmCBCEntry.cmdDelete.PerformClick()
+        Assert.Equal(0, Count("Select * From Ledger Where VoucherID=1"))
     End Sub
 
     <Fact>

@@ -105,6 +105,8 @@ Public Class MastersTests
     Public Sub TestGroupRenameReachesItsTestsAndDeleteWaitsTillNoTestUsesIt()
         SaveTests("Haematology", "Blood Count", "Haemoglobin")
         Dim Group As frmTestGroup = ShowChild(FensaTia.My.MyProject.Forms.frmTestGroup)
+        Answer("Yes", "OK")
+        Group.cmdDelete.PerformClick()
         Group.GridLoad()
         Raise(Group, "Grid_DoubleClick", Group.Grid)
         Group.txtTestGroupName.Text = "Hematology"
@@ -150,6 +152,10 @@ Public Class MastersTests
         Assert.Equal({"Health Check", "Lipid Profile", "2"}, {CStr(rs!SubGroupName.Value), CStr(rs!UnderSubGroupName.Value), CStr(rs!UnderSubGroupID.Value)})
         rs.MoveNext()
         Assert.Equal("Blood Count", rs!UnderSubGroupName.Value)
+        Package.txtPackageName.Text = "Health Check"
+        Answer("OK")
+        Raise(Package, "txtTestGroupName_KeyDown", Package.txtPackageName, New KeyEventArgs(Keys.Enter))
+        Assert.EndsWith("Package Already Exits", Shown(Shown.Count - 1))
 
         cnDao.Execute("Insert Into Transaction1 (VoucherID, SubGroupID, OT1) Values (1, 3, 'Main')")
         Package.Lv1.Items(0).Selected = True
@@ -178,6 +184,15 @@ Public Class MastersTests
         Dim rs As DAO.Recordset = cnDao.OpenRecordset("Select * From Formula")
         Assert.Equal({"2", "VLDL", "1", "{Triglycerides}/5"}, {CStr(rs!TestID.Value), CStr(rs!TestName.Value), CStr(rs!SubGroupID.Value), CStr(rs!FormulaName.Value)})
         Assert.Equal("{Triglycerides}/5", Formula.Lv2.Items(0).SubItems(2).Text)
+        ' A new formula for the same test, typed after the screen was cleared, replaces the old one.
+        Formula.cboSubGroupName.Text = "Lipid Profile"
+        Raise(Formula, "cboSubGroupName_KeyDown", Formula.cboSubGroupName, New KeyEventArgs(Keys.Enter))
+        Formula.cboTestName.Text = "VLDL"
+        Formula.txtFormulaName.Text = "{Triglycerides}/4"
+        Answer("OK")
+        Formula.cmdSave.PerformClick()
+        Assert.Equal("{Triglycerides}/4", Value("Select FormulaName From Formula Where TestID=2"))
+        Assert.Equal(1, Count("Select * From Formula"))
     End Sub
 
     <Fact>

@@ -41,7 +41,9 @@ Public Class PatientEntryTests
         PE.LoadAllBanks()
         PE.LoadAllDoctor()
         PE.LoadAllPackages()
+        PE.cboGender.Text = "Female"
         ChooseGroup("haem")
+        Assert.Equal("1 - 10", PE.GridTest.Rows(0).Cells(3).Value)
         ChooseGroup("Lip")
         Raise("lblSelectPackage_Click", EventArgs.Empty)
         PE.cboPackageName.Text = "Health Package"

@@ -135,5 +135,14 @@ Public Class RegisterTests
         Assert.Equal({"C|Dr Rao|-110", "D|Commission on Sales|110"}, oLedger)
         Assert.Equal(2, Count("Select * From Voucher Where Copper>0"))
         Assert.Equal({"0", "0"}, {f.txtV2.Text, f.txtV3.Text})
+
+        ' Choosing another doctor after the bills are loaded still credits the doctor they belong to.
+        f.cboDoctorName.Text = "Dr Mehta"
+        Rows(f)
+        f.cboDoctorName.Text = "Dr Rao"
+        TestData.Raise(f, "cboDoctorName_Leave", EventArgs.Empty)
+        Answer("Yes", "OK")
+        f.cmdPost.PerformClick()
+        Assert.Equal(1, Count("Select * From Ledger Where TranType='Journal' And DC='C' And AccountName='Dr Mehta'"))
     End Sub
 End Class
