@@ -91,6 +91,7 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub TransactionRegisterListsTheTestsAndOpensTheReport()
+        cnDao.Execute("Update Voucher Set City=Null Where PatientName='Asha Patil'")
         Dim f As frmTransactionRegister = FensaTia.My.MyProject.Forms.frmTransactionRegister
         Assert.Equal({"Haemoglobin", "Cholesterol", "Haemoglobin", "Cholesterol"}, Rows(f).Select(Function(r) r.Split("|"c)(4)))
         Assert.Equal("4", f.txtV1.Text)
