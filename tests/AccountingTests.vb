@@ -1,6 +1,6 @@
 Imports FensaTia
 
-' Issue 11: the account masters, quick payment and receipt with its register, bank entry and journal.
+' The account masters, quick payment and receipt with its register, bank entry and journal.
 Public Class AccountingTests
     Inherits TestBase
 

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports FensaTia
 
-' Issue 8: the test, group, package, formula and doctor masters, their lists, and the test master's
+' The test, group, package, formula and doctor masters, their lists, and the test master's
 ' Excel export and import, driven through the forms as a user would.
 Public Class MastersTests
     Inherits TestBase

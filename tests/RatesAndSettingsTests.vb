@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports FensaTia
 Imports MiniExcelLibs
 
-' Issue 10: company and party rates, the bulk cost editor, options and the data clean-up.
+' Company and party rates, the bulk cost editor, options and the data clean-up.
 Public Class RatesAndSettingsTests
     Inherits TestBase
 

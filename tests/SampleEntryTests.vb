@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports FensaTia
 
-' Sample Entry (issue 7): a collection centre's voucher of samples sent to test companies, its
+' Sample Entry: a collection centre's voucher of samples sent to test companies, its
 ' charges, its register and the bill sundry master. The accounts it needs are added directly.
 Public Class SampleEntryTests
     Inherits TestBase
