@@ -1,4 +1,0 @@
-Partial Class frmTestReport
-    Inherits System.Windows.Forms.Form
-
-End Class
