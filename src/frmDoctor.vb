@@ -92,7 +92,7 @@ Public Class frmDoctor
     End Sub
 
     Private Sub txtDoctorName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDoctorName.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             ' Names typed entirely in capitals are kept as typed. Anything else becomes proper
             ' case, so "john smith" turns into "John Smith".
             If txtDoctorName.Text = UCase(txtDoctorName.Text) Then
@@ -255,7 +255,7 @@ Public Class frmDoctor
     End Sub
 
     Private Sub txtDegree_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDegree.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtAddress.Focus()
         End If
     End Sub
@@ -265,7 +265,7 @@ Public Class frmDoctor
     End Sub
 
     Private Sub txtAddress_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAddress.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtAddress2.Focus()
         End If
     End Sub
@@ -275,7 +275,7 @@ Public Class frmDoctor
     End Sub
 
     Private Sub txtAddress2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAddress2.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtCity.Focus()
         End If
     End Sub
@@ -285,7 +285,7 @@ Public Class frmDoctor
     End Sub
 
     Private Sub txtCity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCity.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtEmail.Focus()
         End If
     End Sub
@@ -295,7 +295,7 @@ Public Class frmDoctor
     End Sub
 
     Private Sub txtEmail_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtEmail.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtContactNo.Focus()
         End If
     End Sub
@@ -305,7 +305,7 @@ Public Class frmDoctor
     End Sub
 
     Private Sub txtContactNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtContactNo.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtCommissionRate.Focus()
         End If
     End Sub
@@ -315,7 +315,7 @@ Public Class frmDoctor
     End Sub
 
     Private Sub txtCommissionRate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCommissionRate.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             cmdSave.Focus()
         End If
     End Sub

@@ -93,12 +93,12 @@ Public Class frmHospitalReport
 
 
     Private Sub dtpFromDate_KeyDown(sender As Object, e As KeyEventArgs) Handles dtpFromDate.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             dtpToDate.Focus()
         End If
     End Sub
     Private Sub dtpToDate_KeyDown(sender As Object, e As KeyEventArgs) Handles dtpToDate.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             cmdOK.Focus()
         End If
     End Sub

@@ -181,7 +181,7 @@ err:
     End Function
 
     Private Sub LvAccount_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LvAccount.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If Val(LvAccount.SelectedItems.Count) > 0 Then
                 txtAccountID.Text = Val(LvAccount.SelectedItems(0).SubItems(0).Text)
                 txtAccountName.Text = LvAccount.SelectedItems(0).SubItems(1).Text
@@ -200,7 +200,7 @@ err:
     End Sub
 
     Private Sub txtAccountName_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAccountName.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If Trim(txtAccountName.Text) = "" Then
                 fraLv.Visible = True
                 Call LvAccountLoad()
@@ -257,7 +257,7 @@ ErrHandel:
     ''' the rates already on screen are kept.
     ''' </summary>
     Private Sub cboTestCompany_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboPartyName.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Call GetTestCompanyID()
             If cmdSave.Text = "&Save" Then
                 If txtCopyRecord.Text = "Copy" Then

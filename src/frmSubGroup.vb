@@ -86,7 +86,7 @@ Errhand:
         End With
     End Sub
     Private Sub txtTestGroupName_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTestGroupName.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             ' An all-capitals name is kept as typed. Anything else becomes proper case, so "blood
             ' sugar" becomes "Blood Sugar".
             If txtTestGroupName.Text = UCase(txtTestGroupName.Text) Then
@@ -263,7 +263,7 @@ Errhand:
     End Sub
 
     Private Sub txtShortName_KeyDown(sender As Object, e As KeyEventArgs) Handles txtShortName.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtCost.Focus()
         End If
     End Sub
@@ -281,7 +281,7 @@ Errhand:
     End Sub
 
     Private Sub txtCost_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCost.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtPrintName.Focus()
         End If
     End Sub
@@ -299,7 +299,7 @@ Errhand:
     End Sub
 
     Private Sub txtPrintName_KeyDown(sender As Object, e As KeyEventArgs) Handles txtPrintName.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtMethod.Focus()
         End If
     End Sub
@@ -317,7 +317,7 @@ Errhand:
     End Sub
 
     Private Sub txtMethod_KeyDown(sender As Object, e As KeyEventArgs) Handles txtMethod.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtNotes.Focus()
         End If
     End Sub
@@ -335,7 +335,7 @@ Errhand:
     End Sub
 
     Private Sub txtNotes_KeyDown(sender As Object, e As KeyEventArgs) Handles txtNotes.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             cmdSave.Focus()
         End If
     End Sub

@@ -8,10 +8,10 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub txtSubGroupName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSubGroupName.KeyDown
-        ' Key code 13 is Enter. Enter moves along a fixed chain: sub-group, cost, short name, test
+        ' Enter moves along a fixed chain: sub-group, cost, short name, test
         ' name, units, default value, normal range, lower, upper, method, notes, Widal flag, then
         ' the Add button.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtCost.Focus()
         End If
 
@@ -59,16 +59,16 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub cboTestGroupName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboTestGroupName.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             ' The group ID is resolved before focus moves on to the sub-group field.
             Call GetTestGroupID()
             txtSubGroupName.Focus()
 
         End If
 
-        ' Key code 114 is F3. It shows frmTestGroup as an MDI child of MDIParent1 and writes
+        ' F3 shows frmTestGroup as an MDI child of MDIParent1 and writes
         ' "Test" into its txtEntryFocus.
-        If e.KeyCode = 114 Then
+        If e.KeyCode = Keys.F3 Then
             frmTestGroup.MdiParent = MDIParent1
             frmTestGroup.Show()
             frmTestGroup.txtEntryFocus.Text = "Test"
@@ -91,14 +91,14 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub txtShortName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtCost.Focus()
         End If
 
     End Sub
 
     Private Sub txtCost_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCost.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtShortName.Focus()
         End If
 
@@ -113,7 +113,7 @@ Partial Public Class frmTest
     ''' name to the test name.
     ''' </summary>
     Private Sub txtPrintName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtShortName.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtTestName.Focus()
         End If
 
@@ -124,7 +124,7 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub txtTestName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTestName.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtUnits.Focus()
         End If
 
@@ -135,7 +135,7 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub txtUnits_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtUnits.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtDefaultValue.Focus()
         End If
 
@@ -146,7 +146,7 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub txtDefaultValue_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDefaultValue.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtNormalRange.Focus()
         End If
 
@@ -158,7 +158,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtNormalRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtNormalRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtLowerRange.Focus()
         End If
 
@@ -169,7 +169,7 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub txtLowerRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtLowerRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtUpperRange.Focus()
         End If
 
@@ -181,7 +181,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtUpperRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtUpperRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtTestMethod.Focus()
         End If
 
@@ -193,7 +193,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtTestMethod_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTestMethod.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtTestNotes.Focus()
         End If
 
@@ -205,7 +205,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtTestNotes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTestNotes.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             chkWidalTest.Focus()
         End If
 
@@ -225,7 +225,7 @@ Partial Public Class frmTest
     ''' boxes.
     ''' </summary>
     Private Sub chkWidalTest_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles chkWidalTest.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             cmdAdd.Focus()
         End If
 
@@ -236,7 +236,7 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub chkBold_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles chkBold.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             cmdAdd.Focus()
         End If
 
@@ -445,7 +445,7 @@ Partial Public Class frmTest
     ''' then txtF*, then txtMCH*, then txtFCH*.
     ''' </summary>
     Private Sub txtMNormalRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMNormalRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtMMinRange.Focus()
         End If
 
@@ -457,7 +457,7 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub txtMMinRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMMinRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtMMaxRange.Focus()
         End If
 
@@ -469,7 +469,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtMMaxRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMMaxRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtFNormalRange.Focus()
         End If
 
@@ -481,7 +481,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtFMinRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFMinRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtFMaxRange.Focus()
         End If
 
@@ -493,7 +493,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtFMaxRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFMaxRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtMCHNormalRange.Focus()
         End If
 
@@ -505,7 +505,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtMCHMinRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMCHMinRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtMCHMaxRange.Focus()
         End If
 
@@ -517,7 +517,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtMCHMaxRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMCHMaxRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtFCHNormalRange.Focus()
         End If
 
@@ -528,7 +528,7 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub txtFCHMinRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFCHMinRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtFCHMaxRange.Focus()
         End If
 
@@ -540,7 +540,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtFCHMaxRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFCHMaxRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             ' Focus leaves the panel before the panel is hidden, so the focused control is never
             ' inside a hidden container. The main chain resumes at the method field, which follows
             ' the upper limit.
@@ -565,7 +565,7 @@ Partial Public Class frmTest
 
 
     Private Sub txtFNormalRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFNormalRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtFMinRange.Focus()
         End If
 
@@ -573,14 +573,14 @@ Partial Public Class frmTest
 
 
     Private Sub txtMCHNormalRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMCHNormalRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtMCHMinRange.Focus()
         End If
 
     End Sub
 
     Private Sub txtFCHNormalRange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFCHNormalRange.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             txtFCHMinRange.Focus()
         End If
 
