@@ -72,7 +72,7 @@ Public Class MDIParent1
     ''' <summary>
     ''' Handles the Test Group menu item.
     ''' </summary>
-    Private Sub mnuCarkaMarka_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTestGroup.Click
+    Private Sub mnuTestGroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTestGroup.Click
         frmTestGroup.MdiParent = Me
         frmTestGroup.Show()
         frmTestGroup.Activate()
@@ -87,7 +87,7 @@ Public Class MDIParent1
     ''' <summary>
     ''' Handles the Test menu item.
     ''' </summary>
-    Private Sub mnuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTest.Click
+    Private Sub mnuTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTest.Click
         frmTest.MdiParent = Me
         frmTest.Show()
         frmTest.Activate()
@@ -325,7 +325,7 @@ Public Class MDIParent1
     ''' TabPage and the page's Tag holds the child. Child forms must keep Tag free for this link,
     ''' because a child that already has a Tag never gets a tab.
     ''' </summary>
-    Private Sub Form1_MdiChildActivate(sender As Object, e As EventArgs) Handles Me.MdiChildActivate
+    Private Sub MDIParent1_MdiChildActivate(sender As Object, e As EventArgs) Handles Me.MdiChildActivate
         If Me.ActiveMdiChild Is Nothing Then
             ' With no active child left, the tab strip is hidden again, matching its hidden state
             ' at startup.
@@ -408,7 +408,7 @@ Public Class MDIParent1
     ''' <summary>
     ''' Handles the Party Rates Setting menu item.
     ''' </summary>
-    Private Sub mnuBusinessPromotions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPartyRateSettings.Click
+    Private Sub mnuPartyRateSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPartyRateSettings.Click
         frmPartyRateSetting.MdiParent = Me
         frmPartyRateSetting.Show()
         frmPartyRateSetting.Activate()

@@ -113,7 +113,7 @@ PROC_ERR:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description)
     End Sub
 
-    Private Sub cboTestCompany_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cboPartyName.KeyDown
+    Private Sub cboPartyName_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cboPartyName.KeyDown
         If e.KeyCode = Keys.Enter Then
             GetTestCompanyID()
             GridLoad()

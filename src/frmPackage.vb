@@ -371,11 +371,11 @@ Err_Handler:
         Call GetAddItem()
     End Sub
 
-    Private Sub txtTestGroupName_GotFocus(sender As Object, e As EventArgs) Handles txtPackageName.GotFocus
+    Private Sub txtPackageName_GotFocus(sender As Object, e As EventArgs) Handles txtPackageName.GotFocus
         txtPackageName.BackColor = Color.FromArgb(192, 255, 192)
     End Sub
 
-    Private Sub txtTestGroupName_KeyDown(sender As Object, e As KeyEventArgs) Handles txtPackageName.KeyDown
+    Private Sub txtPackageName_KeyDown(sender As Object, e As KeyEventArgs) Handles txtPackageName.KeyDown
         If e.KeyCode = Keys.Enter Then
             If already() = False Then Exit Sub
 
@@ -383,11 +383,11 @@ Err_Handler:
         End If
     End Sub
 
-    Private Sub txtTestGroupName_LostFocus(sender As Object, e As EventArgs) Handles txtPackageName.LostFocus
+    Private Sub txtPackageName_LostFocus(sender As Object, e As EventArgs) Handles txtPackageName.LostFocus
         txtPackageName.BackColor = Color.White
     End Sub
 
-    Private Sub txtTestGroupName_TextChanged(sender As Object, e As EventArgs) Handles txtPackageName.TextChanged
+    Private Sub txtPackageName_TextChanged(sender As Object, e As EventArgs) Handles txtPackageName.TextChanged
 
     End Sub
 

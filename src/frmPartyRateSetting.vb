@@ -9,7 +9,7 @@ Public Class frmPartyRateSetting
     ''' KeyPreview is set on the form, so Escape reaches here before the focused control. The first
     ''' Escape hides the account picker and a second one closes the form.
     ''' </summary>
-    Private Sub frmExpenseSetting_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmPartyRateSetting_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             If fraLv.Visible = True Then
                 fraLv.Visible = False
@@ -19,7 +19,7 @@ Public Class frmPartyRateSetting
         End If
     End Sub
 
-    Private Sub frmExpenseSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPartyRateSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Location = New Point(0, 0)
         ' Columns are read by index everywhere: 0 is the hidden TestID that Save stores, 1 is the
         ' name, 2 is the cost and 3 is the special rate. Reordering them would break GridLoad,
@@ -256,7 +256,7 @@ ErrHandel:
     ''' The grid is reloaded only in Save mode without the copy flag. In Update mode and after Copy,
     ''' the rates already on screen are kept.
     ''' </summary>
-    Private Sub cboTestCompany_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboPartyName.KeyDown
+    Private Sub cboPartyName_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboPartyName.KeyDown
         If e.KeyCode = Keys.Enter Then
             Call GetTestCompanyID()
             If cmdSave.Text = "&Save" Then

@@ -96,7 +96,7 @@ ErrHand:
         lblTestCount.Text = "Test Count : " & Val(GridTest.Rows.Count)
     End Sub
 
-    Private Sub LvTestGroup_SelectedIndexChanged(sender As Object, e As EventArgs) Handles LvSubGroup.SelectedIndexChanged
+    Private Sub LvSubGroup_SelectedIndexChanged(sender As Object, e As EventArgs) Handles LvSubGroup.SelectedIndexChanged
     End Sub
 
     Private Sub cboDoctorName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboDoctorName.SelectedIndexChanged
@@ -241,7 +241,7 @@ ErrHand:
         txtBalanceAmt.Text = Format(Val(txtNetAmount.Text) - Val(txtReceiptAmt.Text), "0.00")
     End Sub
 
-    Private Sub txtAdvance_TextChanged(sender As Object, e As EventArgs) Handles txtReceiptAmt.TextChanged
+    Private Sub txtReceiptAmt_TextChanged(sender As Object, e As EventArgs) Handles txtReceiptAmt.TextChanged
         ' Runs on every change to the receipt, whether typed or set by CalculateAllAmt; the part
         ' not paid by card is cash.
         txtBalanceAmt.Text = Format(Val(txtNetAmount.Text) - Val(txtReceiptAmt.Text), "0.00")
@@ -323,7 +323,7 @@ ErrHand:
     Private Sub chkSelectAll_CheckedChanged(sender As Object, e As EventArgs) Handles chkSelectAll.CheckedChanged
     End Sub
 
-    Private Sub txtLabNo_TextChanged(sender As Object, e As EventArgs) Handles txtVchNo.TextChanged
+    Private Sub txtVchNo_TextChanged(sender As Object, e As EventArgs) Handles txtVchNo.TextChanged
     End Sub
 
     ''' <summary>

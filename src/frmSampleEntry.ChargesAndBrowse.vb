@@ -303,7 +303,7 @@ Err_Renamed:
     ''' Loads the chosen row into the entry fields and removes it from the list, so pressing Enter
     ''' on the amount adds it back with any edits. Totals are recomputed at once.
     ''' </summary>
-    Private Sub Lv3_DoubleClick(sender As System.Object, e As System.EventArgs) Handles Lv2.DoubleClick
+    Private Sub Lv2_DoubleClick(sender As System.Object, e As System.EventArgs) Handles Lv2.DoubleClick
         If Val(Lv2.Items.Count) > 0 Then
             txtBillSundryID.Text = Lv2.SelectedItems(0).SubItems(0).Text
             cboBillSundryName.Text = Lv2.SelectedItems(0).SubItems(1).Text
@@ -320,7 +320,7 @@ Err_Renamed:
             cboBillSundryName.Focus()
         End If
     End Sub
-    Private Sub Lv3_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Lv2.KeyDown
+    Private Sub Lv2_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Lv2.KeyDown
         If e.KeyCode = Keys.Delete Then
             If Val(Lv2.Items.Count) > 0 Then
                 For Each eachitem As ListViewItem In Lv2.SelectedItems

@@ -29,7 +29,7 @@ Partial Public Class frmSampleEntry
         End If
     End Function
 
-    Private Sub frmRetailChallan_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub frmSampleEntry_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' ' delimits text in the SQL built from these boxes, and [ ] open ranges in Access Like
         ' patterns, so these keys are swallowed here.
         If (e.KeyChar = "[") Or (e.KeyChar = "]") Or (e.KeyChar = "'") Then
@@ -39,7 +39,7 @@ Partial Public Class frmSampleEntry
             e.Handled = False
         End If
     End Sub
-    Private Sub frmRetailChallan_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSampleEntry_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Me.Location = New Point(0, 0)
         LoadAllBillSundry()
         LoadAllDoctor()

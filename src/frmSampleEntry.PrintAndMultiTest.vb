@@ -376,12 +376,12 @@ L0:
     End Sub
     Private Sub txtBarcodeNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBarcodeNo.TextChanged
     End Sub
-    Private Sub txtCMRP_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMRP.KeyDown
+    Private Sub txtMRP_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMRP.KeyDown
         If e.KeyCode = Keys.Return Then
             txtCDiscount.Focus()
         End If
     End Sub
-    Private Sub txtCMRP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMRP.TextChanged
+    Private Sub txtMRP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMRP.TextChanged
 
     End Sub
     Private Sub txtCDiscount_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCDiscount.KeyDown

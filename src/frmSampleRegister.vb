@@ -1,9 +1,9 @@
 Public Class frmSampleRegister
-    Private Sub frmSaleRegisterBuyerWise_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmSampleRegister_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Me.Close()
     End Sub
 
-    Private Sub frmSaleRegisterBuyerWise_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub frmSampleRegister_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' KeyPreview is on, so this drops [, ] and ' in every box on the form. The quote would end
         ' the SQL literal, and [ opens a character class in a Jet Like pattern.
         If e.KeyChar = "[" Or e.KeyChar = "]" Or e.KeyChar = "'" Then
@@ -13,7 +13,7 @@ Public Class frmSampleRegister
         End If
     End Sub
 
-    Private Sub frmSaleRegisterBuyerWise_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSampleRegister_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Location = New Point(0, 0)
         cboSearch.SelectedIndex = 0
         cboSearch1.SelectedIndex = 4

@@ -119,7 +119,7 @@ Partial Public Class frmTest
 
     End Sub
 
-    Private Sub txtPrintName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtShortName.LostFocus
+    Private Sub txtShortName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtShortName.LostFocus
         txtShortName.BackColor = Color.White
     End Sub
 
@@ -418,7 +418,7 @@ Partial Public Class frmTest
     Private Sub txtFMinRange_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFMinRange.GotFocus
         txtFMinRange.BackColor = Color.FromArgb(192, 255, 192)
     End Sub
-    Private Sub txtMCHLower_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMCHMinRange.GotFocus
+    Private Sub txtMCHMinRange_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMCHMinRange.GotFocus
         txtMCHMinRange.BackColor = Color.FromArgb(192, 255, 192)
     End Sub
     Private Sub txtFCHMinRange_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFCHMinRange.GotFocus
@@ -511,7 +511,7 @@ Partial Public Class frmTest
 
     End Sub
 
-    Private Sub txtMCHLower_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMCHMinRange.LostFocus
+    Private Sub txtMCHMinRange_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMCHMinRange.LostFocus
         txtMCHMinRange.BackColor = Color.White
     End Sub
 

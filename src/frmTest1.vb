@@ -5,7 +5,7 @@ Public Class frmTest1
     ''' The name is passed back only when txtEntryFocus holds exactly this text and a save has set
     ''' GetPickName. Errors here are ignored so closing still completes.
     ''' </summary>
-    Private Sub frmTest_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmTest1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         On Error Resume Next
         If txtEntryFocus.Text = "SampelEntry" Then
             If GetPickName <> "" Then
@@ -15,11 +15,11 @@ Public Class frmTest1
         Err.Clear()
     End Sub
 
-    Private Sub frmTest_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmTest1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Me.Close()
     End Sub
 
-    Private Sub frmTest_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmTest1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With Grid
             ' Column 0 must stay the hidden TestID column, because GridLoad and the double-click
             ' read it by position.

@@ -120,7 +120,7 @@ ErrHandler:
         End If
     End Sub
 
-    Private Sub txtLabNo_GotFocus(sender As Object, e As EventArgs) Handles txtVchNo.GotFocus
+    Private Sub txtVchNo_GotFocus(sender As Object, e As EventArgs) Handles txtVchNo.GotFocus
         txtVchNo.BackColor = Color.FromArgb(192, 255, 192)
         ' A number is fetched only for a new voucher, where VoucherID is 0. An edited voucher
         ' keeps its own number.
@@ -129,7 +129,7 @@ ErrHandler:
         End If
     End Sub
 
-    Private Sub txtLabNo_KeyDown(sender As Object, e As KeyEventArgs) Handles txtVchNo.KeyDown
+    Private Sub txtVchNo_KeyDown(sender As Object, e As KeyEventArgs) Handles txtVchNo.KeyDown
         If e.KeyCode = Keys.Enter Then
             cboTitle.Focus()
         End If
@@ -246,7 +246,7 @@ ErrHandler:
         cboDoctorName.BackColor = Color.White
     End Sub
 
-    Private Sub txtLabNo_LostFocus(sender As Object, e As EventArgs) Handles txtVchNo.LostFocus
+    Private Sub txtVchNo_LostFocus(sender As Object, e As EventArgs) Handles txtVchNo.LostFocus
         txtVchNo.BackColor = Color.White
     End Sub
 
@@ -340,7 +340,7 @@ ErrHandler:
         End If
     End Sub
 
-    Private Sub Grid1_ColumnAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles Grid.ColumnAdded
+    Private Sub Grid_ColumnAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles Grid.ColumnAdded
 
         ' Sorting is disabled on every column so rows stay in the order they were loaded.
         e.Column.SortMode = DataGridViewColumnSortMode.NotSortable
@@ -481,7 +481,7 @@ ErrHandler:
         txtBalanceAmt.Text = Format(Val(txtNetBal.Text) - Val(txtReceiptAmt.Text), "0.00")
     End Sub
 
-    Private Sub txtAdvance_TextChanged(sender As Object, e As EventArgs) Handles txtReceiptAmt.TextChanged
+    Private Sub txtReceiptAmt_TextChanged(sender As Object, e As EventArgs) Handles txtReceiptAmt.TextChanged
         ' The part of the receipt not paid by card is cash.
         txtBalanceAmt.Text = Format(Val(txtNetBal.Text) - Val(txtReceiptAmt.Text), "0.00")
         txtCashAmt.Text = Val(txtReceiptAmt.Text) - Val(txtCardAmt.Text)

@@ -154,7 +154,7 @@ Public Class MastersTests
         Assert.Equal("Blood Count", rs!UnderSubGroupName.Value)
         Package.txtPackageName.Text = "Health Check"
         Answer("OK")
-        Raise(Package, "txtTestGroupName_KeyDown", Package.txtPackageName, New KeyEventArgs(Keys.Enter))
+        Raise(Package, "txtPackageName_KeyDown", Package.txtPackageName, New KeyEventArgs(Keys.Enter))
         Assert.EndsWith("Package Already Exits", Shown(Shown.Count - 1))
 
         cnDao.Execute("Insert Into Transaction1 (VoucherID, SubGroupID, OT1) Values (1, 3, 'Main')")
