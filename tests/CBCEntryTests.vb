@@ -142,7 +142,7 @@ Public Class CBCEntryTests
 
         f.Lv1.Items(1).Selected = True
         GetType(frmCBCRegister).GetMethod("Lv1_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.Lv1, EventArgs.Empty})
-        Dim e As frmCBCEntry = FensaTia.My.MyProject.Forms.frmCBCEntry
-        Assert.Equal({"Ramesh Kumar", "2", "350", "&Update"}, {e.txtPatientName.Text, e.txtVchNo.Text, e.txtReceiptAmt.Text, e.cmdSave.Text})
+        Dim Entry As frmCBCEntry = FensaTia.My.MyProject.Forms.frmCBCEntry
+        Assert.Equal({"Ramesh Kumar", "2", "350", "&Update"}, {Entry.txtPatientName.Text, Entry.txtVchNo.Text, Entry.txtReceiptAmt.Text, Entry.cmdSave.Text})
     End Sub
 End Class

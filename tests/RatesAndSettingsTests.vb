@@ -15,7 +15,7 @@ Public Class RatesAndSettingsTests
         cnDao.Execute("Insert Into Test(TestID, TestName, PurchasePrice) Values (2, 'Blood Sugar', 80)")
     End Sub
 
-    Private Function Rates(ByVal sSql As String) As String
+    Private Function Pairs(ByVal sSql As String) As String
         Dim s As String = ""
         Dim rs As DAO.Recordset = cnDao.OpenRecordset(sSql)
         While Not rs.EOF
@@ -39,7 +39,7 @@ Public Class RatesAndSettingsTests
         f.Grid.Rows(0).Cells(2).Value = "75"
         Answer("OK")
         f.cmdSave.PerformClick()
-        Assert.Equal("Blood Sugar=75 Haemoglobin=100", Rates("Select TestName, PurchasePrice From TestRates Where PartyID=50 Order By TestName"))
+        Assert.Equal("Blood Sugar=75 Haemoglobin=100", Pairs("Select TestName, PurchasePrice From TestRates Where PartyID=50 Order By TestName"))
 
         f.GridLoad()
         Dim sExcel As String = Path.Combine(Application.StartupPath, "Excel")
@@ -63,8 +63,8 @@ Public Class RatesAndSettingsTests
         f.txtNoOfRecords.Text = "3"
         Answer("OK")
         f.cmdImportData.PerformClick()
-        Assert.Equal("Blood Sugar=70 Haemoglobin=100 Thyroid Profile=650", Rates("Select TestName, PurchasePrice From TestRates Where PartyID=50 Order By TestName"))
-        Assert.Equal("3=Thyroid Profile", Rates("Select TestID, TestName From Test Where TestName='Thyroid Profile'"))
+        Assert.Equal("Blood Sugar=70 Haemoglobin=100 Thyroid Profile=650", Pairs("Select TestName, PurchasePrice From TestRates Where PartyID=50 Order By TestName"))
+        Assert.Equal("3=Thyroid Profile", Pairs("Select TestID, TestName From Test Where TestName='Thyroid Profile'"))
         Assert.Contains("3 records sucessfully fetched", Shown.Last())
     End Sub
 
@@ -76,7 +76,7 @@ Public Class RatesAndSettingsTests
         f.GridLoad()
         Answer("Yes", "OK")
         f.cmdDelete.PerformClick()
-        Assert.Equal("51=95", Rates("Select PartyID, PurchasePrice From TestRates"))
+        Assert.Equal("51=95", Pairs("Select PartyID, PurchasePrice From TestRates"))
         Assert.Contains("Party Rates Setting Deleted", Shown.Last())
     End Sub
 
@@ -93,7 +93,7 @@ Public Class RatesAndSettingsTests
         ' 75 + 10% = 82.5, rounded half to even.
         Assert.Equal(82.0, f.Grid.Rows(0).Cells(3).Value)
         f.cmdSave.PerformClick()
-        Assert.Equal("Blood Sugar=82 Haemoglobin=132", Rates("Select TestName, SplRate From PartyRates Where AccountID=60 And PartyID=50 Order By TestName"))
+        Assert.Equal("Blood Sugar=82 Haemoglobin=132", Pairs("Select TestName, SplRate From PartyRates Where AccountID=60 And PartyID=50 Order By TestName"))
     End Sub
 
     <Fact>
@@ -107,8 +107,8 @@ Public Class RatesAndSettingsTests
         f.Grid.Rows(1).Cells(2).Value = "650"
         Raise(f.lblReset, "OnClick", EventArgs.Empty)
         f.cmdSave.PerformClick()
-        Assert.Equal("CBC=0 LFT=1", Rates("Select SubGroupName, PrintSrNo From SubGroup Order By SubGroupName"))
-        Assert.Equal("CBC=300 LFT=650", Rates("Select SubGroupName, Cost From SubGroup Order By SubGroupName"))
+        Assert.Equal("CBC=0 LFT=1", Pairs("Select SubGroupName, PrintSrNo From SubGroup Order By SubGroupName"))
+        Assert.Equal("CBC=300 LFT=650", Pairs("Select SubGroupName, Cost From SubGroup Order By SubGroupName"))
     End Sub
 
     <Fact>
@@ -149,11 +149,11 @@ Public Class RatesAndSettingsTests
         f.dtpToDate.Value = #6/30/2026#
         Answer("Yes", "1")
         f.cmdDelete.PerformClick()
-        Assert.Equal("5=5 6=6 7=7", Rates("Select VoucherID, VoucherID From Voucher Order By VoucherID"))
+        Assert.Equal("5=5 6=6 7=7", Pairs("Select VoucherID, VoucherID From Voucher Order By VoucherID"))
         Answer("Yes", "123456789", "OK")
         f.cmdDelete.PerformClick()
         For Each sTable As String In {"BillMaster", "[Transaction]", "Transaction1", "Voucher", "Ledger"}
-            Assert.Equal("5=5 7=7", Rates("Select VoucherID, VoucherID From " & sTable & " Order By VoucherID"))
+            Assert.Equal("5=5 7=7", Pairs("Select VoucherID, VoucherID From " & sTable & " Order By VoucherID"))
         Next
     End Sub
 
