@@ -572,6 +572,8 @@ ErrHandler:
     End Function
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
+        Dim wsDao As DAO.Workspace
+        Dim blnTrans As Boolean
         On Error GoTo ErrHandlers
         ' An open notes panel means its text has not reached the grid yet, so saving is refused
         ' until it is closed.
@@ -597,8 +599,14 @@ ErrHandler:
             Exit Sub
         End If
         ' The record is saved and the print data loaded before the user is asked about printing,
-        ' so the print list is ready on Yes.
+        ' so the print list is ready on Yes. The rewrite runs in one transaction: if a write
+        ' fails, the deletes and writes already run are rolled back and the old voucher stays.
+        wsDao = New DAO.DBEngine().Workspaces(0)
+        wsDao.BeginTrans()
+        blnTrans = True
         Call GetSaveRecord()
+        wsDao.CommitTrans()
+        blnTrans = False
         Call GetPrintRecord()
         Call GetPrintLoadTestGroup()
         MsgBox("Test Report Saved", vbInformation, "")
@@ -615,5 +623,9 @@ ErrHandler:
         Exit Sub
 ErrHandlers:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, vbOKOnly)
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
     End Sub
 End Class

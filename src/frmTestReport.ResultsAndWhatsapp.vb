@@ -49,10 +49,9 @@ Partial Public Class frmTestReport
         GetPrintToTestSelection()
         Dim vmob As String
         vmob = InputBox("Enter Patient Mobile Number", "Whatsapp No.", Me.txtMobileNo.Text)
-        Me.txtMobileNo.Text = vmob
-        ' Cancel also returns "", which stops the send, but the mobile box has already been
-        ' cleared.
+        ' Cancel also returns "", which stops the send and leaves the mobile box as it was.
         If vmob = "" Then Exit Sub
+        Me.txtMobileNo.Text = vmob
         ' Clears the queue so that the wa table holds only the row added for this send when wa.exe
         ' starts.
         cnDaoWhatsappDB.Execute("Delete * From Wa")
@@ -62,8 +61,8 @@ Partial Public Class frmTestReport
         GetPrintToTestSelection()
         Dim vmob As String
         vmob = InputBox("Enter Doctor Mobile Number", "Whatsapp No.", Me.txtDoctorMobile.Text)
-        Me.txtDoctorMobile.Text = vmob
         If vmob = "" Then Exit Sub
+        Me.txtDoctorMobile.Text = vmob
         cnDaoWhatsappDB.Execute("Delete * From Wa")
         GetSendDirectWhatsapp(Me.txtDoctorMobile.Text)
     End Sub
@@ -90,13 +89,15 @@ Partial Public Class frmTestReport
                         ' A row's value is substituted only when InStr returns 0, meaning the
                         ' row's name does not contain the formula text.
                         F1 = InStr(Grid.Rows(VId).Cells(2).Value, vForm)
+                        ' The name is replaced with its braces, so a name inside a longer one
+                        ' ("HDL" in "{HDL Cholesterol}") is left alone.
                         If F1 = 0 Then
-                            vForm = Replace(vForm, Grid.Rows(VId).Cells(2).Value, Val(Grid.Rows(VId).Cells(3).Value))
+                            vForm = Replace(vForm, "{" & Grid.Rows(VId).Cells(2).Value & "}", Val(Grid.Rows(VId).Cells(3).Value))
                         End If
                     End If
                 Next
-                ' Braces are removed only after substitution. For example, "{HB}*2" with HB = 12
-                ' becomes "{12}*2", then "12*2", which evaluates to 24.
+                ' Braces left after substitution are removed. For example, "{HB}*2" with HB = 12
+                ' becomes "12*2", which evaluates to 24.
                 vForm = Replace(Replace(vForm, "}", ""), "{", "")
                 Dim e As MSScriptControl.ScriptControl
                 e = New MSScriptControl.ScriptControl

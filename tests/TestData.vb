@@ -61,6 +61,12 @@ Module TestData
         rs.Update()
     End Sub
 
+    ' Holds a column to Jet's Text(255) size, which the SQLite files don't keep: a longer value
+    ' can't be written, as in Jet.
+    Sub LimitText(ByVal sTable As String, ByVal sColumn As String)
+        cnDao.Execute("Create Trigger [Limit" & sTable & sColumn & "] Before Insert On [" & sTable & "] When length(NEW.[" & sColumn & "]) > 255 Begin Select Raise(Abort, 'The field is too small to accept the amount of data you attempted to add.'); End")
+    End Sub
+
     Function Count(ByVal sql As String) As Integer
         Return cnDao.OpenRecordset(sql).RecordCount
     End Function

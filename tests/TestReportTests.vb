@@ -67,6 +67,30 @@ Public Class TestReportTests
         Assert.Equal(3, Count("Select * From [Transaction]"))
         OpenFromList(True)
         Assert.Equal("12", TestRow("Haemoglobin").Cells(3).Value)
+
+        ' A re-save that can't be written leaves the saved report as it was.
+        LimitText("Voucher", "PatientName")
+        TR.txtPatientName.Text = New String("A"c, 256)
+        Answer("OK")
+        TR.cmdSave.PerformClick()
+        Assert.Contains("too small", Shown(Shown.Count - 1))
+        Assert.Equal(1, Count("Select * From Voucher Where PatientName='Asha Patil'"))
+        Assert.Equal(1, Count("Select * From BillMaster"))
+        Assert.Equal(3, Count("Select * From [Transaction] Where PatientName='Asha Patil'"))
+    End Sub
+
+    <Fact>
+    Public Sub AFormulaTakesEachTestByItsWholeName()
+        cnDao.Execute("Update [Transaction] Set TestName='Haemoglobin Index' Where TestID=102")
+        cnDao.Execute("Update Formula Set FormulaName='{Haemoglobin Index}-{Haemoglobin}' Where TestID=103")
+        OpenFromList(False)
+        TypeResult("Haemoglobin", "12")
+        TypeResult("Haemoglobin Index", "20")
+        TR.Grid.CurrentCell = TestRow("PCV").Cells(3)
+        TR.Grid.BeginEdit(True)
+        TR.GetCalculateResult()
+        TR.Grid.EndEdit()
+        Assert.Equal("8", TestRow("PCV").Cells(3).Value)
     End Sub
 
     <Fact>
@@ -116,6 +140,9 @@ Public Class TestReportTests
         Assert.Contains("Asha Patil", IO.File.ReadAllText(sPrinted))
 
         GetCountryCode = "91"
+        Answer("")
+        TR.cmdPWhastapp.PerformClick()
+        Assert.Equal("9800000001", TR.txtMobileNo.Text)
         Answer("9800000001")
         TR.cmdPWhastapp.PerformClick()
         rs = cnDaoWhatsappDB.OpenRecordset("Select * From wa")
