@@ -185,12 +185,18 @@ Public Class frmDoctor
         ' Any failure during saving jumps to the message at the end, showing the error number and
         ' description.
         On Error GoTo m : Dim rp As DAO.Recordset, rp1 As DAO.Recordset
+        Dim wsDao As DAO.Workspace, blnTrans As Boolean
         If Trim(txtDoctorName.Text) = "" Then
             MsgBox("Fill Up Doctor Name", vbInformation)
             txtDoctorName.Focus()
             Exit Sub
         Else
             If already() = False Then Exit Sub
+            ' The writes run in one transaction. If the row can't be added again, m rolls back
+            ' the renames and the delete, so an edited doctor keeps the stored account.
+            wsDao = New DAO.DBEngine().Workspaces(0)
+            wsDao.BeginTrans()
+            blnTrans = True
             If Val(txtDoctorID.Text) = 0 Then
                 ida()
             Else
@@ -229,6 +235,8 @@ Public Class frmDoctor
             rp1.Close()
             rp.Update()
             rp.Close()
+            wsDao.CommitTrans()
+            blnTrans = False
             MsgBox("Doctor has been Added", vbInformation)
             ' Remembered for FormClosed, which selects this name on the patient entry form.
             GetPickName = Me.txtDoctorName.Text
@@ -237,6 +245,10 @@ Public Class frmDoctor
         Exit Sub
     m:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, vbInformation, "")
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
         Resume n
     n:
         On Error Resume Next

@@ -374,8 +374,18 @@ ErrHand:
             MsgBox("Please Select Account Name", MsgBoxStyle.Information, "")
             Exit Sub
         End If
-        ' Printing and test report entry below run only after this call returns.
-        GetSaveRecord()
+        ' Printing and test report entry below run only after this call returns. An edit
+        ' rewrites the voucher in one transaction: if a write fails, the deletes and writes
+        ' already run are rolled back, so the old voucher stays, and the error goes on as before.
+        Dim wsDao As DAO.Workspace = New DAO.DBEngine().Workspaces(0)
+        wsDao.BeginTrans()
+        Try
+            GetSaveRecord()
+            wsDao.CommitTrans()
+        Catch
+            wsDao.Rollback()
+            Throw
+        End Try
 
         If GetAskSlipPrint = "Ask then Preview" Or GetAskSlipPrint = "Ask then Print" Or GetAskSlipPrint = "Use Multiple Format" Then
             ' Sets the report file, the mobile number (quotes doubled) and the source table name

@@ -310,7 +310,18 @@ Partial Public Class frmSampleEntry
             Exit Sub
         End If
 
-        GetSaveRecord()
+        ' An edit rewrites the voucher in one transaction: if a write fails, the deletes and
+        ' writes already run are rolled back, so the old voucher stays, and the error goes on as
+        ' before.
+        Dim wsDao As Workspace = New DBEngine().Workspaces(0)
+        wsDao.BeginTrans()
+        Try
+            GetSaveRecord()
+            wsDao.CommitTrans()
+        Catch
+            wsDao.Rollback()
+            Throw
+        End Try
         MsgBox("Sale Transaction Saved", MsgBoxStyle.Information)
         ' The report name and the party mobile number are written to the Path table before the
         ' print prompt. Single quotes are doubled so the number cannot break the SQL string, and

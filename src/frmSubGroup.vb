@@ -176,6 +176,8 @@ Errhand:
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         On Error GoTo Errhand
         Dim Rs As DAO.Recordset
+        Dim wsDao As DAO.Workspace
+        Dim blnTrans As Boolean
         If Trim(txtTestGroupName.Text) = "" Then
             MsgBox("Fill Up TestGrouping", vbInformation)
             txtTestGroupName.Focus()
@@ -186,7 +188,11 @@ Errhand:
 
         ' A blank or zero ID means a new entry, so ida assigns the next number. Any other ID is an
         ' edit, which removes the stored row and adds it again below under the same ID, with every
-        ' field taken from the form.
+        ' field taken from the form. Both run in one transaction, so if the row can't be added
+        ' again, Errhand rolls back the delete.
+        wsDao = New DAO.DBEngine().Workspaces(0)
+        wsDao.BeginTrans()
+        blnTrans = True
         If Val(txtTestGroupID.Text) = 0 Then
             Call ida()
         Else
@@ -210,6 +216,8 @@ Errhand:
         Rs.Fields("Notes").Value = txtNotes.Text
         Rs.Update(1, False)
         Rs.Close()
+        wsDao.CommitTrans()
+        blnTrans = False
 
         MsgBox("Sub Group has been Added", vbInformation)
 
@@ -218,6 +226,10 @@ Errhand:
         Exit Sub
 Errhand:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, vbInformation, "")
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
         Exit Sub
     End Sub
     ''' <summary>

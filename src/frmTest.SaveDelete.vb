@@ -160,6 +160,13 @@ Partial Public Class frmTest
 
         Dim Test As Recordset
         Dim VRow As Integer
+        Dim wsDao As Workspace
+        Dim blnTrans As Boolean
+        ' The writes run in one transaction. If one fails, err2 rolls back those already run, so
+        ' an edited sub-group keeps its stored rows.
+        wsDao = New DBEngine().Workspaces(0)
+        wsDao.BeginTrans()
+        blnTrans = True
         ' Any caption other than "&Save" takes the replace path.
         If cmdSave.Text = "&Save" Then
             Call GetSubGroupIda()
@@ -237,11 +244,17 @@ Partial Public Class frmTest
             Test.Update()
         Next
         Test.Close()
+        wsDao.CommitTrans()
+        blnTrans = False
         MsgBox("Test has been Added", MsgBoxStyle.Information)
         Call CleanBox()
         Exit Sub
 err2:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, MsgBoxStyle.Information)
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
     End Sub
     ''' <summary>
     ''' Puts the form back into insert mode. The blank sub-group ID makes the duplicate-name check

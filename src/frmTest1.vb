@@ -127,6 +127,8 @@ ErrHand:
         myset_Dao.Close()
     End Function
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+        Dim wsDao As DAO.Workspace
+        Dim blnTrans As Boolean
         On Error GoTo ErrHand
         If txtTestName.Text = "" Then
             MsgBox("Fill Up CarteType Name", MsgBoxStyle.Information)
@@ -136,13 +138,24 @@ ErrHand:
         If Not already() Then
             Exit Sub
         End If
+        ' The save runs in one transaction. If the new row can't be added, ErrHand rolls back
+        ' the delete and renames, so an edited test keeps its stored row.
+        wsDao = New DAO.DBEngine().Workspaces(0)
+        wsDao.BeginTrans()
+        blnTrans = True
         Call GetSaveRecord()
+        wsDao.CommitTrans()
+        blnTrans = False
         GetPickName = txtTestName.Text
         MsgBox("New Test has been Added", MsgBoxStyle.Information)
         Call CleanBox()
         Exit Sub
 ErrHand:
         MsgBox("Error " & Err.Number & Chr(13) & " " & Err.Description, MsgBoxStyle.Information, "")
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
     End Sub
 
 

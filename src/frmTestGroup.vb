@@ -153,12 +153,19 @@ loadErr:
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         On Error GoTo SaveErr
         Dim QdName As DAO.QueryDef
+        Dim wsDao As DAO.Workspace
+        Dim blnTrans As Boolean
         If Trim(txtTestGroupName.Text) = "" Then
             MsgBox("Fill Up TestGroup", MsgBoxStyle.Information)
             txtTestGroupName.Focus()
             Exit Sub
         End If
         If already() = False Then Exit Sub
+        ' The writes run in one transaction. If the row can't be added again, SaveErr rolls back
+        ' the delete and the renames, so an edited group keeps its stored row.
+        wsDao = New DAO.DBEngine().Workspaces(0)
+        wsDao.BeginTrans()
+        blnTrans = True
         If Val(txtTestGroupID.Text) = 0 Then
             Call ida()
         Else
@@ -183,12 +190,18 @@ loadErr:
         rd.Fields("TestGroupName").Value = txtTestGroupName.Text
         rd.Update()
         rd.Close()
+        wsDao.CommitTrans()
+        blnTrans = False
         MsgBox("Test Group Saved", MsgBoxStyle.Information)
         GetPickName = txtTestGroupName.Text
         Call CleanBox()
         Exit Sub
 SaveErr:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, MsgBoxStyle.Information, "")
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
     End Sub
 
     Function CleanBox()

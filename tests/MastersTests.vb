@@ -78,6 +78,15 @@ Public Class MastersTests
         Assert.Equal("&Update", Test.cmdSave.Text)
         Assert.Equal(2, Test.Grid.Rows.Count)
         Assert.Equal("2 - 7", Test.Grid.Rows(0).Cells(9).Value)
+
+        ' An edit that can't be written leaves the group and its tests as they were.
+        LimitText("SubGroup", "SubGroupName")
+        Test.txtSubGroupName.Text = New String("B"c, 256)
+        Answer("OK")
+        Test.cmdSave.PerformClick()
+        Assert.Contains("too small", Shown(Shown.Count - 1))
+        Assert.Equal("Blood Count", Value("Select SubGroupName From SubGroup"))
+        Assert.Equal(2, Count("Select * From Test Where SubGroupName='Blood Count'"))
     End Sub
 
     <Fact>
@@ -121,6 +130,32 @@ Public Class MastersTests
         Group.cmdDelete.PerformClick()
         Assert.Equal("Can't be Delete: This Master has been use in Transaction Can't be Deleted", Shown(Shown.Count - 1))
         Assert.False(cnDao.OpenRecordset("Select * From TestGroup").EOF)
+
+        ' A rename that can't be written leaves the group and the names in its tests.
+        LimitText("TestGroup", "TestGroupName")
+        Group.txtTestGroupName.Text = New String("H"c, 256)
+        Answer("OK")
+        Group.cmdSave.PerformClick()
+        Assert.Contains("too small", Shown(Shown.Count - 1))
+        Assert.Equal("Hematology", Value("Select TestGroupName From TestGroup"))
+        Assert.Equal("Hematology", Value("Select TestGroupName From Test"))
+    End Sub
+
+    <Fact>
+    Public Sub SubGroupMasterSavesAndAnEditThatCantBeWrittenKeepsTheRow()
+        Dim SubGroup As frmSubGroup = ShowChild(FensaTia.My.MyProject.Forms.frmSubGroup)
+        SubGroup.txtTestGroupName.Text = "Routine"
+        Answer("OK")
+        SubGroup.cmdSave.PerformClick()
+        Assert.Equal("Y", Value("Select UnderGroup From TestGroup Where TestGroupName='Routine'"))
+        LimitText("TestGroup", "TestGroupName")
+        LyEdit = 1
+        LvEditSubGroup()
+        SubGroup.txtTestGroupName.Text = New String("R"c, 256)
+        Answer("OK")
+        SubGroup.cmdSave.PerformClick()
+        Assert.Contains("too small", Shown(Shown.Count - 1))
+        Assert.Equal("Routine", Value("Select TestGroupName From TestGroup"))
     End Sub
 
     <Fact>
@@ -131,6 +166,16 @@ Public Class MastersTests
         Test1.cmdSave.PerformClick()
         Assert.Equal("Urine Routine", Value("Select TestName From Test Where TestID=1"))
         Assert.Equal("Urine Routine", Test1.Grid.Rows(0).Cells(1).Value)
+
+        ' An edit that can't be written leaves the test as it was.
+        LimitText("Test", "TestName")
+        LyEdit = 1
+        LvEditTest1()
+        Test1.txtTestName.Text = New String("U"c, 256)
+        Answer("OK")
+        Test1.cmdSave.PerformClick()
+        Assert.Contains("too small", Shown(Shown.Count - 1))
+        Assert.Equal("Urine Routine", Value("Select TestName From Test Where TestID=1"))
     End Sub
 
     <Fact>
@@ -214,6 +259,15 @@ Public Class MastersTests
         Doctor.cmdDelete.PerformClick()
         Assert.Equal("Can't be Delete: This Master has been use in Transaction Can't be Deleted", Shown(Shown.Count - 1))
         Assert.Equal(1, cnDao.OpenRecordset("Select * From Account Where AccountID=1001").RecordCount)
+
+        ' An edit that can't be written leaves the doctor and the name on the bills.
+        LimitText("Account", "AccountName")
+        Doctor.txtDoctorName.Text = New String("A"c, 256)
+        Answer("OK")
+        Doctor.cmdSave.PerformClick()
+        Assert.Contains("too small", Shown(Shown.Count - 1))
+        Assert.Equal("Asha Verma", Value("Select AccountName From Account Where AccountID=1001"))
+        Assert.Equal("Asha Verma", Value("Select DoctorName From [Transaction]"))
     End Sub
 
     <Fact>

@@ -86,6 +86,16 @@ Public Class PatientEntryTests
         Assert.Equal(3, Count("Select * From [Transaction]"))
         Assert.Equal(5, Count("Select * From Ledger"))
         Assert.Equal(1, Count("Select * From Patient"))
+
+        ' A re-save that can't be written leaves the voucher as it was.
+        LimitText("Voucher", "PatientName")
+        LvEditPatientEntry()
+        PE.txtPatientName.Text = New String("A"c, 256)
+        Assert.ThrowsAny(Of Exception)(Sub() PE.cmdSave.PerformClick())
+        Assert.Equal(1, Count("Select * From Voucher Where Age='35'"))
+        Assert.Equal(5, Count("Select * From Transaction1"))
+        Assert.Equal(5, Count("Select * From Ledger"))
+        Assert.Equal(1, Count("Select * From Patient"))
     End Sub
 
     <Fact>

@@ -272,5 +272,14 @@ Public Class SampleEntryTests
         rs.MoveNext()
         Assert.Equal("2 Ravi Kumar CBC 250.25", rs!TransactionID.Value & " " & rs!PatientName.Value & " " & rs!TestName.Value & " " & rs!Cost.Value)
         Assert.Equal(2, rs.RecordCount)
+
+        ' A re-save that can't be written leaves the voucher as it was.
+        f.cmdLast.PerformClick()
+        LimitText("Voucher", "AccountName")
+        f.txtAccountName.Text = New String("A"c, 256)
+        Assert.ThrowsAny(Of Exception)(Sub() f.cmdSave.PerformClick())
+        Assert.Equal(2, Count("Select * From [Transaction]"))
+        Assert.Equal(1, Count("Select * From Voucher"))
+        Assert.Equal(1, Count("Select * From BillMaster"))
     End Sub
 End Class
