@@ -72,10 +72,12 @@ PROC_ERR:
     Private Function GetTestCompanyID()
         Dim rsDoc As DAO.Recordset
         ' Single quotes are doubled so a name such as O'Neil stays inside the literal. If no
-        ' account matches, txtPartyID keeps whatever it held before.
+        ' account matches, txtPartyID is cleared, so no other company's rates are read or replaced.
         rsDoc = cnDao.OpenRecordset("Select AccountID From Account Where AccountName Like '" & Replace(cboPartyName.Text, "'", "''") & "'")
         If rsDoc.EOF = False Then
             txtPartyID.Text = rsDoc.Fields("AccountID").Value & ""
+        Else
+            txtPartyID.Text = ""
         End If
         rsDoc.Close()
     End Function
@@ -128,6 +130,8 @@ PROC_ERR:
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdSave.Click
+        Dim wsDao As DAO.Workspace
+        Dim blnTrans As Boolean
         On Error GoTo PROC_ERR
         If cboPartyName.Text = "" Then
             MsgBox("Enter Test Company")
@@ -135,7 +139,11 @@ PROC_ERR:
         End If
         GetTestCompanyID()
         ' Saving replaces the whole set. All of the company's rates are removed first and every
-        ' grid row is written back, including rows still showing the default price.
+        ' grid row is written back, including rows still showing the default price. This runs in
+        ' one transaction, so if a row can't be written, PROC_ERR rolls back the delete.
+        wsDao = New DAO.DBEngine().Workspaces(0)
+        wsDao.BeginTrans()
+        blnTrans = True
         cnDao.Execute("Delete * From [TestRates] Where PartyID = " & Val(txtPartyID.Text) & "")
         Dim rsDoc As DAO.Recordset
         rsDoc = cnDao.OpenRecordset("Select * From [TestRates] Order By PartyID")
@@ -151,11 +159,17 @@ PROC_ERR:
             rsDoc.Update()
         Next i
         rsDoc.Close()
+        wsDao.CommitTrans()
+        blnTrans = False
         MsgBox("Test Rates Saved Sucessfully", MsgBoxStyle.Information, "")
         Clean()
         Exit Sub
 PROC_ERR:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, MsgBoxStyle.Information, "")
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
     End Sub
 
     Function Clean()
@@ -194,7 +208,8 @@ PROC_ERR:
         rgTitle = Nothing
         xlSheet = Nothing
         xlBook = Nothing
-        xlApp.Quit()
+        ' The shown workbook is under the user's control, so Excel stays open with it.
+        If Not xlApp.UserControl Then xlApp.Quit()
         xlApp = Nothing
         Exit Sub
 PROC_ERR:
@@ -214,6 +229,8 @@ PROC_ERR:
     End Function
 
     Function GetImportData()
+        Dim wsDao As DAO.Workspace
+        Dim blnTrans As Boolean
         On Error GoTo PROC_ERR
         GetTestCompanyID()
         If txtNoOfRecords.Text = "" Then
@@ -226,7 +243,11 @@ PROC_ERR:
         Dim xlBook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Open(txtPath.Text)
         Dim xlSheet As Microsoft.Office.Interop.Excel.Worksheet = xlBook.Sheets(1)
         ' All of this company's rates are removed before the sheet is read. Tests missing from the
-        ' sheet fall back to their default price afterwards.
+        ' sheet fall back to their default price afterwards. The import runs in one transaction,
+        ' so if a row fails, PROC_ERR rolls back the delete and the rows already written.
+        wsDao = New DAO.DBEngine().Workspaces(0)
+        wsDao.BeginTrans()
+        blnTrans = True
         cnDao.Execute("Delete * From [TestRates] Where PartyID = " & Val(txtPartyID.Text) & "")
         ' Row 1 is the header, matching the export layout: names are in column 2 and costs in
         ' column 3.
@@ -280,6 +301,11 @@ PROC_ERR:
             End If
         Loop
 
+        wsDao.CommitTrans()
+        blnTrans = False
+        ' The workbook is closed and Excel quit here, and also when a row fails.
+        xlBook.Close(False)
+        xlApp.Quit()
         ' The message shows the count typed in, not the number of rows actually read.
         i = Val(txtNoOfRecords.Text)
         MsgBox("" & i & " records sucessfully fetched")
@@ -289,6 +315,12 @@ PROC_ERR:
         Exit Function
 PROC_ERR:
         MsgBox("Error " & Err.Number & vbCr & " " & Err.Description, MsgBoxStyle.Information, "")
+        If blnTrans Then
+            blnTrans = False
+            wsDao.Rollback()
+        End If
+        If xlBook IsNot Nothing Then xlBook.Close(False)
+        If xlApp IsNot Nothing Then xlApp.Quit()
     End Function
     Private Sub cmdImport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdImport.Click
         fraImport.Visible = True

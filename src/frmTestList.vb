@@ -284,7 +284,8 @@ er:
         xlWS = Nothing
         xlSheet = Nothing
         xlBook = Nothing
-        xlApp.Quit()
+        ' The shown workbook is under the user's control, so Excel stays open with it.
+        If Not xlApp.UserControl Then xlApp.Quit()
         xlApp = Nothing
 
         Exit Sub
@@ -411,6 +412,8 @@ er:
         End If
 
         Dim ObjExcel As Excel.Application = New Excel.Application()
+        ' The workbook is closed and Excel quit at the end, and also when a row fails.
+        On Error GoTo ImportErr
 
         Dim WbExcel1 As Excel.Workbook = ObjExcel.Workbooks.Open(txtPath.Text)
         ' Only the sheet named SHEET1 is read. Row 1 is treated as headers and skipped.
@@ -523,10 +526,15 @@ er:
         ' This reports the value typed in the box, which is also the number of rows read.
         MsgBox(xCount & " records sucessfully fetched")
         fraImport.Visible = False
+        WbExcel1.Close(False)
+        ObjExcel.Quit()
 
 
         Exit Function
-
+ImportErr:
+        MsgBox("Error " & Err.Number & vbCr & " " & Err.Description)
+        If WbExcel1 IsNot Nothing Then WbExcel1.Close(False)
+        ObjExcel.Quit()
     End Function
 
     Private Sub cmdImportData_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdImportData.Click

@@ -55,7 +55,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         ' A new book with one empty sheet, Sheet1; in a visible Application it is shown (saved) at once.
         Public Function Add(Optional ByVal Template As Object = Nothing) As Workbook
-            Dim oBook As New Workbook(True)
+            Dim oBook As New Workbook(True) With {.Owner = Me}
             oBook.Sheets.Items.Add(New Worksheet("Sheet1"))
             Items.Add(oBook)
             If App.Visible Then oBook.SaveShown()
@@ -67,7 +67,7 @@ Namespace Microsoft.Office.Interop.Excel
             Dim sFile As String = Filename
             If Path.DirectorySeparatorChar = "/"c Then sFile = sFile.Replace("\"c, "/"c)
             If Not File.Exists(sFile) Then Throw New FileNotFoundException("'" & Filename & "' could not be found.", Filename)
-            Dim oBook As New Workbook(False)
+            Dim oBook As New Workbook(False) With {.Owner = Me}
             For Each sName As String In MiniExcel.GetSheetNames(sFile)
                 Dim oSheet As New Worksheet(sName)
                 Dim r As Integer = 0
@@ -105,6 +105,7 @@ Namespace Microsoft.Office.Interop.Excel
 
     Public Class Workbook
         Friend ReadOnly Made As Boolean
+        Friend Owner As Workbooks
         Private SavedAs As String
         Public ReadOnly Property Sheets As New Sheets
 
@@ -117,6 +118,11 @@ Namespace Microsoft.Office.Interop.Excel
                 Return Sheets.Items(0)
             End Get
         End Property
+
+        ' Closes the book without saving: it leaves the application's open books.
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
+            Owner.Items.Remove(Me)
+        End Sub
 
         ' The first save picks the first free Excel\Book<n>.xlsx; later saves rewrite that file.
         Friend Sub SaveShown()

@@ -66,6 +66,15 @@ Public Class RatesAndSettingsTests
         Assert.Equal("Blood Sugar=70 Haemoglobin=100 Thyroid Profile=650", Pairs("Select TestName, PurchasePrice From TestRates Where PartyID=50 Order By TestName"))
         Assert.Equal("3=Thyroid Profile", Pairs("Select TestID, TestName From Test Where TestName='Thyroid Profile'"))
         Assert.Contains("3 records sucessfully fetched", Shown.Last())
+
+        ' A save that can't be written leaves the company's rates as they were.
+        LimitText("TestRates", "TestName")
+        cnDao.Execute("Update Test Set TestName='" & New String("T"c, 256) & "' Where TestID=3")
+        f.GridLoad()
+        Answer("OK")
+        f.cmdSave.PerformClick()
+        Assert.Contains("too small", Shown.Last())
+        Assert.Equal("Blood Sugar=70 Haemoglobin=100 Thyroid Profile=650", Pairs("Select TestName, PurchasePrice From TestRates Where PartyID=50 Order By TestName"))
     End Sub
 
     <Fact>
