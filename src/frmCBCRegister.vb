@@ -129,9 +129,13 @@ Public Class frmCBCRegister
             Vch = "OT1 Like '" & txtSearch1.Text & "*'"
 
         End If
+        ' CBCVoucher holds the patient and doctor names only, so a search on another field keeps
+        ' every entry of the dates.
+        If cboSearch.Text <> "PatientName" And cboSearch.Text <> "DoctorName" Then VouchSelect = "1=1"
+        If cboSearch1.Text <> "PatientName" And cboSearch1.Text <> "DoctorName" Then Vch = "1=1"
         ' Jet reads dates inside # delimiters, and the yyyy-MM-dd form has no month name or
         ' locale separator, so it reads the same whatever the locale. Between includes both end dates.
-        ds = cnDao.OpenRecordset("Select * From [CBCVoucher] Where TransactionType ='CBC Entry' And EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "#  Order By EntryDate,VchNo")
+        ds = cnDao.OpenRecordset("Select * From [CBCVoucher] Where TransactionType ='CBC Entry' And EntryDate Between #" & Format(dtpFromDate.Value, "yyyy-MM-dd") & "#And#" & Format(dtpToDate.Value, "yyyy-MM-dd") & "# And " & VouchSelect & " And " & Vch & " Order By EntryDate,VchNo")
         Lv1.Items.Clear()
         Do While ds.EOF = False
             stritem = Lv1.Items.Count + 1

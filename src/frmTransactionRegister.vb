@@ -197,6 +197,9 @@ Public Class frmTransactionRegister
                 Lis.SubItems(11).Text = rsr("ContactNo").Value & ""
                 Lis.SubItems(12).Text = rsr("Age").Value & ""
                 Lis.SubItems(13).Text = rsr("Sex").Value & ""
+                ' The bill's basic amount (the tests' charges, kept in TotalWeight) goes on the
+                ' voucher's first row only, so the total counts each bill once.
+                If Lis.SubItems(1).Text <> "" Then Lis.SubItems(15).Text = Format(Val(rsr("TotalWeight").Value & ""), "0.00")
             End If
             rsr.Close()
             rsr = Nothing
@@ -219,7 +222,7 @@ ER:
         txtV1.Text = Val(Lv1.Items.Count)
         For i As Integer = 0 To Lv1.Items.Count - 1
             ' Val gives 0 for text that does not start with a number, so such rows add nothing.
-            txtV2.Text = Format(CDbl(txtV2.Text) + Val(Lv1.Items(i).SubItems(10).Text), "0.00")
+            txtV2.Text = Format(CDbl(txtV2.Text) + Val(Lv1.Items(i).SubItems(15).Text), "0.00")
 
         Next
 

@@ -139,6 +139,12 @@ Public Class CBCEntryTests
         f.cmdOK.PerformClick()
         Assert.Equal({"2", "700.00", "550.00", "150.00"}, {f.txtTotal2.Text, f.txtTotal3.Text, f.txtTotal4.Text, f.txtTotal5.Text})
         Assert.Equal(4, Shown.Count)
+        f.cboSearch.Text = "PatientName"
+        f.txtSearch.Text = "ram"
+        f.cmdOK.PerformClick()
+        Assert.Equal("Ramesh Kumar", f.Lv1.Items.Cast(Of ListViewItem).Single().SubItems(3).Text)
+        f.txtSearch.Text = ""
+        f.cmdOK.PerformClick()
 
         f.Lv1.Items(1).Selected = True
         GetType(frmCBCRegister).GetMethod("Lv1_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.Lv1, EventArgs.Empty})

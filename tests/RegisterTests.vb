@@ -94,7 +94,7 @@ Public Class RegisterTests
         cnDao.Execute("Update Voucher Set City=Null Where PatientName='Asha Patil'")
         Dim f As frmTransactionRegister = FensaTia.My.MyProject.Forms.frmTransactionRegister
         Assert.Equal({"Haemoglobin", "Cholesterol", "Haemoglobin", "Cholesterol"}, Rows(f).Select(Function(r) r.Split("|"c)(4)))
-        Assert.Equal("4", f.txtV1.Text)
+        Assert.Equal("4 / 1600.00", Total(f))
         f.Lv1.Items(0).Selected = True
         TestData.Raise(f, "Lv1_KeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal("Asha Patil", FensaTia.My.MyProject.Forms.frmTestReport.txtPatientName.Text)
