@@ -329,7 +329,7 @@ ErrHandler:
         On Error GoTo ErrHandler
         Dim RetVal As String
         RetVal = InputBox("Enter Delete Password")
-        If RetVal = "1" Then
+        If RetVal = My.Settings.DeletePassword Then
             ' The prompt shows the date so the user can check which voucher will be removed.
             If MsgBox("Date: " & Format(dtpDate.Value, "dd-MM-yyyy") & vbCr & "Type: CBC Entry" & vbCr & "Are you sure you want to Delete this Voucher?", vbYesNo + vbQuestion, "") = vbYes Then
                 ' Only the voucher, detail and ledger rows for this VoucherID are deleted.

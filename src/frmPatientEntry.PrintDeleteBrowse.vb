@@ -136,7 +136,7 @@ L0:
         Dim wsDao As DAO.Workspace
         Dim blnTrans As Boolean
         InputPassword = InputBox("Enter Delete Password")
-        If InputPassword = "1" Then
+        If InputPassword = My.Settings.DeletePassword Then
 1:
             ' Only a Yes answer deletes anything. No, or cancelling the password box, leaves the
             ' voucher untouched.

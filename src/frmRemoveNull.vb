@@ -25,7 +25,7 @@ Public Class frmRemoveNull
             ' untouched.
             If s = "0" Then
             ElseIf s = "" Then
-            ElseIf s = "123456789" Then
+            ElseIf s = My.Settings.DeleteAllPassword Then
                 ' Each Execute is a separate statement with no enclosing transaction, so an error
                 ' midway leaves the tables before it already emptied.
                 cnDao.Execute("Delete * From [Transaction]")
@@ -48,7 +48,7 @@ Public Class frmRemoveNull
             s = InputBox("Enter Password to Delete All entries", "")
             If s = "0" Then
             ElseIf s = "" Then
-            ElseIf s = "123456789" Then
+            ElseIf s = My.Settings.DeleteAllPassword Then
                 ' Both dates are sent as yyyy-MM-dd inside # literals, and Between includes both
                 ' end days. Entry tables are cleared one at a time, so a failure partway leaves
                 ' the earlier tables already cleared for the range.

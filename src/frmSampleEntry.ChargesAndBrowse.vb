@@ -35,7 +35,7 @@ Partial Public Class frmSampleEntry
         ' Cancelling the prompt returns an empty string, so nothing is deleted unless the typed
         ' password matches and Yes is chosen.
         A = InputBox("Enter Delete Password")
-        If A = "1" Then
+        If A = My.Settings.DeletePassword Then
             If MsgBox("Date: " & Format(dtpDate.Value, "dd-MM-yyyy") & vbCr & "Type: Retail Challan" & vbCr & "Are you sure you want to Delete this Voucher?", vbQuestion + vbYesNo, "") = vbYes Then
                 ' All five deletes key on the same VoucherID and run in one transaction. An error
                 ' jumps to the message, and the deletes already run are rolled back.

@@ -8,9 +8,9 @@ Partial Public Class frmTestReport
         On Error GoTo L0
 
         strPass = InputBox("Enter Delete Password")
-        ' Deletion goes ahead only when the typed text matches this fixed value; cancelling the
-        ' InputBox returns an empty string, which does nothing.
-        If strPass = "1" Then
+        ' Deletion goes ahead only when the typed text matches the delete password setting;
+        ' cancelling the InputBox returns an empty string, which does nothing.
+        If strPass = My.Settings.DeletePassword Then
             If MsgBox("Date: " & Format(dtpDate.Value, "dd-MM-yyyy") & vbCr & "Type: Patient Entry" & vbCr & "Are you sure you want to Delete this Voucher?", vbQuestion + vbYesNo) = vbYes Then
                 ' An error in any of these statements jumps to L0, where the deletes already run
                 ' are rolled back. Val gives 0 for empty or non-numeric text, so the WHERE clause then
